@@ -1,0 +1,61 @@
+Partial Class Interface1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents lblRotateTCPAvgStatus As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents lblRotateFlowAvgStatus As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents lblRotatePresAvgStatus As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents fdDataPath As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents btnGasValveAOnOff As System.Windows.Forms.Button
+    Friend WithEvents btnGasValveAPlusMinus As System.Windows.Forms.Button
+    Friend WithEvents btnGasValveBOnOff As System.Windows.Forms.Button
+    Friend WithEvents btnGasValveBPlusMinus As System.Windows.Forms.Button
+    Friend WithEvents btnStopAllMotors As System.Windows.Forms.Button
+    Friend WithEvents btnGasValveCPlusMinus As System.Windows.Forms.Button
+    Friend WithEvents btnGasValveCOnOff As System.Windows.Forms.Button
+    Friend WithEvents btnS2OnOff As System.Windows.Forms.Button
+    Friend WithEvents tsmFileExit_Interface1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents tsmVacuumTrap As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmVacuumFill As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tmrSendToIO As System.Windows.Forms.Timer
+    Friend WithEvents pnlData As System.Windows.Forms.Label
+    Friend WithEvents chkChamberTempFill As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSampleTempFill As System.Windows.Forms.CheckBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents chkVolatileTempFill As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWaterBathTempFill As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents tsmNewUser_Interface1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmLogon_Interface1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmChangeUserHVAC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents btnTestData As System.Windows.Forms.Button
+    Friend WithEvents btnGasValvePOnOff As System.Windows.Forms.Button
+    Friend WithEvents btnS10OnOff As System.Windows.Forms.Button
+    Friend WithEvents btnGasValvePPlusMinus As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmHealthNowFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmHealthNow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+
+End Class

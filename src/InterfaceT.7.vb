@@ -1,0 +1,484 @@
+Imports System.Drawing.Point
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports System.IO.Ports
+Imports System.Data.SqlTypes
+
+Partial Public Class InterfaceT
+    Inherits System.Windows.Forms.Form
+
+#Region "Declaration"
+
+    Private BTA_N_Couleur As Color
+
+    Private BTA_V_Couleur As Color
+
+    Private GOX_Couleur As Color
+
+    Private PDA_Couleur As Color
+
+    ''' <summary>
+    ''' Indexed by the digit in the third character of a device button ID; holds the ID last chosen
+    ''' at that position.
+    ''' </summary>
+    Private boutonA_Dispositif As String()
+
+    ''' <summary>
+    ''' Each name must have matching "_Cube", "_Label" and "_LabelLaboratoire" controls on this
+    ''' form.
+    ''' </summary>
+    Private BoutonA_IDLabel As String()
+
+    Private boutonB_Dispositif As String()
+
+    Private boutonC_Dispositif As String()
+
+    Private boutonD_Dispositif As String()
+
+    ''' <summary>
+    ''' While True, device clicks are ignored so that loading does not rewrite assignments.
+    ''' </summary>
+    Private enChargement As Boolean
+
+    Private Bta_Traduction As String
+
+    Private Bouton0_Traduction As String
+
+    Private Bouton1_Traduction As String
+
+    Private BoutonA_Traduction As String
+
+    Private Bouton_Traduction As String
+
+    ''' <summary>
+    ''' Traduction fills every element, so its length sets how many "BoutonN" keys are read,
+    ''' starting at "Bouton0".
+    ''' </summary>
+    Private PDIA_Traduction As String()
+
+    Private boutonTableau As Tableau
+
+    Private boutonTraduction As System.Resources.ResourceManager
+
+#End Region
+#Region "Event"
+
+    Private Sub BoutonA_Click(ByVal sender As Object, ByVal e As EventArgs) ''''' dispositif
+
+        ' Clicks are ignored until the table reports that it has loaded.
+        If CBool(Me.boutonTableau.Etat_Chargement_Table) = False Then
+            Exit Sub
+        End If
+
+        If enChargement = True Then
+
+            Exit Sub
+
+        End If
+
+        ' The first three characters name the checkbox and its "_Select" and "_LabelLaboratoire"
+        ' controls.
+        Dim _ID_Valeur_Controle As String = Mid(sender.ID.ToString, 1, 3)
+
+        CType(Me.Controls(_ID_Valeur_Controle.ToString & "_Select"), ComboBox).SelectedValue = Me.Controls(_ID_Valeur_Controle.ToString & "_LabelLaboratoire").Text
+
+        ' The whole table is written to the acquisition file on every assignment, replacing its
+        ' contents.
+        Table_Memoire.Table_lExport_Pour_Laboratoire_Partielle.AcceptChanges()
+
+        Table_Memoire.Table_lExport_Pour_Laboratoire_Partielle.WriteXml(Me.boutonTableau.Fichier_Acquisition)
+
+        ' This digit is also the third character of the prefix above, and it must be a digit
+        ' because it is used as an array index.
+        Dim _Position_Bouton As String = Mid(sender.ID.ToString, 3, 1)
+
+        Dim _Suppression_Carre As CheckBox = CType(Me.Controls(_ID_Valeur_Controle.ToString), CheckBox)
+
+        ' The binding is cleared first so that unchecking is not written back to the bound data.
+        _Suppression_Carre.DataBindings.Clear()
+
+        _Suppression_Carre.Checked = False
+
+        Dim _Suppression_Liason As Tableau.clsLien = Me.boutonTableau.Collection_Liaison_Utilisateur(Me.Name.ToString & "_" & _ID_Valeur_Controle)
+
+        _Suppression_Liason.Liason_Condition_1 = Me.Controls(_ID_Valeur_Controle & "_LabelLaboratoire").Text
+
+        Me.boutonTableau.Collection_Liaison_Utilisateur(Me.Name.ToString & "_" & _ID_Valeur_Controle) = _Suppression_Liason
+
+        ''''' *** La condition
+
+        If Me.boutonTableau.List_Composant_Utilisateur.IndexOfKey(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)) > -1 Then
+
+            ' The five wire shapes are disposed before the entry is removed, because nothing here
+            ' references them afterwards.
+            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne1.Dispose()
+
+            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne2.Dispose()
+
+            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne3.Dispose()
+
+            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne4.Dispose()
+
+            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne5.Dispose()
+
+            Me.boutonTableau.List_Composant_Utilisateur.Remove(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton))
+
+            boutonTableau.Refresh()
+
+        End If
+
+        ' Redraws the link for this checkbox from the updated condition.
+        boutonTableau.Chargement_Liaison(Me.Name.ToString & "_" & _ID_Valeur_Controle.ToString)
+
+        ' This must come last, because the lookup above uses the previously chosen device to build
+        ' the old key.
+        Me.boutonA_Dispositif(_Position_Bouton) = sender.ID.ToString
+
+    End Sub
+
+    Private Sub BTA_N_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Outputs do nothing unless activation is on.
+        If Me.CheckActivation.Checked = False Then
+
+            Exit Sub
+
+        End If
+
+        ' SL_Action runs only when the button state and the matching checkbox differ. For an ID
+        ' whose characters from the third one are "12", this uses "Check12" and output 12. Val
+        ' returns 0 for non-numeric text.
+        If sender.Check = True And Not (CType(Me.Controls("Check" & Mid(sender.ID, 3)), CheckBox).Checked) Or sender.Check = False And CType(Me.Controls("Check" & Mid(sender.ID, 3)), CheckBox).Checked Then
+
+            form_interface1.SL_Action(Val(Mid(sender.ID, 3)))
+
+        End If
+
+        If sender.Check Then
+
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = BTA_N_Couleur
+
+        Else
+
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = BTA_V_Couleur
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' MouseDown and MouseUp both apply the press colours, and the click then sets the final
+    ''' colour.
+    ''' </summary>
+    Private Sub BTA_N_MouseDown(ByVal sender As Object, ByVal e As EventArgs)
+
+        If sender.Check Then
+
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = GOX_Couleur
+
+        Else
+
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = PDA_Couleur
+
+        End If
+
+    End Sub
+
+    Private Sub BTA_N_MouseUp(ByVal sender As Object, ByVal e As EventArgs)
+
+        If sender.Check Then
+
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = GOX_Couleur
+
+        Else
+
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = PDA_Couleur
+
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Fonction"
+
+    ''' <summary>
+    ''' Terminal coordinates are stored as text in the "_Cube" control (x) and the "_Label" control
+    ''' (y), then read back as integers to place the wires.
+    ''' </summary>
+    Public Sub tracefil()
+
+        Dim _Compteur As Integer = 0
+
+        For Each _Nom As String In BoutonA_IDLabel
+
+            ' Terminals are 29 px apart. With Left=100, the third entry (_Compteur=2) gets x =
+            ' 100+15+58 = 173.
+            Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 15 + (_Compteur * 29)
+
+            Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + Me.boutonTableau.AjustementHaut + 2
+
+            _Compteur += 1
+
+        Next
+
+        _Compteur = 0
+
+        For Each _Nom As String In boutonB_Dispositif
+
+            Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 15 + (_Compteur * 29)
+
+            Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + Me.boutonTableau.AjustementHaut + 99
+
+            _Compteur += 1
+
+        Next
+
+        _Compteur = 0
+
+        For Each _Nom As String In boutonC_Dispositif
+
+            ' Row C sits 15 px to the right of row A, on the same y.
+            Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 15 + (_Compteur * 29) + 15
+
+            Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + Me.boutonTableau.AjustementHaut + 2
+
+            _Compteur += 1
+
+        Next
+
+        _Compteur = 0
+
+        For Each _Nom As String In boutonD_Dispositif
+
+            ' The first four entries form a left column at Left+2, and the rest form a right
+            ' column at Left+235.
+            If _Compteur < 4 Then
+
+                Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 2
+
+            Else
+
+                Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 235
+
+            End If
+
+            If _Compteur < 4 Then
+
+                Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + (_Compteur * 14) + Me.boutonTableau.AjustementHaut + 36
+
+            Else
+
+                ' The right column restarts at the top. Entry 5 gets (5-4)*14 = 14, so y =
+                ' Top+AjustementHaut+50.
+                Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + ((_Compteur - 4) * 14) + Me.boutonTableau.AjustementHaut + 36
+
+            End If
+
+            _Compteur += 1
+
+        Next
+
+
+        ' This loop must run first, so the loops below build Ligne2 from the current Ligne1 end.
+        ' Here Ligne5 still has its end from the last placement.
+        For Each _Nom As String In BoutonA_IDLabel
+
+            If Me.boutonTableau.List_Composant_Utilisateur.IndexOfKey(Me.Name & "_" & _Nom.ToString & "_" & Me.Controls(_Nom & "_LabelLaboratoire").Text) > -1 Then
+
+                Dim _Control_Liaison As Tableau.clsComposant = Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _Nom.ToString & "_" & Me.Controls(_Nom & "_LabelLaboratoire").Text)
+
+                _Control_Liaison.Ligne1.StartPoint = New Point(CType(Me.Controls(_Nom.ToString & "_Cube").Text, Integer), CType(Me.Controls(_Nom.ToString & "_Label").Text, Integer))
+
+                _Control_Liaison.Ligne1.EndPoint = New Point(CType(Me.Controls(_Nom.ToString & "_Cube").Text, Integer), CType(Me.Controls(_Nom.ToString & "_Label").Text, Integer)) + Me.boutonTableau.direction_cosse(_Control_Liaison.Ligne_Direction_Fil1)
+
+                _Control_Liaison.Ligne2.StartPoint = New Point(_Control_Liaison.Ligne1.EndPoint)
+
+                ' Ligne2 must be set before Ligne4, because Ligne4's offset reads Ligne2.EndPoint.
+                _Control_Liaison.Ligne2.EndPoint = New Point(_Control_Liaison.Ligne1.EndPoint) + Me.boutonTableau.coordonnees_fil2(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne1.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+
+                _Control_Liaison.Ligne4.StartPoint = New Point(_Control_Liaison.Ligne5.EndPoint)
+
+                _Control_Liaison.Ligne4.EndPoint = New Point(_Control_Liaison.Ligne5.EndPoint) + Me.boutonTableau.coordonnees_fil4(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne2.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+
+                ' Ligne3 closes the path from the end of Ligne2 to the end of Ligne4, so it is set
+                ' last.
+                _Control_Liaison.Ligne3.StartPoint = New Point(_Control_Liaison.Ligne2.EndPoint)
+
+                _Control_Liaison.Ligne3.EndPoint = New Point(_Control_Liaison.Ligne4.EndPoint)
+
+            End If
+
+        Next
+
+        For Each _Nom As String In boutonB_Dispositif
+
+            For Each _Liaison As KeyValuePair(Of String, Tableau.clsComposant) In Me.boutonTableau.List_Composant_Utilisateur
+
+                ' Every link whose far end is on this screen is redrawn, whichever screen holds
+                ' its Ligne1.
+                If _Liaison.Value.Ecran_Define = Me.Name Then
+
+                    If _Liaison.Value.PR_Define = _Nom Then
+
+                        Dim _Control_Liaison As Tableau.clsComposant = _Liaison.Value
+
+                        ' Ligne5 is placed first, because Ligne2 and Ligne4 below read its end.
+                        _Control_Liaison.Ligne5.StartPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer))
+
+                        _Control_Liaison.Ligne5.EndPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer)) + Me.boutonTableau.direction_cosse(_Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR)
+
+                        _Control_Liaison.Ligne2.StartPoint = New Point(_Control_Liaison.Ligne1.EndPoint)
+
+                        _Control_Liaison.Ligne2.EndPoint = New Point(_Control_Liaison.Ligne1.EndPoint) + Me.boutonTableau.coordonnees_fil2(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne1.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne4.StartPoint = New Point(_Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne4.EndPoint = New Point(_Control_Liaison.Ligne5.EndPoint) + Me.boutonTableau.coordonnees_fil4(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne2.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne3.StartPoint = New Point(_Control_Liaison.Ligne2.EndPoint)
+
+                        _Control_Liaison.Ligne3.EndPoint = New Point(_Control_Liaison.Ligne4.EndPoint)
+
+                    End If
+
+                End If
+
+            Next
+
+        Next
+
+        For Each _Nom As String In boutonC_Dispositif
+
+            For Each _Liaison As KeyValuePair(Of String, Tableau.clsComposant) In Me.boutonTableau.List_Composant_Utilisateur
+
+                If _Liaison.Value.Ecran_Define = Me.Name Then
+
+                    If _Liaison.Value.PR_Define = _Nom Then
+
+                        Dim _Control_Liaison As Tableau.clsComposant = _Liaison.Value
+
+                        _Control_Liaison.Ligne5.StartPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), Me.Controls(_Nom & "_Label").Text + 0)
+
+                        _Control_Liaison.Ligne5.EndPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer)) + Me.boutonTableau.direction_cosse(_Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR)
+
+                        _Control_Liaison.Ligne2.StartPoint = New Point(_Control_Liaison.Ligne1.EndPoint)
+
+                        _Control_Liaison.Ligne2.EndPoint = New Point(_Control_Liaison.Ligne1.EndPoint) + Me.boutonTableau.coordonnees_fil2(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne1.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne4.StartPoint = New Point(_Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne4.EndPoint = New Point(_Control_Liaison.Ligne5.EndPoint) + Me.boutonTableau.coordonnees_fil4(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne2.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne3.StartPoint = New Point(_Control_Liaison.Ligne2.EndPoint)
+
+                        _Control_Liaison.Ligne3.EndPoint = New Point(_Control_Liaison.Ligne4.EndPoint)
+
+                    End If
+
+                End If
+
+            Next
+
+        Next
+
+        For Each _Nom As String In boutonD_Dispositif
+
+            For Each _Liaison As KeyValuePair(Of String, Tableau.clsComposant) In Me.boutonTableau.List_Composant_Utilisateur
+
+                If _Liaison.Value.Ecran_Define = Me.Name Then
+
+                    If _Liaison.Value.PR_Define = _Nom Then
+
+                        Dim _Control_Liaison As Tableau.clsComposant = _Liaison.Value
+
+                        _Control_Liaison.Ligne5.StartPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer))
+
+                        _Control_Liaison.Ligne5.EndPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer)) + Me.boutonTableau.direction_cosse(_Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR)
+
+                        _Control_Liaison.Ligne2.StartPoint = New Point(_Control_Liaison.Ligne1.EndPoint)
+
+                        _Control_Liaison.Ligne2.EndPoint = New Point(_Control_Liaison.Ligne1.EndPoint) + Me.boutonTableau.coordonnees_fil2(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne1.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne4.StartPoint = New Point(_Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne4.EndPoint = New Point(_Control_Liaison.Ligne5.EndPoint) + Me.boutonTableau.coordonnees_fil4(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne2.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+
+                        _Control_Liaison.Ligne3.StartPoint = New Point(_Control_Liaison.Ligne2.EndPoint)
+
+                        _Control_Liaison.Ligne3.EndPoint = New Point(_Control_Liaison.Ligne4.EndPoint)
+
+                    End If
+
+                End If
+
+            Next
+
+        Next
+
+        boutonTableau.Refresh()
+
+    End Sub
+
+    Public Sub Traduction()
+
+        Dim i As Integer
+
+        For Each _Control As Control In Me.Controls
+
+            ' In VB, a missing resource (Nothing) compares equal to String.Empty, so the control
+            ' keeps its text when there is no translation.
+            If Not boutonTraduction.GetString(_Control.Name & "_Traduction") = String.Empty Then
+
+                _Control.Text = boutonTraduction.GetString(_Control.Name & "_Traduction")
+
+            End If
+
+        Next
+
+        Bta_Traduction = boutonTraduction.GetString("Bta")
+
+        ' These three captions are assigned even when the key is missing.
+        Me.BtaAClose.Text = boutonTraduction.GetString("BtaAClose_Traduction")
+
+        Me.BoutonCheck1.Text = boutonTraduction.GetString("BoutonCheck1")
+
+        Me.BoutonCheck2.Text = boutonTraduction.GetString("BoutonCheck2")
+
+        i = 0
+
+        For i = 0 To PDIA_Traduction.Length - 1 Step 1
+
+            PDIA_Traduction(i) = boutonTraduction.GetString("Bouton" & i.ToString)
+
+        Next
+
+        BoutonA_Traduction = boutonTraduction.GetString("BtaC_Traduction")
+
+        Bouton1_Traduction = boutonTraduction.GetString("BtaB_Traduction")
+
+        Bouton0_Traduction = boutonTraduction.GetString("BtaA_Traduction")
+
+        Bouton_Traduction = boutonTraduction.GetString("Btadition_Traduction")
+
+        ' Eight channels, 0 to 7. Each of the five controls per index must exist, or .Text fails
+        ' on Nothing.
+        For i = 0 To 7
+
+            ' With the caption "X", channel 3 shows "X3:".
+            Me.Controls("LabelLIAL_Traduction" & i.ToString & "_Double_Click").Text = BoutonA_Traduction & i.ToString & ":"
+
+            Me.Controls("BtaA_Traduction" & i.ToString & "_Label").Text = BoutonA_Traduction & i.ToString
+
+            Me.Controls("BtaB_Traduction" & i.ToString & "_Label").Text = Bouton1_Traduction & i.ToString
+
+            Me.Controls("Check" & i.ToString & "_Label").Text = Bouton0_Traduction & i.ToString
+
+            Me.Controls("Bada_Traduction" & i.ToString & "_Label").Text = Bouton_Traduction & i.ToString
+
+        Next
+
+    End Sub
+
+#End Region
+End Class
