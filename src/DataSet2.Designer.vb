@@ -294,6 +294,88 @@ Partial Public Class DataSet2
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_AutomateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Automate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Nom_ParametreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNom_Parametre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Lib_ParametreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLib_Parametre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Num_InterfaceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNum_Interface
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Type_DataColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnType_Data
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Val_NumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVal_Num
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Val_TextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVal_Text
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As AutomateRow
+            Get
+                Return CType(Me.Rows(index),AutomateRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddAutomateRow(ByVal row As AutomateRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddAutomateRow(ByVal Id_Automate As String, ByVal Nom_Parametre As String, ByVal Lib_Parametre As String, ByVal Num_Interface As String, ByVal Type_Data As String, ByVal Val_Num As String, ByVal Val_Text As String) As AutomateRow
+            Dim rowAutomateRow As AutomateRow = CType(Me.NewRow,AutomateRow)
+            Dim columnValuesArray() As Object = New Object() {Id_Automate, Nom_Parametre, Lib_Parametre, Num_Interface, Type_Data, Val_Num, Val_Text}
+            rowAutomateRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAutomateRow)
+            Return rowAutomateRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByNom_Parametre(ByVal Nom_Parametre As String) As AutomateRow
+            Return CType(Me.Rows.Find(New Object() {Nom_Parametre}),AutomateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AutomateDataTable = CType(MyBase.Clone,AutomateDataTable)
             cln.InitVars
@@ -303,6 +385,43 @@ Partial Public Class DataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New AutomateDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnId_Automate = MyBase.Columns("Id_Automate")
+            Me.columnNom_Parametre = MyBase.Columns("Nom_Parametre")
+            Me.columnLib_Parametre = MyBase.Columns("Lib_Parametre")
+            Me.columnNum_Interface = MyBase.Columns("Num_Interface")
+            Me.columnType_Data = MyBase.Columns("Type_Data")
+            Me.columnVal_Num = MyBase.Columns("Val_Num")
+            Me.columnVal_Text = MyBase.Columns("Val_Text")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnId_Automate = New Global.System.Data.DataColumn("Id_Automate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Automate)
+            Me.columnNom_Parametre = New Global.System.Data.DataColumn("Nom_Parametre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNom_Parametre)
+            Me.columnLib_Parametre = New Global.System.Data.DataColumn("Lib_Parametre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLib_Parametre)
+            Me.columnNum_Interface = New Global.System.Data.DataColumn("Num_Interface", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNum_Interface)
+            Me.columnType_Data = New Global.System.Data.DataColumn("Type_Data", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnType_Data)
+            Me.columnVal_Num = New Global.System.Data.DataColumn("Val_Num", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVal_Num)
+            Me.columnVal_Text = New Global.System.Data.DataColumn("Val_Text", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVal_Text)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNom_Parametre}, true))
+            Me.columnNom_Parametre.AllowDBNull = false
+            Me.columnNom_Parametre.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewAutomateRow() As AutomateRow
+            Return CType(Me.NewRow,AutomateRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -347,6 +466,76 @@ Partial Public Class DataSet2
             End If
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveAutomateRow(ByVal row As AutomateRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As DataSet2 = New DataSet2
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AutomateDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+        
         Public Event AutomateRowChanging As AutomateRowChangeEventHandler
         
         Public Event AutomateRowChanged As AutomateRowChangeEventHandler
@@ -374,6 +563,20 @@ Partial Public Class DataSet2
             Me.eventRow = row
             Me.eventAction = action
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As AutomateRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
         
     End Class
     

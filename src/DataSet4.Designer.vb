@@ -1580,6 +1580,95 @@ Public Class DataSet4
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_TableauColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Tableau
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_ElementColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Element
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property num_ordreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum_ordre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Bouton_LibColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBouton_Lib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pos_XColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPos_X
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pos_YColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPos_Y
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ImpulsionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImpulsion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Duree_ImpulsionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDuree_Impulsion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoutonRow
+            Get
+                Return CType(Me.Rows(index),BoutonRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddBoutonRow(ByVal row As BoutonRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddBoutonRow(ByVal Id_Tableau As String, ByVal Id_Element As String, ByVal num_ordre As String, ByVal Bouton_Lib As String, ByVal Pos_X As String, ByVal Pos_Y As String, ByVal Impulsion As String, ByVal Duree_Impulsion As String) As BoutonRow
+            Dim rowBoutonRow As BoutonRow = CType(Me.NewRow,BoutonRow)
+            Dim columnValuesArray() As Object = New Object() {Id_Tableau, Id_Element, num_ordre, Bouton_Lib, Pos_X, Pos_Y, Impulsion, Duree_Impulsion}
+            rowBoutonRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowBoutonRow)
+            Return rowBoutonRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindById_TableauId_Element(ByVal Id_Tableau As String, ByVal Id_Element As String) As BoutonRow
+            Return CType(Me.Rows.Find(New Object() {Id_Tableau, Id_Element}),BoutonRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BoutonDataTable = CType(MyBase.Clone,BoutonDataTable)
             cln.InitVars
@@ -1589,6 +1678,46 @@ Public Class DataSet4
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New BoutonDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnId_Tableau = MyBase.Columns("Id_Tableau")
+            Me.columnId_Element = MyBase.Columns("Id_Element")
+            Me.columnnum_ordre = MyBase.Columns("num_ordre")
+            Me.columnBouton_Lib = MyBase.Columns("Bouton_Lib")
+            Me.columnPos_X = MyBase.Columns("Pos_X")
+            Me.columnPos_Y = MyBase.Columns("Pos_Y")
+            Me.columnImpulsion = MyBase.Columns("Impulsion")
+            Me.columnDuree_Impulsion = MyBase.Columns("Duree_Impulsion")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnId_Tableau = New Global.System.Data.DataColumn("Id_Tableau", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Tableau)
+            Me.columnId_Element = New Global.System.Data.DataColumn("Id_Element", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Element)
+            Me.columnnum_ordre = New Global.System.Data.DataColumn("num_ordre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnum_ordre)
+            Me.columnBouton_Lib = New Global.System.Data.DataColumn("Bouton_Lib", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBouton_Lib)
+            Me.columnPos_X = New Global.System.Data.DataColumn("Pos_X", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPos_X)
+            Me.columnPos_Y = New Global.System.Data.DataColumn("Pos_Y", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPos_Y)
+            Me.columnImpulsion = New Global.System.Data.DataColumn("Impulsion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpulsion)
+            Me.columnDuree_Impulsion = New Global.System.Data.DataColumn("Duree_Impulsion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDuree_Impulsion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId_Tableau, Me.columnId_Element}, true))
+            Me.columnId_Tableau.AllowDBNull = false
+            Me.columnId_Element.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewBoutonRow() As BoutonRow
+            Return CType(Me.NewRow,BoutonRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -1624,6 +1753,76 @@ Public Class DataSet4
             MyBase.OnRowDeleting(e)
             RaiseEvent BoutonRowDeleting(Me, New BoutonRowChangeEvent(CType(e.Row,BoutonRow), e.Action))
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveBoutonRow(ByVal row As BoutonRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSet4 = New DataSet4()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "BoutonDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
         
     End Class
     
@@ -2431,6 +2630,116 @@ Public Class DataSet4
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_TableauColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Tableau
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_ElementColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Element
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property num_ordreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum_ordre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LibelleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLibelle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UniteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Nbre_decimalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNbre_decimal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pos_XColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPos_X
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pos_YColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPos_Y
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ValeurColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValeur
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property couleur_texteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncouleur_texte
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property couleur_fondColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncouleur_fond
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AfficheurRow
+            Get
+                Return CType(Me.Rows(index),AfficheurRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddAfficheurRow(ByVal row As AfficheurRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddAfficheurRow(ByVal Id_Tableau As String, ByVal Id_Element As String, ByVal num_ordre As String, ByVal Libelle As String, ByVal Unite As String, ByVal Nbre_decimal As String, ByVal Pos_X As String, ByVal Pos_Y As String, ByVal Valeur As String, ByVal couleur_texte As String, ByVal couleur_fond As String) As AfficheurRow
+            Dim rowAfficheurRow As AfficheurRow = CType(Me.NewRow,AfficheurRow)
+            Dim columnValuesArray() As Object = New Object() {Id_Tableau, Id_Element, num_ordre, Libelle, Unite, Nbre_decimal, Pos_X, Pos_Y, Valeur, couleur_texte, couleur_fond}
+            rowAfficheurRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAfficheurRow)
+            Return rowAfficheurRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindById_TableauId_Element(ByVal Id_Tableau As String, ByVal Id_Element As String) As AfficheurRow
+            Return CType(Me.Rows.Find(New Object() {Id_Tableau, Id_Element}),AfficheurRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AfficheurDataTable = CType(MyBase.Clone,AfficheurDataTable)
             cln.InitVars
@@ -2440,6 +2749,55 @@ Public Class DataSet4
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New AfficheurDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnId_Tableau = MyBase.Columns("Id_Tableau")
+            Me.columnId_Element = MyBase.Columns("Id_Element")
+            Me.columnnum_ordre = MyBase.Columns("num_ordre")
+            Me.columnLibelle = MyBase.Columns("Libelle")
+            Me.columnUnite = MyBase.Columns("Unite")
+            Me.columnNbre_decimal = MyBase.Columns("Nbre_decimal")
+            Me.columnPos_X = MyBase.Columns("Pos_X")
+            Me.columnPos_Y = MyBase.Columns("Pos_Y")
+            Me.columnValeur = MyBase.Columns("Valeur")
+            Me.columncouleur_texte = MyBase.Columns("couleur_texte")
+            Me.columncouleur_fond = MyBase.Columns("couleur_fond")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnId_Tableau = New Global.System.Data.DataColumn("Id_Tableau", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Tableau)
+            Me.columnId_Element = New Global.System.Data.DataColumn("Id_Element", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Element)
+            Me.columnnum_ordre = New Global.System.Data.DataColumn("num_ordre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnum_ordre)
+            Me.columnLibelle = New Global.System.Data.DataColumn("Libelle", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLibelle)
+            Me.columnUnite = New Global.System.Data.DataColumn("Unite", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnite)
+            Me.columnNbre_decimal = New Global.System.Data.DataColumn("Nbre_decimal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNbre_decimal)
+            Me.columnPos_X = New Global.System.Data.DataColumn("Pos_X", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPos_X)
+            Me.columnPos_Y = New Global.System.Data.DataColumn("Pos_Y", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPos_Y)
+            Me.columnValeur = New Global.System.Data.DataColumn("Valeur", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValeur)
+            Me.columncouleur_texte = New Global.System.Data.DataColumn("couleur_texte", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncouleur_texte)
+            Me.columncouleur_fond = New Global.System.Data.DataColumn("couleur_fond", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncouleur_fond)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId_Tableau, Me.columnId_Element}, true))
+            Me.columnId_Tableau.AllowDBNull = false
+            Me.columnId_Element.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewAfficheurRow() As AfficheurRow
+            Return CType(Me.NewRow,AfficheurRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -2475,6 +2833,76 @@ Public Class DataSet4
             MyBase.OnRowDeleting(e)
             RaiseEvent AfficheurRowDeleting(Me, New AfficheurRowChangeEvent(CType(e.Row,AfficheurRow), e.Action))
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveAfficheurRow(ByVal row As AfficheurRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSet4 = New DataSet4()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AfficheurDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
         
     End Class
     
@@ -2552,6 +2980,123 @@ Public Class DataSet4
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_TableauColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Tableau
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_ElementColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Element
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property num_ordreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum_ordre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LibelleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLibelle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Valeur_consigneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValeur_consigne
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pos_XColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPos_X
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pos_YColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPos_Y
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Valeur1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValeur1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Valeur2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValeur2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ConstanteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConstante
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HysteresieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHysteresie
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Sortie_inverseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSortie_inverse
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ComparARow
+            Get
+                Return CType(Me.Rows(index),ComparARow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddComparARow(ByVal row As ComparARow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddComparARow(ByVal Id_Tableau As String, ByVal Id_Element As String, ByVal num_ordre As String, ByVal Libelle As String, ByVal Valeur_consigne As String, ByVal Pos_X As String, ByVal Pos_Y As String, ByVal Valeur1 As String, ByVal Valeur2 As String, ByVal Constante As String, ByVal Hysteresie As String, ByVal Sortie_inverse As String) As ComparARow
+            Dim rowComparARow As ComparARow = CType(Me.NewRow,ComparARow)
+            Dim columnValuesArray() As Object = New Object() {Id_Tableau, Id_Element, num_ordre, Libelle, Valeur_consigne, Pos_X, Pos_Y, Valeur1, Valeur2, Constante, Hysteresie, Sortie_inverse}
+            rowComparARow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowComparARow)
+            Return rowComparARow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindById_TableauId_Element(ByVal Id_Tableau As String, ByVal Id_Element As String) As ComparARow
+            Return CType(Me.Rows.Find(New Object() {Id_Tableau, Id_Element}),ComparARow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ComparADataTable = CType(MyBase.Clone,ComparADataTable)
             cln.InitVars
@@ -2561,6 +3106,58 @@ Public Class DataSet4
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New ComparADataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnId_Tableau = MyBase.Columns("Id_Tableau")
+            Me.columnId_Element = MyBase.Columns("Id_Element")
+            Me.columnnum_ordre = MyBase.Columns("num_ordre")
+            Me.columnLibelle = MyBase.Columns("Libelle")
+            Me.columnValeur_consigne = MyBase.Columns("Valeur_consigne")
+            Me.columnPos_X = MyBase.Columns("Pos_X")
+            Me.columnPos_Y = MyBase.Columns("Pos_Y")
+            Me.columnValeur1 = MyBase.Columns("Valeur1")
+            Me.columnValeur2 = MyBase.Columns("Valeur2")
+            Me.columnConstante = MyBase.Columns("Constante")
+            Me.columnHysteresie = MyBase.Columns("Hysteresie")
+            Me.columnSortie_inverse = MyBase.Columns("Sortie_inverse")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnId_Tableau = New Global.System.Data.DataColumn("Id_Tableau", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Tableau)
+            Me.columnId_Element = New Global.System.Data.DataColumn("Id_Element", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Element)
+            Me.columnnum_ordre = New Global.System.Data.DataColumn("num_ordre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnum_ordre)
+            Me.columnLibelle = New Global.System.Data.DataColumn("Libelle", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLibelle)
+            Me.columnValeur_consigne = New Global.System.Data.DataColumn("Valeur_consigne", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValeur_consigne)
+            Me.columnPos_X = New Global.System.Data.DataColumn("Pos_X", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPos_X)
+            Me.columnPos_Y = New Global.System.Data.DataColumn("Pos_Y", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPos_Y)
+            Me.columnValeur1 = New Global.System.Data.DataColumn("Valeur1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValeur1)
+            Me.columnValeur2 = New Global.System.Data.DataColumn("Valeur2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValeur2)
+            Me.columnConstante = New Global.System.Data.DataColumn("Constante", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConstante)
+            Me.columnHysteresie = New Global.System.Data.DataColumn("Hysteresie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHysteresie)
+            Me.columnSortie_inverse = New Global.System.Data.DataColumn("Sortie_inverse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSortie_inverse)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId_Tableau, Me.columnId_Element}, true))
+            Me.columnId_Tableau.AllowDBNull = false
+            Me.columnId_Element.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewComparARow() As ComparARow
+            Return CType(Me.NewRow,ComparARow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -2596,6 +3193,76 @@ Public Class DataSet4
             MyBase.OnRowDeleting(e)
             RaiseEvent ComparARowDeleting(Me, New ComparARowChangeEvent(CType(e.Row,ComparARow), e.Action))
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveComparARow(ByVal row As ComparARow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSet4 = New DataSet4()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "ComparADataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
         
     End Class
     
@@ -2707,6 +3374,20 @@ Public Class DataSet4
             Me.eventAction = action
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As BoutonRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+        
     End Class
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
@@ -2785,6 +3466,20 @@ Public Class DataSet4
             Me.eventRow = row
             Me.eventAction = action
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As AfficheurRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
         
     End Class
     

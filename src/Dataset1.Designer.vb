@@ -401,6 +401,96 @@ Partial Public Class Dataset1
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Num_serieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNum_serie
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_ConfigColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Config
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RatiometricColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRatiometric
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocaleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocale
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AdresseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAdresse
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PortColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPort
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MdPColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMdP
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CarteRow
+            Get
+                Return CType(Me.Rows(index),CarteRow)
+            End Get
+        End Property
+        
+        Public Event CarteRowChanging As CarteRowChangeEventHandler
+        
+        Public Event CarteRowChanged As CarteRowChangeEventHandler
+        
+        Public Event CarteRowDeleting As CarteRowChangeEventHandler
+        
+        Public Event CarteRowDeleted As CarteRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddCarteRow(ByVal row As CarteRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddCarteRow(ByVal Num_serie As String, ByVal Id_Config As String, ByVal Ratiometric As Boolean, ByVal Locale As String, ByVal Adresse As String, ByVal Port As String, ByVal MdP As String) As CarteRow
+            Dim rowCarteRow As CarteRow = CType(Me.NewRow,CarteRow)
+            Dim columnValuesArray() As Object = New Object() {Num_serie, Id_Config, Ratiometric, Locale, Adresse, Port, MdP}
+            rowCarteRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCarteRow)
+            Return rowCarteRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByNum_serie(ByVal Num_serie As String) As CarteRow
+            Return CType(Me.Rows.Find(New Object() {Num_serie}),CarteRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As CarteDataTable = CType(MyBase.Clone,CarteDataTable)
             cln.InitVars
@@ -410,6 +500,43 @@ Partial Public Class Dataset1
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New CarteDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnNum_serie = MyBase.Columns("Num_serie")
+            Me.columnId_Config = MyBase.Columns("Id_Config")
+            Me.columnRatiometric = MyBase.Columns("Ratiometric")
+            Me.columnLocale = MyBase.Columns("Locale")
+            Me.columnAdresse = MyBase.Columns("Adresse")
+            Me.columnPort = MyBase.Columns("Port")
+            Me.columnMdP = MyBase.Columns("MdP")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnNum_serie = New Global.System.Data.DataColumn("Num_serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNum_serie)
+            Me.columnId_Config = New Global.System.Data.DataColumn("Id_Config", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Config)
+            Me.columnRatiometric = New Global.System.Data.DataColumn("Ratiometric", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRatiometric)
+            Me.columnLocale = New Global.System.Data.DataColumn("Locale", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocale)
+            Me.columnAdresse = New Global.System.Data.DataColumn("Adresse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAdresse)
+            Me.columnPort = New Global.System.Data.DataColumn("Port", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPort)
+            Me.columnMdP = New Global.System.Data.DataColumn("MdP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMdP)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNum_serie}, true))
+            Me.columnNum_serie.AllowDBNull = false
+            Me.columnNum_serie.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewCarteRow() As CarteRow
+            Return CType(Me.NewRow,CarteRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -453,6 +580,76 @@ Partial Public Class Dataset1
                 RaiseEvent CarteRowDeleting(Me, New CarteRowChangeEvent(CType(e.Row,CarteRow), e.Action))
             End If
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveCarteRow(ByVal row As CarteRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As Dataset1 = New Dataset1
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "CarteDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
         
     End Class
     
@@ -518,6 +715,117 @@ Partial Public Class Dataset1
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Id_CapteurColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Capteur
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Nom_CapteurColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNom_Capteur
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Type_voieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnType_voie
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Type_capteurColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnType_capteur
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property d1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnd1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property d2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnd2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property d3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnd3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SystemeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSysteme
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Unite_abregeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnite_abrege
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Unite_libelleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnite_libelle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CapteurRow
+            Get
+                Return CType(Me.Rows(index),CapteurRow)
+            End Get
+        End Property
+        
+        Public Event CapteurRowChanging As CapteurRowChangeEventHandler
+        
+        Public Event CapteurRowChanged As CapteurRowChangeEventHandler
+        
+        Public Event CapteurRowDeleting As CapteurRowChangeEventHandler
+        
+        Public Event CapteurRowDeleted As CapteurRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddCapteurRow(ByVal row As CapteurRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddCapteurRow(ByVal Id_Capteur As String, ByVal Nom_Capteur As String, ByVal Type_voie As String, ByVal Type_capteur As String, ByVal d1 As String, ByVal d2 As String, ByVal d3 As String, ByVal Systeme As Boolean, ByVal Unite_abrege As String, ByVal Unite_libelle As String) As CapteurRow
+            Dim rowCapteurRow As CapteurRow = CType(Me.NewRow,CapteurRow)
+            Dim columnValuesArray() As Object = New Object() {Id_Capteur, Nom_Capteur, Type_voie, Type_capteur, d1, d2, d3, Systeme, Unite_abrege, Unite_libelle}
+            rowCapteurRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCapteurRow)
+            Return rowCapteurRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindById_Capteur(ByVal Id_Capteur As String) As CapteurRow
+            Return CType(Me.Rows.Find(New Object() {Id_Capteur}),CapteurRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As CapteurDataTable = CType(MyBase.Clone,CapteurDataTable)
             cln.InitVars
@@ -527,6 +835,51 @@ Partial Public Class Dataset1
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New CapteurDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnId_Capteur = MyBase.Columns("Id_Capteur")
+            Me.columnNom_Capteur = MyBase.Columns("Nom_Capteur")
+            Me.columnType_voie = MyBase.Columns("Type_voie")
+            Me.columnType_capteur = MyBase.Columns("Type_capteur")
+            Me.columnd1 = MyBase.Columns("d1")
+            Me.columnd2 = MyBase.Columns("d2")
+            Me.columnd3 = MyBase.Columns("d3")
+            Me.columnSysteme = MyBase.Columns("Systeme")
+            Me.columnUnite_abrege = MyBase.Columns("Unite_abrege")
+            Me.columnUnite_libelle = MyBase.Columns("Unite_libelle")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnId_Capteur = New Global.System.Data.DataColumn("Id_Capteur", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Capteur)
+            Me.columnNom_Capteur = New Global.System.Data.DataColumn("Nom_Capteur", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNom_Capteur)
+            Me.columnType_voie = New Global.System.Data.DataColumn("Type_voie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnType_voie)
+            Me.columnType_capteur = New Global.System.Data.DataColumn("Type_capteur", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnType_capteur)
+            Me.columnd1 = New Global.System.Data.DataColumn("d1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnd1)
+            Me.columnd2 = New Global.System.Data.DataColumn("d2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnd2)
+            Me.columnd3 = New Global.System.Data.DataColumn("d3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnd3)
+            Me.columnSysteme = New Global.System.Data.DataColumn("Systeme", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSysteme)
+            Me.columnUnite_abrege = New Global.System.Data.DataColumn("Unite_abrege", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnite_abrege)
+            Me.columnUnite_libelle = New Global.System.Data.DataColumn("Unite_libelle", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnite_libelle)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId_Capteur}, true))
+            Me.columnId_Capteur.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewCapteurRow() As CapteurRow
+            Return CType(Me.NewRow,CapteurRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -570,6 +923,76 @@ Partial Public Class Dataset1
                 RaiseEvent CapteurRowDeleting(Me, New CapteurRowChangeEvent(CType(e.Row,CapteurRow), e.Action))
             End If
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveCapteurRow(ByVal row As CapteurRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As Dataset1 = New Dataset1
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "CapteurDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
         
     End Class
     
@@ -980,6 +1403,61 @@ Partial Public Class Dataset1
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AC_IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAC_Id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AC_ValeurColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAC_Valeur
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As Appli_ConfigRow
+            Get
+                Return CType(Me.Rows(index),Appli_ConfigRow)
+            End Get
+        End Property
+        
+        Public Event Appli_ConfigRowChanging As Appli_ConfigRowChangeEventHandler
+        
+        Public Event Appli_ConfigRowChanged As Appli_ConfigRowChangeEventHandler
+        
+        Public Event Appli_ConfigRowDeleting As Appli_ConfigRowChangeEventHandler
+        
+        Public Event Appli_ConfigRowDeleted As Appli_ConfigRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddAppli_ConfigRow(ByVal row As Appli_ConfigRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddAppli_ConfigRow(ByVal AC_Id As String, ByVal AC_Valeur As String) As Appli_ConfigRow
+            Dim rowAppli_ConfigRow As Appli_ConfigRow = CType(Me.NewRow,Appli_ConfigRow)
+            Dim columnValuesArray() As Object = New Object() {AC_Id, AC_Valeur}
+            rowAppli_ConfigRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAppli_ConfigRow)
+            Return rowAppli_ConfigRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByAC_Id(ByVal AC_Id As String) As Appli_ConfigRow
+            Return CType(Me.Rows.Find(New Object() {AC_Id}),Appli_ConfigRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Appli_ConfigDataTable = CType(MyBase.Clone,Appli_ConfigDataTable)
             cln.InitVars
@@ -989,6 +1467,29 @@ Partial Public Class Dataset1
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New Appli_ConfigDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnAC_Id = MyBase.Columns("AC_Id")
+            Me.columnAC_Valeur = MyBase.Columns("AC_Valeur")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnAC_Id = New Global.System.Data.DataColumn("AC_Id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAC_Id)
+            Me.columnAC_Valeur = New Global.System.Data.DataColumn("AC_Valeur", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAC_Valeur)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAC_Id}, true))
+            Me.columnAC_Id.AllowDBNull = false
+            Me.columnAC_Valeur.AllowDBNull = false
+            Me.columnAC_Id.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewAppli_ConfigRow() As Appli_ConfigRow
+            Return CType(Me.NewRow,Appli_ConfigRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -1032,6 +1533,76 @@ Partial Public Class Dataset1
                 RaiseEvent Appli_ConfigRowDeleting(Me, New Appli_ConfigRowChangeEvent(CType(e.Row,Appli_ConfigRow), e.Action))
             End If
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveAppli_ConfigRow(ByVal row As Appli_ConfigRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As Dataset1 = New Dataset1
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "Appli_ConfigDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
         
     End Class
     
@@ -1843,6 +2414,20 @@ Partial Public Class Dataset1
             Me.eventAction = action
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As CapteurRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+        
     End Class
     
     '''<summary>
@@ -1896,6 +2481,20 @@ Partial Public Class Dataset1
             Me.eventRow = row
             Me.eventAction = action
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As Appli_ConfigRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
         
     End Class
 End Class
