@@ -12,9 +12,9 @@ Public Class Connexion
 
 
     Sub New()
-        resMgr = New Resources.ResourceManager("PCR_Automation_V2.Resources", Reflection.Assembly.GetExecutingAssembly())
+        resMgr = New Resources.ResourceManager("Acquisition.Connexion", Reflection.Assembly.GetExecutingAssembly())
         cultFr = New Globalization.CultureInfo("fr-FR")
-        cultEn = New Globalization.CultureInfo("en-EN")
+        cultEn = New Globalization.CultureInfo("en-US")
         cultDe = New Globalization.CultureInfo("de-DE")
         infobulle = New ToolTip()
         ' Eleven slots (0 to 10), filled from resource keys Trad0 to Trad10; Connexion_Shown reads
@@ -25,10 +25,10 @@ Public Class Connexion
     End Sub
 
     Private Sub Connexion_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Select Case Data.FD.Parametres().Langue
-            Case "en-EN"
+        Select Case My.Forms.Form1.LangueInterface
+            Case "English"
                 Threading.Thread.CurrentThread.CurrentUICulture = cultEn
-            Case "fr-FR"
+            Case "Français"
                 Threading.Thread.CurrentThread.CurrentUICulture = cultFr
             Case "de-DE"
                 Threading.Thread.CurrentThread.CurrentUICulture = cultDe
@@ -45,12 +45,10 @@ Public Class Connexion
 
         'On save même si pas de changement
         If Not local_cnx Then
-            'On retire les point de l'IP
-            IP.Text = Replace(Me.IP.Text, ".", String.Empty)
             ' On vérifie que la longueur de la saisie correspond à celle d'une IP
             If Len(Me.IP.Text) >= 7 And Len(Me.IP.Text) <= 15 Then
                 ' On vérifie que le format est correct
-                If Len(Me.IP.Text) - Len(Replace(Me.IP.Text, ":", String.Empty)) = 3 Then
+                If Len(Me.IP.Text) - Len(Replace(Me.IP.Text, ".", String.Empty)) = 3 Then
                     ' Val reads leading digits, so "abc" gives 0 and is rejected, while "8080x"
                     ' gives 8080.
                     If Val(Me.Port.Text) <= 0 Then
@@ -62,7 +60,7 @@ Public Class Connexion
             End If
         End If
 
-        ' Only set True when Ok passes its checks; Annuler sets it False.
+        ' Reached unless the port check above refused the entry; Annuler sets it False.
         go_cnx = True
 
         Close()

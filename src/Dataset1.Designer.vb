@@ -821,11 +821,6 @@ Partial Public Class Dataset1
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function FindById_Capteur(ByVal Id_Capteur As String) As CapteurRow
-            Return CType(Me.Rows.Find(New Object() {Id_Capteur}),CapteurRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As CapteurDataTable = CType(MyBase.Clone,CapteurDataTable)
             cln.InitVars
@@ -873,8 +868,6 @@ Partial Public Class Dataset1
             MyBase.Columns.Add(Me.columnUnite_abrege)
             Me.columnUnite_libelle = New Global.System.Data.DataColumn("Unite_libelle", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnite_libelle)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId_Capteur}, true))
-            Me.columnId_Capteur.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -5,7 +5,7 @@ Partial Public Class Form1
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent() Handles MyBase.Load, Me.FormClosing
+    Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.FichierDialog = New System.Data.DataView()
@@ -72,6 +72,23 @@ Partial Public Class Form1
         Me.CarteBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DS_F1 = New Acquisition.Dataset1()
         Me.DataSet41 = New Acquisition.DataSet4()
+        Me.Francais_ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Anglais_ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Espagnol_ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Config_Capteur = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox4 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox5 = New System.Windows.Forms.PictureBox()
+        Me.Tp_reseau = New System.Windows.Forms.Label()
+        Me.Maintenance = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Timer_Maj_traitement = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_maj_bd = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_message_de_fin = New System.Windows.Forms.Timer(Me.components)
+        Me.timer_securite_off = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer19 = New System.Windows.Forms.Timer(Me.components)
+        Me.thermocouples_prise_temp = New System.Windows.Forms.Timer(Me.components)
+        Me.reseau_respiratoire = New System.Windows.Forms.Timer(Me.components)
         CType(Me.FichierDialog, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.DV_Config_Titre, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -82,6 +99,9 @@ Partial Public Class Form1
         CType(Me.CarteBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DS_F1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSet41, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'TimerTestCom
@@ -172,6 +192,7 @@ Partial Public Class Form1
         'ToolStripMenuItem31
         '
         Me.ToolStripMenuItem31.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ToolStripMenuItem5})
+        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator12})
         Me.ToolStripMenuItem31.Name = "ToolStripMenuItem31"
         resources.ApplyResources(Me.ToolStripMenuItem31, "ToolStripMenuItem31")
         '
@@ -187,7 +208,7 @@ Partial Public Class Form1
         '
         'ToolStripMenuItem6
         '
-        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem7, Me.ToolStripSeparator11, Me.ToolStripMenuItem8, Me.ToolStripSeparator8, Me.ToolStripMenuItem9})
+        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem7, Me.ToolStripSeparator11, Me.ToolStripMenuItem8, Me.ToolStripSeparator8, Me.ToolStripMenuItem9, Me.Config_Capteur, Me.ToolStripMenuItem34})
         Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
         resources.ApplyResources(Me.ToolStripMenuItem6, "ToolStripMenuItem6")
         '
@@ -221,6 +242,30 @@ Partial Public Class Form1
         Me.ToolStripMenuItem14.BackColor = System.Drawing.Color.PaleTurquoise
         resources.ApplyResources(Me.ToolStripMenuItem14, "ToolStripMenuItem14")
         Me.ToolStripMenuItem14.Name = "ToolStripMenuItem14"
+        Me.ToolStripMenuItem14.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Francais_ToolStripMenuItem, Me.Anglais_ToolStripMenuItem, Me.Espagnol_ToolStripMenuItem, Me.ToolStripMenuItem36})
+        '
+        'Francais_ToolStripMenuItem
+        '
+        Me.Francais_ToolStripMenuItem.Image = Global.Acquisition.My.Resources.Resources.fr_drap
+        Me.Francais_ToolStripMenuItem.Name = "Francais_ToolStripMenuItem"
+        resources.ApplyResources(Me.Francais_ToolStripMenuItem, "Francais_ToolStripMenuItem")
+        '
+        'Anglais_ToolStripMenuItem
+        '
+        Me.Anglais_ToolStripMenuItem.Image = Global.Acquisition.My.Resources.Resources.Gb_drap
+        Me.Anglais_ToolStripMenuItem.Name = "Anglais_ToolStripMenuItem"
+        resources.ApplyResources(Me.Anglais_ToolStripMenuItem, "Anglais_ToolStripMenuItem")
+        '
+        'Espagnol_ToolStripMenuItem
+        '
+        Me.Espagnol_ToolStripMenuItem.Image = Global.Acquisition.My.Resources.Resources.Es_drap
+        Me.Espagnol_ToolStripMenuItem.Name = "Espagnol_ToolStripMenuItem"
+        resources.ApplyResources(Me.Espagnol_ToolStripMenuItem, "Espagnol_ToolStripMenuItem")
+        '
+        'Config_Capteur
+        '
+        Me.Config_Capteur.Name = "Config_Capteur"
+        resources.ApplyResources(Me.Config_Capteur, "Config_Capteur")
         '
         'ToolStripMenuItem13
         '
@@ -316,6 +361,52 @@ Partial Public Class Form1
         Me.ToolStripComboBox1.AutoCompleteCustomSource.AddRange(New String() {resources.GetString("ToolStripComboBox1.AutoCompleteCustomSource"), resources.GetString("ToolStripComboBox1.AutoCompleteCustomSource1")})
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
         resources.ApplyResources(Me.ToolStripComboBox1, "ToolStripComboBox1")
+        '
+        'PictureBox2
+        '
+        resources.ApplyResources(Me.PictureBox2, "PictureBox2")
+        Me.PictureBox2.Image = Global.Acquisition.My.Resources.Resources.Stop
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.TabStop = False
+        '
+        'PictureBox4
+        '
+        resources.ApplyResources(Me.PictureBox4, "PictureBox4")
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.TabStop = False
+        '
+        'PictureBox5
+        '
+        resources.ApplyResources(Me.PictureBox5, "PictureBox5")
+        Me.PictureBox5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PictureBox5.Image = Global.Acquisition.My.Resources.Resources.PCRign7
+        Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.TabStop = False
+        '
+        'Tp_reseau
+        '
+        resources.ApplyResources(Me.Tp_reseau, "Tp_reseau")
+        Me.Tp_reseau.ForeColor = System.Drawing.Color.Red
+        Me.Tp_reseau.Name = "Tp_reseau"
+        '
+        'Maintenance
+        '
+        resources.ApplyResources(Me.Maintenance, "Maintenance")
+        Me.Maintenance.Name = "Maintenance"
+        '
+        'Button1
+        '
+        resources.ApplyResources(Me.Button1, "Button1")
+        Me.Button1.Name = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Timer_message_de_fin
+        '
+        Me.Timer_message_de_fin.Interval = 300
+        '
+        'timer_securite_off
+        '
+        Me.timer_securite_off.Interval = 1000
         '
         'Ajouter_Capteur
         '
@@ -432,6 +523,12 @@ Partial Public Class Form1
         Me.Controls.Add(Me.NumeroCarte_VoiesCapteur)
         Me.Controls.Add(Me.Navigateur)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.PictureBox4)
+        Me.Controls.Add(Me.PictureBox5)
+        Me.Controls.Add(Me.Tp_reseau)
+        Me.Controls.Add(Me.Maintenance)
+        Me.Controls.Add(Me.Button1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.HelpProvider1.SetHelpKeyword(Me, resources.GetString("$this.HelpKeyword"))
         Me.HelpProvider1.SetHelpNavigator(Me, CType(resources.GetObject("$this.HelpNavigator"), System.Windows.Forms.HelpNavigator))
@@ -451,6 +548,9 @@ Partial Public Class Form1
         CType(Me.CarteBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DS_F1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -40,6 +40,8 @@ Partial Public Class Form1
     Friend Aligner_Writeindow As Single
     Friend IncBaseFont As Single
     Friend decallage As Boolean
+    Friend Heure_Connexion As Date
+    Friend DT_Ouverture As Date
 
 #End Region
 
@@ -51,7 +53,7 @@ Partial Public Class Form1
 
         ' Refresh paints the splash screen now, because the rest of Load runs on the UI thread
         ' before any message is processed.
-        Splash.Show() : Splash.Refresh()
+        Ecran_Demarrage.Show() : Ecran_Demarrage.Refresh()
 
 
         ' True makes access to a control from a thread other than the one that created it
@@ -66,17 +68,19 @@ Partial Public Class Form1
 
         Me.Name = "Acquisition Automatique"
 
+        Fixer_variables_form()
+
 
         'Config initiale de la tool tip
-        ToolTip1.AutoPopDelay = 28000
-        ToolTip1.InitialDelay = 500
-        ToolTip1.ReshowDelay = 200
-        ToolTip1.ShowAlways = True
-        ToolTip1.IsBalloon = True
+        Info_Bulle.AutoPopDelay = 28000
+        Info_Bulle.InitialDelay = 500
+        Info_Bulle.ReshowDelay = 200
+        Info_Bulle.ShowAlways = True
+        Info_Bulle.IsBalloon = True
 
 
         ' Lire les informations de la clé de registe
-        Dim key = Registry.CurrentUser.OpenSubKey(key_reg_path, True)
+        Dim key = Registry.CurrentUser.CreateSubKey(key_reg_path)
         LangueInterface = CStr(key.GetValue("LANGUE", String.Empty))
         Cle_Registre = CStr(key.GetValue("CodeInstallation", String.Empty))
         Nom_Codeur = CStr(key.GetValue("Nom_Codeur", String.Empty))
@@ -113,8 +117,8 @@ Partial Public Class Form1
         ' interface language.
         HelpProvider1.HelpNamespace = Fichier_aide
 
-
-        Fixer_variables_form()
+        ' Les textes de la fenêtre et les tables de textes suivent la langue choisie.
+        Menu_trad_0()
 
 
         'Comparer la clé enregistrée avec le code d'installation chiffré avec 7 passes
@@ -207,7 +211,7 @@ Partial Public Class Form1
 
         Check_Arret_Urgence()
 
-        Splash.Hide()
+        Ecran_Demarrage.Hide()
         Me.Focus()
 
         ' Verifier le font scale du writeindow
@@ -294,12 +298,12 @@ Partial Public Class Form1
         Dim itm As ToolStripItem
         Try
             For Each row As DataRow In DS_F1.Carte
-                ' Each Carte row becomes a menu item routed to ComboBox1_ValueChanged, with
+                ' Each Carte row becomes a menu item routed to Disconnect, with
                 ' Name and Text both set to the card value. If a row fails, the items already
                 ' added stay in the menu.
-                itm = Menu_carte_reseau.DropDownItems.Add(row.Item("Carte").ToString, Nothing, AddressOf ComboBox1_ValueChanged)
-                itm.Name = row.Item("Carte").ToString
-                itm.Text = row.Item("Carte").ToString
+                itm = ToolStripMenuItem31.DropDownItems.Add(row.Item("Num_serie").ToString, Nothing, AddressOf Disconnect)
+                itm.Name = row.Item("Num_serie").ToString
+                itm.Text = row.Item("Num_serie").ToString
             Next
         Catch ex As Exception
             MsgBox(Messages_langue(2))
@@ -396,7 +400,7 @@ Partial Public Class Form1
             ' Encoding.Default is the system ANSI code page, so accented characters are posted
             ' in that code page.
             Dim bytes As Byte() = System.Text.Encoding.Default.GetBytes(Chaine)
-            Page_Web.Navigate(Adress, String.Empty, bytes, "Content-Type: application/x-www-form-urlencoded")
+            Navigateur.Navigate(Adress, String.Empty, bytes, "Content-Type: application/x-www-form-urlencoded")
 
 
         Catch ex As Exception
@@ -405,7 +409,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Page_Web_DocumentCompleted(ByVal sender As WebBrowser, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+    Private Sub Page_Web_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles Navigateur.DocumentCompleted
 
         ' Only a response page holding an element with id "ERROR" enlarges the form to 500 x
         ' 400 and shows the browser. Any other page leaves the window as it is.
@@ -417,8 +421,8 @@ Partial Public Class Form1
             ' Dimentionner la fentre
             Width = 500
             Height = 400
-            Page_Web.BringToFront()
-            Page_Web.Visible = True
+            Navigateur.BringToFront()
+            Navigateur.Visible = True
             Button1.BringToFront()
             Button1.Visible = True
             PictureBox2.BringToFront()
@@ -430,8 +434,8 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Close_web(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Page_Web.Visible = False
+    Private Sub Close_web(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Navigateur.Visible = False
         Button1.Visible = False
         ' This restores the 455 x 158 fixed layout that Page_Web_DocumentCompleted replaced.
         Width = 455
@@ -477,8 +481,8 @@ Partial Public Class Form1
 
         ' Charger le dataView_capteur pour le dataset importé ou généré
         DV_Capteur.Table = DS_F1.Capteur
-        DV_Capteur.RowFilter = "Activee='True'"
-        DV_Capteur.Sort = "Capteurs ASC"
+        DV_Capteur.RowFilter = "Systeme='True'"
+        DV_Capteur.Sort = "Id_Capteur ASC"
 
         ' rajouter un filtre pour archivage
         DV_Capteur.Table.Columns.Add("axt", DV_Capteur.Table.Columns.GetType)
@@ -486,14 +490,14 @@ Partial Public Class Form1
         'Charger la base de donnée locale
         If IO.File.Exists(Path_BD_loc & "") = False Then
 
-            DS_F1_BD.Clear()
+            DS_F1_Capteur.Clear()
             Init_BD_Par_defaut()
             'fichier inexistant , il faut généerer le fichier automatiquement
 
         Else
 
 
-            DS_F1_BD.ReadXml(Path_BD_loc) ' Charger la base de donnée locale
+            DS_F1_Capteur.ReadXml(Path_BD_loc) ' Charger la base de donnée locale
 
         End If
 
@@ -501,7 +505,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Fermer_le_logiciel(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Fermer_le_logiciel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         Close()
     End Sub
 
@@ -533,6 +537,71 @@ Partial Public Class Form1
 #End Region
 
 
+    ''' <summary>
+    ''' Après le message de fin, ferme les fenêtres ouvertes puis la fenêtre principale, ce qui
+    ''' termine le programme.
+    ''' </summary>
+    Private Sub Timer_message_de_fin_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_message_de_fin.Tick
+        Timer_message_de_fin.Stop()
+        fermeture_des_interfaces()
+        Close()
+    End Sub
+
+    ''' <summary>
+    ''' Fixe les clés de registre, les cultures, les chemins des fichiers de données et les
+    ''' réglages que lisent les autres fenêtres.
+    ''' </summary>
+    Private Sub Fixer_variables_form()
+        key_reg_path = "Software\Acquisition"
+        id_appli = key_reg_path
+        reg_CLE_CODAGE = key_reg_path
+
+        Français = New CultureInfo("fr-FR")
+        Anglais = New CultureInfo("en-US")
+        Espagnol = New CultureInfo("es-ES")
+
+        identification_machine()
+        Code_Installation = _DeviceSn
+        idsoc = _DeviceSn
+        Nom_inst = My.Computer.Name
+        Nom_Labo = My.Application.Info.CompanyName
+        type_installation = My.Application.Info.ProductName
+        date_appli = IO.File.GetLastWriteTime(Application.ExecutablePath).ToString
+        MAJ_Date = date_appli
+        Id_init = My.Application.Info.Version.ToString
+
+        XML_file_path_Loc = IO.Path.Combine(Chemin_Config, "Acquisition_Config.xml")
+        Path_BD_loc = IO.Path.Combine(Chemin_Config, "Acquisition_Journal.xml")
+        chemin_base_capteur = IO.Path.Combine(Chemin_Config, "Acquisition_Capteurs.xml")
+
+        Site_web = My.Settings.Site_web
+        smtp_server = My.Settings.smtp_serveur
+        smtp_mail_from = My.Settings.smtp_expediteur
+        smtp_mail_to = My.Settings.smtp_destinataire
+        envoi_email = My.Settings.envoi_email
+        longueur_log = My.Settings.longueur_log
+    End Sub
+
+    Private Sub Init_aide()
+        Path_aide = Chemin_Aide
+    End Sub
+
+    Private Function Crypter_nom(ByVal nom As String) As String
+        Return sha256(nom)
+    End Function
+
+    Private Sub Init_BD_Par_defaut()
+        DS_F1_Capteur.WriteXml(Path_BD_loc)
+    End Sub
+
+    ''' <summary>
+    ''' Ajoute un événement au journal de l'application (la base locale) et l'enregistre.
+    ''' </summary>
+    Friend Sub ecrire_fichier(ByVal texte As String, ByVal type_evenement As String)
+        DS_F1_Capteur.Log.AddLogRow(Now.ToString("yyyy-MM-dd HH:mm:ss"), type_evenement, texte, String.Empty)
+        DS_F1_Capteur.WriteXml(Path_BD_loc)
+    End Sub
+
 #Region "Initialisation_souhaitée de la configuration"
 
 
@@ -540,7 +609,7 @@ Partial Public Class Form1
         Close()
     End Sub
 
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click, ToolStripMenuItem35.Click
 
         Try
             ' Process.Start with a web address opens it in the default browser. Any failure is
@@ -621,7 +690,7 @@ Partial Public Class Form1
         ' Initialiser les lignes par defaut
         DS_F1.Clear()
         Init_Appli_config()
-        Init_Capteurs()
+        init_base_capteur()
 
         Affecter_un_commentaitre("VER")
         Affecter_un_commentaitre("INI")

@@ -13,12 +13,16 @@ Partial Public Class Form1
     Friend smtp_login_mail As String
     Friend smtp_mail_to As String
     Friend smtp_mail_from As String
+    Friend smtp_server As String
+    Friend envoi_email As String
+    Friend longueur_log As String
+    Friend configuration_csecu As New Capteur
 
     ''' <summary>
     ''' Rebuilds the sensor table from scratch. Clear comes first, so calling it again does not
     ''' duplicate rows.
     ''' </summary>
-    Private Sub init_base_capteur()
+    Private Sub init_base_capteur() Handles ToolStripMenuItem9.Click
         DS_F1.Capteur.Clear()
 
         Dim row As DataRow
@@ -27,81 +31,81 @@ Partial Public Class Form1
         ' Several rows below share a board and address. Rows.Add would throw if the schema put a
         ' unique key on those columns.
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "2.0.0.6"
-        row(DS_F1.Capteur.adresseColumn) = "3.0"
-        row(DS_F1.Capteur.capteurColumn) = "Vap. Traitée"
-        row(DS_F1.Capteur.descriptionColumn) = String.Empty
-        row(DS_F1.Capteur.gainColumn) = "0.244379"
-        row(DS_F1.Capteur.offsetColumn) = "-780.93"
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
-        row(DS_F1.Capteur.VoieColumn) = String.Empty
-        row(DS_F1.Capteur.delta_maxColumn) = String.Empty
+        row(DS_F1.Capteur.Id_CapteurColumn) = "2.0.0.6"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "3.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "Vap. Traitée"
+        row(DS_F1.Capteur.Type_capteurColumn) = String.Empty
+        row(DS_F1.Capteur.d1Column) = "0.244379"
+        row(DS_F1.Capteur.d2Column) = "-780.93"
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
+        row(DS_F1.Capteur.Unite_abregeColumn) = String.Empty
+        row(DS_F1.Capteur.Unite_libelleColumn) = String.Empty
         DS_F1.Capteur.Rows.Add(row)
 
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "2.0.0.6"
-        row(DS_F1.Capteur.adresseColumn) = "3.0"
-        row(DS_F1.Capteur.capteurColumn) = "H2S"
-        row(DS_F1.Capteur.descriptionColumn) = String.Empty
-        row(DS_F1.Capteur.gainColumn) = String.Empty
-        row(DS_F1.Capteur.offsetColumn) = String.Empty
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
-        row(DS_F1.Capteur.VoieColumn) = String.Empty
-        row(DS_F1.Capteur.delta_maxColumn) = String.Empty
+        row(DS_F1.Capteur.Id_CapteurColumn) = "2.0.0.6"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "3.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "H2S"
+        row(DS_F1.Capteur.Type_capteurColumn) = String.Empty
+        row(DS_F1.Capteur.d1Column) = String.Empty
+        row(DS_F1.Capteur.d2Column) = String.Empty
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
+        row(DS_F1.Capteur.Unite_abregeColumn) = String.Empty
+        row(DS_F1.Capteur.Unite_libelleColumn) = String.Empty
         DS_F1.Capteur.Rows.Add(row)
 
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "1.0.0.1A"
-        row(DS_F1.Capteur.adresseColumn) = "0.0"
-        row(DS_F1.Capteur.capteurColumn) = "Vap. Traitée"
-        row(DS_F1.Capteur.descriptionColumn) = "%LEL"
-        row(DS_F1.Capteur.gainColumn) = "0.0153531"
-        row(DS_F1.Capteur.offsetColumn) = "-5.96433"
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
-        row(DS_F1.Capteur.VoieColumn) = "AUT_ME31"
-        row(DS_F1.Capteur.delta_maxColumn) = "1"
+        row(DS_F1.Capteur.Id_CapteurColumn) = "1.0.0.1A"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "0.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "Vap. Traitée"
+        row(DS_F1.Capteur.Type_capteurColumn) = "%LEL"
+        row(DS_F1.Capteur.d1Column) = "0.0153531"
+        row(DS_F1.Capteur.d2Column) = "-5.96433"
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
+        row(DS_F1.Capteur.Unite_abregeColumn) = "AUT_ME31"
+        row(DS_F1.Capteur.Unite_libelleColumn) = "1"
         DS_F1.Capteur.Rows.Add(row)
 
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "1.0.0.1B"
-        row(DS_F1.Capteur.adresseColumn) = "0.0"
-        row(DS_F1.Capteur.capteurColumn) = "Vap. Traitée"
-        row(DS_F1.Capteur.descriptionColumn) = "%LEL"
-        row(DS_F1.Capteur.gainColumn) = "0.244379"
-        row(DS_F1.Capteur.offsetColumn) = "-780.93"
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
-        row(DS_F1.Capteur.VoieColumn) = "AUT_FILTRE"
-        row(DS_F1.Capteur.delta_maxColumn) = "5"
+        row(DS_F1.Capteur.Id_CapteurColumn) = "1.0.0.1B"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "0.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "Vap. Traitée"
+        row(DS_F1.Capteur.Type_capteurColumn) = "%LEL"
+        row(DS_F1.Capteur.d1Column) = "0.244379"
+        row(DS_F1.Capteur.d2Column) = "-780.93"
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
+        row(DS_F1.Capteur.Unite_abregeColumn) = "AUT_FILTRE"
+        row(DS_F1.Capteur.Unite_libelleColumn) = "5"
         DS_F1.Capteur.Rows.Add(row)
 
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "1.0.0.2B"
-        row(DS_F1.Capteur.adresseColumn) = "0.0"
-        row(DS_F1.Capteur.capteurColumn) = "Vap. Traitée"
-        row(DS_F1.Capteur.descriptionColumn) = "%LEL"
-        row(DS_F1.Capteur.gainColumn) = "0.0357619"
-        row(DS_F1.Capteur.offsetColumn) = "-73.0132"
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
-        row(DS_F1.Capteur.VoieColumn) = "AUT_ME31"
-        row(DS_F1.Capteur.delta_maxColumn) = "1"
+        row(DS_F1.Capteur.Id_CapteurColumn) = "1.0.0.2B"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "0.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "Vap. Traitée"
+        row(DS_F1.Capteur.Type_capteurColumn) = "%LEL"
+        row(DS_F1.Capteur.d1Column) = "0.0357619"
+        row(DS_F1.Capteur.d2Column) = "-73.0132"
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
+        row(DS_F1.Capteur.Unite_abregeColumn) = "AUT_ME31"
+        row(DS_F1.Capteur.Unite_libelleColumn) = "1"
         DS_F1.Capteur.Rows.Add(row)
 
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "1.0.3.1B"
-        row(DS_F1.Capteur.adresseColumn) = "0.0"
-        row(DS_F1.Capteur.capteurColumn) = "Vap. Traitée"
-        row(DS_F1.Capteur.descriptionColumn) = "%LEL"
-        row(DS_F1.Capteur.gainColumn) = "0.177077"
-        row(DS_F1.Capteur.offsetColumn) = "-179.468"
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
-        row(DS_F1.Capteur.VoieColumn) = "AUT_FILTRE"
-        row(DS_F1.Capteur.delta_maxColumn) = "5"
+        row(DS_F1.Capteur.Id_CapteurColumn) = "1.0.3.1B"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "0.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "Vap. Traitée"
+        row(DS_F1.Capteur.Type_capteurColumn) = "%LEL"
+        row(DS_F1.Capteur.d1Column) = "0.177077"
+        row(DS_F1.Capteur.d2Column) = "-179.468"
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
+        row(DS_F1.Capteur.Unite_abregeColumn) = "AUT_FILTRE"
+        row(DS_F1.Capteur.Unite_libelleColumn) = "5"
         DS_F1.Capteur.Rows.Add(row)
 
         ' Arguments follow the typed table's column order: Idphidget, adresse, capteur,
@@ -133,36 +137,36 @@ Partial Public Class Form1
 
         ' Voie and delta_max are not set on these rows and keep the column defaults.
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "1.0.2.1A"
-        row(DS_F1.Capteur.adresseColumn) = "0.0"
-        row(DS_F1.Capteur.capteurColumn) = "H2S"
-        row(DS_F1.Capteur.descriptionColumn) = "1.0.2.1A"
-        row(DS_F1.Capteur.gainColumn) = "0.244379"
-        row(DS_F1.Capteur.offsetColumn) = String.Empty
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
+        row(DS_F1.Capteur.Id_CapteurColumn) = "1.0.2.1A"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "0.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "H2S"
+        row(DS_F1.Capteur.Type_capteurColumn) = "1.0.2.1A"
+        row(DS_F1.Capteur.d1Column) = "0.244379"
+        row(DS_F1.Capteur.d2Column) = String.Empty
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
         DS_F1.Capteur.Rows.Add(row)
 
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "1.0.0.0A"
-        row(DS_F1.Capteur.adresseColumn) = "0.0"
-        row(DS_F1.Capteur.capteurColumn) = "H2S"
-        row(DS_F1.Capteur.descriptionColumn) = "1.0.0.0A"
-        row(DS_F1.Capteur.gainColumn) = String.Empty
-        row(DS_F1.Capteur.offsetColumn) = String.Empty
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
+        row(DS_F1.Capteur.Id_CapteurColumn) = "1.0.0.0A"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "0.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "H2S"
+        row(DS_F1.Capteur.Type_capteurColumn) = "1.0.0.0A"
+        row(DS_F1.Capteur.d1Column) = String.Empty
+        row(DS_F1.Capteur.d2Column) = String.Empty
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
         DS_F1.Capteur.Rows.Add(row)
 
         row = DS_F1.Capteur.NewRow
-        row(DS_F1.Capteur.IdphidgetColumn) = "1.0.1.0A"
-        row(DS_F1.Capteur.adresseColumn) = "0.0"
-        row(DS_F1.Capteur.capteurColumn) = "THR"
-        row(DS_F1.Capteur.descriptionColumn) = "1.0.0.0A"
-        row(DS_F1.Capteur.gainColumn) = String.Empty
-        row(DS_F1.Capteur.offsetColumn) = String.Empty
-        row(DS_F1.Capteur.valeur_minColumn) = String.Empty
-        row(DS_F1.Capteur.affichageColumn) = True
+        row(DS_F1.Capteur.Id_CapteurColumn) = "1.0.1.0A"
+        row(DS_F1.Capteur.Nom_CapteurColumn) = "0.0"
+        row(DS_F1.Capteur.Type_voieColumn) = "THR"
+        row(DS_F1.Capteur.Type_capteurColumn) = "1.0.0.0A"
+        row(DS_F1.Capteur.d1Column) = String.Empty
+        row(DS_F1.Capteur.d2Column) = String.Empty
+        row(DS_F1.Capteur.d3Column) = String.Empty
+        row(DS_F1.Capteur.SystemeColumn) = True
         DS_F1.Capteur.Rows.Add(row)
 
         ' Writes the whole dataset, replacing the file's previous contents.
@@ -174,7 +178,7 @@ Partial Public Class Form1
     ''' Converts selected raw logs into one row per channel and hour, covering channels "Vap.
     ''' Traitée0"–"Vap. Traitée7" and "H2S0"–"H2S7".
     ''' </summary>
-    Private Sub travailler_archives_VP()
+    Private Sub travailler_archives_VP() Handles ToolStripMenuItem8.Click
 
         Dim row_Courant As DataRowView
         Dim dS3_Archives_VP As Dataset3
@@ -194,37 +198,37 @@ Partial Public Class Form1
         Dim independant_hrd As Boolean
         Dim n_f, n_v_f, i0, i1 As Short
 
-        New_file_dialog.Filter = textes(12)
-        New_file_dialog.FilterIndex = 1
-        New_file_dialog.RestoreDirectory = True
+        OpenFileDialog1.Filter = textes(12)
+        OpenFileDialog1.FilterIndex = 1
+        OpenFileDialog1.RestoreDirectory = True
         ' Resetting FileName lets a cancelled dialog leave it empty, which the check below relies
         ' on, since the ShowDialog result is not read.
-        New_file_dialog.FileName = String.Empty
-        New_file_dialog.Multiselect = True
-        New_file_dialog.ShowDialog()
+        OpenFileDialog1.FileName = String.Empty
+        OpenFileDialog1.Multiselect = True
+        OpenFileDialog1.ShowDialog()
 
-        chemin_archive_mensuel_VP = New_file_dialog.FileName
+        chemin_archive_mensuel_VP = OpenFileDialog1.FileName
         dS3_Archives_VP = New Dataset3
 
         DT_archive_mensuel_jour = New DataTable
-        DT_archive_mensuel_jour = dS3_Archives_VP.act
+        DT_archive_mensuel_jour = dS3_Archives_VP.Log
 
         If chemin_archive_mensuel_VP = String.Empty Then
             Exit Sub
         End If
 
-        nombre_f_selectionne = CShort(New_file_dialog.FileNames.GetLength(0))
+        nombre_f_selectionne = CShort(OpenFileDialog1.FileNames.GetLength(0))
         For n_f = 0 To nombre_f_selectionne - 1
             ' Each ReadXml appends to the same table, so all selected files are merged before
             ' processing. Duplicate rows are kept.
-            dS3_Archives_VP.act.ReadXml(New_file_dialog.FileNames(n_f))
+            dS3_Archives_VP.Log.ReadXml(OpenFileDialog1.FileNames(n_f))
         Next n_f
 
         ' The expression column gives Ladate as a DateTime, so the sort is chronological rather
         ' than by the text of Ladate.
-        dS3_Archives_VP.act.Columns.Add("Date_heure", GetType(DateTime), "Ladate")
-        dataview_archive_temp = dS3_Archives_VP.act.AsDataView
-        dataview_archive_temp.Table = dS3_Archives_VP.act
+        dS3_Archives_VP.Log.Columns.Add("Date_heure", GetType(DateTime), "Ladate")
+        dataview_archive_temp = dS3_Archives_VP.Log.AsDataView
+        dataview_archive_temp.Table = dS3_Archives_VP.Log
         ' The integration below assumes each channel's rows come in time order, which this sort
         ' provides.
         dataview_archive_temp.Sort = "Voie ASC,Date_heure ASC"
@@ -237,16 +241,16 @@ Partial Public Class Form1
 
         Dim dS3_nv_archive As New Dataset3
         Dim DT_nv_archive As New DataTable
-        dS3_nv_archive.act.Columns.Add("Description_archive")
-        DT_nv_archive = dS3_nv_archive.act
+        dS3_nv_archive.Log.Columns.Add("Description_archive")
+        DT_nv_archive = dS3_nv_archive.Log
 
         ' The output starts with one header row per input file, stamped with the current time and
         ' holding the source path.
         For n_v_f = 0 To nombre_f_selectionne - 1
-            row_nv = dS3_nv_archive.act.Rows.Add()
+            row_nv = dS3_nv_archive.Log.Rows.Add()
             row_nv.Ladate = DateTime.Now.ToString("f")
             row_nv.Libelle = "Delivre par TALVINOR_Autom"
-            row_nv("Description_archive") = New_file_dialog.FileNames(n_v_f).ToString
+            row_nv("Description_archive") = OpenFileDialog1.FileNames(n_v_f).ToString
         Next n_v_f
 
         For i0 = 0 To 7
@@ -266,12 +270,11 @@ Partial Public Class Form1
                 If row_Courant.Item("Voie") = "Vap. Traitée" & Trim(Str(i0)) Then
                     heure_depart = CDate(row_Courant.Item("Ladate"))
                     If independant_hrd Then
-                        ' Formatting to the hour and parsing back with CDate drops minutes and
-                        ' seconds, so the windows sit on whole hours. Example: a first sample at
-                        ' 14:37:20 gives heure_fin 15:00 and heure_fin_precedente 16:00. The round
-                        ' trip relies on the current culture reading dd/MM/yy.
-                        heure_fin = CDate(heure_depart.AddHours(1).ToString("dd/MM/yy HH"))
-                        heure_fin_precedente = CDate(heure_depart.AddHours(2).ToString("dd/MM/yy HH"))
+                        ' Keeping the date and the hour drops minutes and seconds, so the windows
+                        ' sit on whole hours. Example: a first sample at 14:37:20 gives heure_fin
+                        ' 15:00 and heure_fin_precedente 16:00.
+                        heure_fin = heure_depart.Date.AddHours(heure_depart.Hour + 1)
+                        heure_fin_precedente = heure_depart.Date.AddHours(heure_depart.Hour + 2)
 
                         heure_fin_nv = heure_fin
 
@@ -309,18 +312,18 @@ Partial Public Class Form1
                                 ' One row is written per hour boundary the new sample has passed,
                                 ' so a gap of several hours still yields one row per hour.
                                 Do While heure_depart > heure_fin_precedente
-                                    row_nv = dS3_nv_archive.act.Rows.Add()
+                                    row_nv = dS3_nv_archive.Log.Rows.Add()
 
                                     row_nv.Ladate = heure_fin_precedente.ToString("dd/MM/yy HH")
-                                    row_nv.Libelle = row_Courant.Item("Adresse")
+                                    row_nv.Libelle = row_Courant.Item("Libelle")
                                     row_nv.Voie = row_Courant.Item("Voie")
                                     ' "000.00" pads and rounds, e.g. 7.456 becomes "007.46".
                                     row_nv.Valeur = valeur_Integre.ToString("000.00")
                                     row_nv("Description_archive") = "de " + heure_fin.ToString + " à " + heure_fin_precedente.ToString
 
-                                    heure_fin = CDate(heure_fin.AddHours(1).ToString("dd/MM/yy HH"))
+                                    heure_fin = heure_fin.Date.AddHours(heure_fin.Hour + 1)
 
-                                    heure_fin_precedente = CDate(heure_fin_precedente.AddHours(1).ToString("dd/MM/yy HH"))
+                                    heure_fin_precedente = heure_fin_precedente.Date.AddHours(heure_fin_precedente.Hour + 1)
                                     heure_fin_nv = heure_fin
                                     ' Hours after the first in a gap get the held value itself,
                                     ' not an integral.
@@ -358,8 +361,8 @@ Partial Public Class Form1
                 If row_Courant.Item("Voie") = "H2S" & Trim(Str(i1)) Then
                     heure_depart = CDate(row_Courant.Item("Ladate"))
                     If independant_hrd Then
-                        heure_fin = CDate(heure_depart.AddHours(1).ToString("dd/MM/yy HH"))
-                        heure_fin_precedente = CDate(heure_depart.AddHours(2).ToString("dd/MM/yy HH"))
+                        heure_fin = heure_depart.Date.AddHours(heure_depart.Hour + 1)
+                        heure_fin_precedente = heure_depart.Date.AddHours(heure_depart.Hour + 2)
 
                         heure_fin_nv = heure_fin
 
@@ -380,17 +383,17 @@ Partial Public Class Form1
                             ' 30 × 1800 / 3600 = 15.00.
                             valeur_Integre = (row_Courant.Item("Valeur") - Val(valeur_Courant)) * intervalle.TotalSeconds / 3600
                             Do While heure_depart > heure_fin_precedente
-                                row_nv = dS3_nv_archive.act.Rows.Add()
+                                row_nv = dS3_nv_archive.Log.Rows.Add()
 
                                 row_nv.Ladate = heure_fin_precedente.ToString("dd/MM/yy HH")
-                                row_nv.Libelle = row_Courant.Item("Adresse")
+                                row_nv.Libelle = row_Courant.Item("Libelle")
                                 row_nv.Voie = row_Courant.Item("Voie")
                                 row_nv.Valeur = valeur_Integre.ToString("000.00")
                                 row_nv("Description_archive") = "de " + heure_fin.ToString + " à " + heure_fin_precedente.ToString
 
-                                heure_fin = CDate(heure_fin.AddHours(1).ToString("dd/MM/yy HH"))
+                                heure_fin = heure_fin.Date.AddHours(heure_fin.Hour + 1)
 
-                                heure_fin_precedente = CDate(heure_fin_precedente.AddHours(1).ToString("dd/MM/yy HH"))
+                                heure_fin_precedente = heure_fin_precedente.Date.AddHours(heure_fin_precedente.Hour + 1)
                                 valeur_Courant = row_Courant.Item("Valeur")
                                 heure_fin_nv = heure_depart
                                 ' heure_fin_nv was just set to heure_depart, so intervalle is zero
@@ -415,21 +418,19 @@ Partial Public Class Form1
         ' Output goes next to the first selected file, e.g. mai.xml becomes mai_heure.xml.
         chemin_archive_mensuel_VP = Replace(chemin_archive_mensuel_VP, ".xml", "_heure.xml")
         DT_nv_archive.WriteXml(chemin_archive_mensuel_VP)
-        dS3_nv_archive.act.Clear()
+        dS3_nv_archive.Log.Clear()
         dS3_nv_archive.Dispose()
-        dS3_Archives_VP.act.Clear()
+        dS3_Archives_VP.Log.Clear()
         dS3_Archives_VP.Dispose()
     End Sub
 
-    Private Sub envoyer_mail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub envoyer_mail(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
         envoyer_mail_li()
     End Sub
     Private Sub envoyer_mail_li()
         Try
-            Dim monMessage As New MailMessage(smtp_login_mail, smtp_mail_to)
-            ' smtp_mail_from is used as the SMTP host name, and smtp_login_mail as the sender
-            ' address.
-            Dim monSmtp As New SmtpClient(smtp_mail_from)
+            Dim monMessage As New MailMessage(smtp_mail_from, smtp_mail_to)
+            Dim monSmtp As New SmtpClient(smtp_server)
             ' textes(8) serves as the date format string.
             monMessage.Subject = textes(7) + DateTime.Now.ToString(textes(8))
             monMessage.BodyEncoding = System.Text.Encoding.UTF8
@@ -443,7 +444,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub mnu_carac_capteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnu_carac_capteur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Config_Capteur.Click
 
         configuration_csecu.Top = 100
         configuration_csecu.Left = 100
@@ -458,7 +459,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub timer_securite_off_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub timer_securite_off_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timer_securite_off.Tick
 
         ' Stopping first keeps the timer from firing again while the modal boxes below pump
         ' messages.
@@ -561,4 +562,40 @@ Partial Public Class Form1
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Prépare la vérification : la clé de registre du programme est créée, vide, si elle n'existe
+    ''' pas encore, pour que les valeurs puissent y être lues et l'état y être écrit.
+    ''' </summary>
+    Private Sub montage_LN()
+        Secu_gere = False
+        Registry.CurrentUser.CreateSubKey(reg_CLE_CODAGE).Close()
+    End Sub
+
+    ''' <summary>
+    ''' Affiche dans la fenêtre principale l'état de la vérification et son code.
+    ''' </summary>
+    Private Sub Focus_SECUGERE(ByVal etat As String, ByVal code As String)
+        Maintenance.Text = etat
+        Maintenance.Tag = code
+        Maintenance.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Sans clé reconnue, le panneau d'enregistrement reste affiché.
+    ''' </summary>
+    Private Sub montage_enervage()
+        Tp_reseau.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Ne garde que les lettres et les chiffres des informations lues.
+    ''' </summary>
+    Private Function filtrer_infos(ByVal infos As String) As String
+        Dim resultat As String = String.Empty
+        For Each c As Char In infos
+            If Char.IsLetterOrDigit(c) Then resultat &= c
+        Next
+        Return resultat
+    End Function
 End Class

@@ -310,19 +310,19 @@ Partial Public Class Form1
         Return objBuilder.ToString()
     End Function
 
-    Private Sub Html_Page_Edit(ByVal e As Object, ByVal r As EventArgs)
+    Private Sub Html_Page_Edit(ByVal e As Object, ByVal r As EventArgs) Handles ToolStripMenuItem7.Click
 
         Dim fichier As String, bufi As Int16
         Dim dataset_source_texte As DataSet
         fichier = String.Empty
-        OpenFileDialogChamip.Filter = tableau_texte(12)
-        OpenFileDialogChamip.FilterIndex = 1
-        OpenFileDialogChamip.RestoreDirectory = True
+        OpenFileDialog1.Filter = tableau_texte(12)
+        OpenFileDialog1.FilterIndex = 1
+        OpenFileDialog1.RestoreDirectory = True
         ' Cleared first so that cancelling the dialog leaves an empty name and the method exits.
-        OpenFileDialogChamip.FileName = String.Empty
-        OpenFileDialogChamip.Multiselect = True
-        OpenFileDialogChamip.ShowDialog()
-        fichier = OpenFileDialogChamip.FileName
+        OpenFileDialog1.FileName = String.Empty
+        OpenFileDialog1.Multiselect = True
+        OpenFileDialog1.ShowDialog()
+        fichier = OpenFileDialog1.FileName
         If fichier = String.Empty Then
             Exit Sub
         End If
@@ -331,14 +331,14 @@ Partial Public Class Form1
         Dim table As New DataTable
         ' The schema comes from the first selected file only; every file is read into that one
         ' table.
-        dataset_source_texte.ReadXmlSchema(OpenFileDialogChamip.FileNames(0))
+        dataset_source_texte.ReadXmlSchema(OpenFileDialog1.FileNames(0))
         table = dataset_source_texte.Tables(0)
         ' ouverture en lecture des fichiers sélectionné 
-        nombre_fichier_xml_graphe = OpenFileDialogChamip.FileNames.GetLength(0)
+        nombre_fichier_xml_graphe = OpenFileDialog1.FileNames.GetLength(0)
         For bufi = 0 To nombre_fichier_xml_graphe - 1
             Try
                 ' A file that cannot be read is skipped and the merge goes on with the others.
-                table.ReadXml(OpenFileDialogChamip.FileNames(bufi))
+                table.ReadXml(OpenFileDialog1.FileNames(bufi))
             Catch ex As Exception
             End Try
         Next bufi
@@ -369,25 +369,25 @@ Partial Public Class Form1
         Dim Texte_menu As String
 
         Texte_menu = "interface" + nbinterface.ToString
-        Form2.ListForm.Add(Texte_menu, New Interface1)
-        Form2.ListForm(Texte_menu).Name = Texte_menu
-        Form2.ListForm(Texte_menu).Titre = tableau_texte(13) + Carte
-        Form2.ListForm(Texte_menu).Show()
+        LesFenetres.Add(Texte_menu, New Interface1)
+        LesFenetres(Texte_menu).Name = Texte_menu
+        LesFenetres(Texte_menu).Titre = tableau_texte(13) + Carte
+        LesFenetres(Texte_menu).Show()
 
-        Form2.Interfa.Enabled = True
+        ToolStripMenuItem17.Enabled = True
 
-        Dim toolstrip_ref = Form2.Interfa.DropDownItems.Add(Form2.ListForm(Texte_menu).Name, Nothing, AddressOf AfficheForme)
+        Dim toolstrip_ref = ToolStripMenuItem17.DropDownItems.Add(LesFenetres(Texte_menu).Name, Nothing, AddressOf AfficheForme)
 
-        toolstrip_ref.Name = Form2.ListForm(Texte_menu).Name.ToString
-        toolstrip_ref.Text = Form2.ListForm(Texte_menu).Titre.ToString
+        toolstrip_ref.Name = LesFenetres(Texte_menu).Name.ToString
+        toolstrip_ref.Text = LesFenetres(Texte_menu).Titre.ToString
 
 
         ' Every other open interface gets a menu entry for the new window; the new window is
         ' skipped so it does not list itself.
-        For Each f As Interface1 In Form2.ListForm.Values
+        For Each f As Interface1 In LesFenetres.Values
             If Texte_menu <> f.Name Then
 
-                toolstrip_ref = f.Interfa2.DropDownItems.Add(Texte_menu, Nothing, AddressOf AfficheForme)
+                toolstrip_ref = f.F_ToolStripMenuItem.DropDownItems.Add(Texte_menu, Nothing, AddressOf AfficheForme)
 
 
                 toolstrip_ref.Name = Texte_menu
@@ -409,8 +409,8 @@ Partial Public Class Form1
             Exit Sub
         End If
         ' The entry's Name is the key given to ListForm in affiche_interface.
-        Form2.ListForm(sender.Name.ToString).WindowState = FormWindowState.Normal
-        Form2.ListForm(sender.Name.ToString).Focus()
+        LesFenetres(sender.Name.ToString).WindowState = FormWindowState.Normal
+        LesFenetres(sender.Name.ToString).Focus()
     End Sub
 
     Private Sub Interface_Click_Menu(ByVal sender As Object, ByVal e As ErrorEventArgs)

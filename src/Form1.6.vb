@@ -19,12 +19,14 @@ Partial Public Class Form1
     Private ci_uk As CultureInfo
     Private ci_de As CultureInfo
     Private traduc() As String
+    Private connect As Connexion
 
     Friend langue_actuelle As String
 
 
 #Region "Menu Connect"
-    Private Sub Connect_local(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Connect_local(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem2.Click, ToolStripMenuItem28.Click
+        connect = New Connexion
         connect.local_cnx = True
         Dim flag As Boolean = False
 
@@ -45,14 +47,14 @@ Partial Public Class Form1
             ' whichever board is found first.
             If Val(connect.Carte.Text) = 0 Or flag = True Then
                 Dim name_Interf As String = affiche_interface(traduc(14))
-                Interface1s.Item(name_Interf).Enabled = False
-                Interface1s.Item(name_Interf).phidget.open()
+                LesFenetres.Item(name_Interf).Enabled = False
+                LesFenetres.Item(name_Interf).la1018.open()
 
             Else
                 Dim name_interf As String = affiche_interface(connect.Carte.Text)
                 Try
-                    Interface1s.Item(name_interf).Enabled = False
-                    Interface1s.Item(name_interf).phidget.open(CInt(connect.Carte.Text))
+                    LesFenetres.Item(name_interf).Enabled = False
+                    LesFenetres.Item(name_interf).la1018.open(CInt(connect.Carte.Text))
 
                 Catch ex As Phidgets.PhidgetException
                     Dim message As String
@@ -63,7 +65,7 @@ Partial Public Class Form1
                         Case 8
                             message = traduc(15) & vbCrLf & "Close clean current Wizard." & vbCrLf & " Please re-open it"
                             MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            ifKit.close()
+                            LesFenetres.Item(name_interf).la1018.close()
                         Case 12
                             message = traduc(16)
                             MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -73,7 +75,7 @@ Partial Public Class Form1
                         Case 32770
                             message = traduc(18)
                             MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            ifKit.close()
+                            LesFenetres.Item(name_interf).la1018.close()
                         Case Else
                             message = "Error attaching:" & vbCrLf & e.ToString & vbCrLf & "Error description:" & ex.Description + vbCrLf + vbCrLf + "Error code " + ex.Code.ToString() + vbCrLf + "Error type: " + ex.Type.ToString() & vbCrLf
                             MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -81,7 +83,7 @@ Partial Public Class Form1
 
                     ' The window is closed after every PhidgetException, whatever the code. A
                     ' general exception leaves it open.
-                    Interface1s.Item(name_interf).Close()
+                    LesFenetres.Item(name_interf).Close()
 
                 Catch ex As Exception
                     Dim message As String = "Exception:" & ex.Data.ToString & vbCrLf & ex.Message.ToString & vbCrLf + vbCrLf + "Error: "
@@ -92,7 +94,8 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Connect_internet(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Connect_internet(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem3.Click
+        connect = New Connexion
         connect.local_cnx = False
         connect.ShowDialog()
         ' Si on lance la connexion
@@ -103,20 +106,18 @@ Partial Public Class Form1
             If DateDiff(DateInterval.Second, time_next_connexion, Now) < 25 Then
                 MsgBox(traduc(19))
             Else
-                ' Nothing is Date.MinValue, so the next check from this menu always passes. Only
-                ' Disconnect stamps the time with Now.
-                time_next_connexion = Nothing
+                time_next_connexion = Now
                 If connect.IP.Text.Length < 1 Or Val(connect.Port.Text.ToString) < 1 Then
                     MsgBox(traduc(20))
                 Else
                     If Val(connect.Carte.Text) = 0 Then
                         Dim name As String = affiche_interface(traduc(21))
-                        Interface1s.Item(name).Enabled = True
-                        Interface1s.Item(name).phidget.open(connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
+                        LesFenetres.Item(name).Enabled = True
+                        LesFenetres.Item(name).la1018.open(connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
                     Else
                         Dim name As String = affiche_interface(connect.Carte.Text)
-                        Interface1s.Item(name).Enabled = True
-                        Interface1s.Item(name).phidget.open(Val(connect.Carte.Text), connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
+                        LesFenetres.Item(name).Enabled = True
+                        LesFenetres.Item(name).la1018.open(Val(connect.Carte.Text), connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
                     End If
                 End If
             End If
@@ -124,18 +125,18 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-    Private Sub traduc_Unload(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub traduc_Unload(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItemNouveau.Click
         ' Static keeps the counter between calls, so each unload gets a new name ending in 1, 2, 3
         ' and so on.
         Static traduc_unload_aux As Integer = 0
         traduc_unload_aux = traduc_unload_aux + 1
         Dim name As String = affiche_interface(traduc(22) & traduc_unload_aux.ToString)
-        Interface1s.Item(name).traduc_Unload(traduc(22) & traduc_unload_aux.ToString)
+        LesFenetres.Item(name).traduc_Unload(traduc(22) & traduc_unload_aux.ToString)
     End Sub
 
     Friend Sub Disconnect(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         ' e.ToString is the board serial and is the key of the Carte row.
-        Dim fond_row As Dataset1.CarteRow = DS_F1.Carte.FindBy_row(e.ToString)
+        Dim fond_row As Dataset1.CarteRow = DS_F1.Carte.FindByNum_serie(e.ToString)
 
 
         If fond_row Is Nothing Then
@@ -146,7 +147,7 @@ Partial Public Class Form1
         Else
             ' A row is usable only if Verrou is set or it has a positive port. Otherwise there is
             ' no way to reach the board.
-            If (fond_row("Verrou") = False) And (Val(fond_row.Port) <= 0) Then
+            If (fond_row("Locale") = False) And (Val(fond_row.Port) <= 0) Then
                 ' Si ce qu'il y a dans la DB est faux
                 MessageBox.Show(traduc(25), traduc(24))
                 Return
@@ -154,7 +155,7 @@ Partial Public Class Form1
         End If
 
         'test si déjà connecter:
-        For Each w As Interface1 In Interface1s.Values
+        For Each w As Interface1 In LesFenetres.Values
             ' A board already shown in a window is recognised by its title, which is traduc(13)
             ' followed by the serial. Any change to that title format breaks this check.
             If traduc(13) & e.ToString = w.Text Then
@@ -164,7 +165,7 @@ Partial Public Class Form1
             End If
         Next
 
-        If fond_row("Verrou") = False Then
+        If fond_row("Locale") = False Then
             ' This throttle applies only to remote rows. Rows with Verrou set open locally and
             ' skip it.
             If DateDiff(DateInterval.Second, time_next_connexion, Now) < 25 Then
@@ -186,12 +187,12 @@ Partial Public Class Form1
         Try
             ' Verrou set means the board is opened locally by serial. When it is clear, the board
             ' is opened remotely with the row's address, port and password.
-            If fond_row("Verrou") = False Then
-                Interface1s.Item(name_interf).Enabled = True
-                Interface1s.Item(name_interf).phidget.open(CInt(e.ToString), fond_row.Adresse, fond_row.Port, fond_row.MdP)
+            If fond_row("Locale") = False Then
+                LesFenetres.Item(name_interf).Enabled = True
+                LesFenetres.Item(name_interf).la1018.open(CInt(e.ToString), fond_row.Adresse, fond_row.Port, fond_row.MdP)
             Else
-                Interface1s.Item(name_interf).Enabled = False
-                Interface1s.Item(name_interf).phidget.open(CInt(e.ToString))
+                LesFenetres.Item(name_interf).Enabled = False
+                LesFenetres.Item(name_interf).la1018.open(CInt(e.ToString))
 
             End If
 
@@ -199,7 +200,7 @@ Partial Public Class Form1
             If ex.Code = 12 Then
                 MessageBox.Show("This device is already open.", "Duplicate", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 MessageBox.Show(traduc(26), traduc(27), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                Interface1s.Item(name_interf).close()
+                LesFenetres.Item(name_interf).close()
             Else
                 Dim message As String = "Error attaching:" & vbCrLf & ex.Message.ToString & vbCrLf + vbCrLf + "Error code " + ex.Code.ToString() + vbCrLf + "Error description:" + ex.Description.ToString + vbCrLf + "Error type: " + ex.Type.ToString()
                 MessageBox.Show(message, "Attach error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -217,33 +218,33 @@ Partial Public Class Form1
 
 
 #Region "Menu Tool / Options"
-    Private Sub Menu_option(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Menu_option(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem4.DropDownOpening
 
         ' The menu is rebuilt on every opening, so repeated openings never duplicate the board
         ' entries.
-        Tool_Option_bis.DropDownItems.Clear()
-        Tool_Option_bis.DropDownItems.Add(traduc(32), Nothing, AddressOf Option_com_click)
-        Tool_Option_bis.DropDownItems.Add(traduc(38), Nothing, AddressOf Option_DB_click)
-        Tool_Option_bis.DropDownItems.Add(ToolStripSeparator_option)
+        ToolStripMenuItem4.DropDownItems.Clear()
+        ToolStripMenuItem4.DropDownItems.Add(traduc(32), Nothing, AddressOf Tool_Option_com)
+        ToolStripMenuItem4.DropDownItems.Add(traduc(38), Nothing, AddressOf Tool_Option_DB)
+        ToolStripMenuItem4.DropDownItems.Add(ToolStripSeparator12)
 
         ' faire la liste des device dans menu
         Dim table As New DataView
-        table.Table = Gest_DB1.Carte
-        table.Sort = "Nom"
+        table.Table = DS_F1.Carte
+        table.Sort = "Num_serie"
 
         Dim row As DataRowView
         For Each row In table
 
             ' Each board item is named after its Nom, so a handler can tell the items apart by
             ' Name.
-            Dim item As ToolStripItem = Tool_Option_bis.DropDownItems.Add(row("Nom").ToString(), Nothing, AddressOf Tool_Option_bis_click)
-            item.Name = row("Nom").ToString()
-            item.Text = row("Nom").ToString()
+            Dim item As ToolStripItem = ToolStripMenuItem4.DropDownItems.Add(row("Num_serie").ToString(), Nothing, AddressOf Tool_Option_com)
+            item.Name = row("Num_serie").ToString()
+            item.Text = row("Num_serie").ToString()
 
         Next
     End Sub
 
-    Private Sub Menu_Option_traduc(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Menu_Option_traduc(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem36.Click
         Charge_traduc()
     End Sub
 
@@ -253,20 +254,53 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' La table des cartes enregistrées, modifiable; elle est enregistrée dans le fichier de
+    ''' configuration quand la fenêtre se ferme.
+    ''' </summary>
+    Private ReadOnly Property table_carte() As Form3
+        Get
+            Dim fenetre As New Form3
+            fenetre.Text = traduc(38)
+            fenetre.DataGridView2.Columns.Clear()
+            fenetre.DataGridView2.AutoGenerateColumns = True
+            fenetre.DataGridView2.DataSource = DS_F1.Carte
+            AddHandler fenetre.FormClosed, AddressOf Enregistrer_configuration
+            Return fenetre
+        End Get
+    End Property
+
+    Private Sub Enregistrer_configuration(ByVal sender As Object, ByVal e As EventArgs)
+        DS_F1.AcceptChanges()
+        DS_F1.WriteXml(XML_file_path_Loc)
+    End Sub
+
+    ''' <summary>
+    ''' Le journal de l'application, que remplit ecrire_fichier.
+    ''' </summary>
+    Private ReadOnly Property logic() As Form3
+        Get
+            Dim fenetre As New Form3
+            fenetre.DataGridView2.DataMember = "Log"
+            fenetre.DataGridView2.DataSource = DS_F1_Capteur
+            Return fenetre
+        End Get
+    End Property
+
     Private Sub Tool_Option_com(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         Dim com As New Form3
         Dim adresse_com As String = String.Empty
 
         ' Get file to open with a dialog box
-        opf.Filter = traduc(12)
-        opf.FilterIndex = 1 ' Initial file filter.
-        opf.RestoreDirectory = True
-        opf.FileName = String.Empty
-        opf.Multiselect = True
+        OpenFileDialog1.Filter = traduc(12)
+        OpenFileDialog1.FilterIndex = 1 ' Initial file filter.
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.FileName = String.Empty
+        OpenFileDialog1.Multiselect = True
 
 
-        opf.ShowDialog()
-        adresse_com = opf.FileName
+        OpenFileDialog1.ShowDialog()
+        adresse_com = OpenFileDialog1.FileName
 
         ' A cancelled dialog leaves FileName empty, and then nothing is loaded.
         If adresse_com = String.Empty Then
@@ -275,7 +309,7 @@ Partial Public Class Form1
 
         ' recup carte from data
 
-        com.Data_set.ReadXmlSchema(opf.FileNames(0))
+        com.Data_set.ReadXmlSchema(OpenFileDialog1.FileNames(0))
         ' The schema comes from the first selected file only.
         table = com.Data_set.Tables(0)
 
@@ -283,16 +317,16 @@ Partial Public Class Form1
         End If
 
 
-        Dim count As Int16 = opf.FileNames.GetLength(0)
-        com.Text = opf.SafeFileNames(0)
+        Dim count As Int16 = OpenFileDialog1.FileNames.GetLength(0)
+        com.Text = OpenFileDialog1.SafeFileNames(0)
         Dim i As Int16
         ' Every selected file is merged into the same table, so all of them must fit the first
         ' file's schema.
         For i = 0 To count - 1
-            table.ReadXml(opf.FileNames(i))
+            table.ReadXml(OpenFileDialog1.FileNames(i))
         Next
 
-        com.CarteDataGridView.DataSource = com.Data_set.Tables(0)
+        com.DataGridView2.DataSource = com.Data_set.Tables(0)
         ' The loaded-data window opens offset from the main form, 23 down and 450 across.
         com.Top = Me.Top + 23
         com.Left = Me.Left + 450
@@ -304,7 +338,7 @@ Partial Public Class Form1
 #End Region
 #Region "Menu Tool"
 
-    Private Sub Menu_Manual(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Menu_Manual(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem11.Click
         ' date_appli is parsed with the current culture and must hold a valid date, or CDate
         ' throws.
         Dim Pres = CDate(date_appli)
@@ -316,19 +350,19 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Display_Module(ByVal e As System.Object, ByVal [as] As System.EventArgs)
-        Interactions_Modules.Show()
+    Private Sub Display_Module(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem33.Click
+        Form4.Show()
     End Sub
 
-    Private Sub Menu_log(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Menu_log(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem18.Click
         logic.ShowDialog(Me)
     End Sub
 
-    Private Sub Version_Phidget(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Version_Phidget(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem12.Click
         MsgBox(Phidget.LibraryVersion.ToString)
     End Sub
 
-    Private Sub Pin_window(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Pin_window(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem30.Click
         Dim bidouille As Boolean
 
         bidouille = Me.TopMost
@@ -336,73 +370,122 @@ Partial Public Class Form1
         ' Silver when not.
         If bidouille = False Then
             Me.TopMost = True
-            ItemPin.BackColor = Color.GreenYellow
+            ToolStripMenuItem30.BackColor = Color.GreenYellow
         Else
             Me.TopMost = False
-            ItemPin.BackColor = Color.Silver
+            ToolStripMenuItem30.BackColor = Color.Silver
         End If
 
 
     End Sub
 #End Region
 
-    Private Sub Menu_help(ByVal e As System.Object, ByVal [as] As System.EventArgs)
-        ' The topic appli.htm is opened inside the help file at path_aide.
-        Help.ShowHelp(Nothing, path_aide, HelpNavigator.Topic, "appli.htm")
+    Private Sub Menu_help(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem10.Click
+        ' The topic appli.htm is opened inside the help file of the current language.
+        Help.ShowHelp(Nothing, Fichier_aide, HelpNavigator.Topic, "appli.htm")
     End Sub
 
 #Region "Menu lang"
-    Private Sub set_lang_fr(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub set_lang_fr(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Francais_ToolStripMenuItem.Click
 
-        ToolStripLanguage.Image = My.Resources.flag_fr_png_16
+        ToolStripMenuItem14.Image = My.Resources.flag_fr_png_16
 
-        Thread.CurrentThread.CurrentUICulture = ci_fr
+        Thread.CurrentThread.CurrentUICulture = Français
 
-        langue_actuelle = "Francais"
-
-
-        Menu_trad_0()
-
-        ' The HKCU subkey named id_appli must already exist. OpenSubKey opens it writable but does
-        ' not create it.
-        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(id_appli, True)
-        ' The stored value is the language name, not a culture code.
-        key.SetValue("Langue", langue_actuelle)
-        key.Flush()
-
-    End Sub
-
-    Private Sub set_lang_uk(ByVal e As System.Object, ByVal [as] As System.EventArgs)
-
-        ToolStripLanguage.Image = My.Resources.flag_uk_png_16
-
-        Thread.CurrentThread.CurrentUICulture = ci_uk
-
-        langue_actuelle = "Anglais"
+        langue_actuelle = "Français"
 
 
         Menu_trad_0()
 
-        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(id_appli, True)
-        key.SetValue("Langue", langue_actuelle)
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(id_appli)
+        ' The stored value is the language name that Form1_Load reads, not a culture code.
+        key.SetValue("LANGUE", langue_actuelle)
+        LangueInterface = langue_actuelle
         key.Flush()
+
     End Sub
 
-    Private Sub set_lang_nl(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub set_lang_uk(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Anglais_ToolStripMenuItem.Click
 
-        ToolStripLanguage.Image = My.Resources.flag_de_png_16
+        ToolStripMenuItem14.Image = My.Resources.flag_uk_png_16
 
-        ' This handler selects ci_de and saves "Allemand".
-        Thread.CurrentThread.CurrentUICulture = ci_de
-        langue_actuelle = "Allemand"
+        Thread.CurrentThread.CurrentUICulture = Anglais
+
+        langue_actuelle = "English"
+
 
         Menu_trad_0()
 
-        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(id_appli, True)
-        key.SetValue("Langue", langue_actuelle)
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(id_appli)
+        key.SetValue("LANGUE", langue_actuelle)
+        LangueInterface = langue_actuelle
         key.Flush()
     End Sub
 
+    Private Sub set_lang_nl(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Espagnol_ToolStripMenuItem.Click
+
+        ToolStripMenuItem14.Image = My.Resources.Es_drap
+
+        Thread.CurrentThread.CurrentUICulture = Espagnol
+        langue_actuelle = "Español"
+
+        Menu_trad_0()
+
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(id_appli)
+        key.SetValue("LANGUE", langue_actuelle)
+        LangueInterface = langue_actuelle
+        key.Flush()
+    End Sub
+
+
+    ''' <summary>
+    ''' Remet les textes de la fenêtre principale et de ses menus dans la langue courante, puis
+    ''' recharge les tables de textes.
+    ''' </summary>
+    Private Sub Menu_trad_0()
+        Dim resources As New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        resources.ApplyResources(Me, "$this")
+        For Each c As Control In Controls
+            resources.ApplyResources(c, c.Name)
+        Next
+        Dim elements As New List(Of ToolStripItem)
+        For Each element As ToolStripItem In MenuStrip1.Items
+            elements.Add(element)
+        Next
+        Dim i As Integer = 0
+        While i < elements.Count
+            resources.ApplyResources(elements(i), elements(i).Name)
+            If TypeOf elements(i) Is ToolStripMenuItem Then
+                For Each element As ToolStripItem In CType(elements(i), ToolStripMenuItem).DropDownItems
+                    elements.Add(element)
+                Next
+            End If
+            i += 1
+        End While
+        Charge_traduc()
+    End Sub
+
+    ''' <summary>
+    ''' Remplit les tables de textes de la fenêtre principale depuis les ressources du programme.
+    ''' </summary>
+    Private Sub Charge_traduc()
+        traduc = Textes_ressources("traduc", 38)
+        Textes = Textes_ressources("textes", 12)
+        tableau_texte = Textes_ressources("tableau_texte", 58)
+        Messages_langue = Textes_ressources("Messages_langue", 3)
+    End Sub
+
+    ''' <summary>
+    ''' Lit dans les ressources, pour la langue courante, les textes nommés préfixe suivi de
+    ''' l'index, de 0 au dernier index; un index sans texte reste vide.
+    ''' </summary>
+    Friend Shared Function Textes_ressources(ByVal prefixe As String, ByVal dernier As Integer) As String()
+        Dim table(dernier) As String
+        For i As Integer = 0 To dernier
+            table(i) = My.Resources.ResourceManager.GetString(prefixe & i.ToString, My.Resources.Culture)
+        Next
+        Return table
+    End Function
 
 #End Region
 

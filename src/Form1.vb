@@ -37,7 +37,7 @@ Partial Public Class Form1
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents LocaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -64,7 +64,7 @@ Partial Public Class Form1
     ''' Field initializers run before the body of Sub New, so this start time is captured before the
     ''' thread culture is changed and before any control exists.
     ''' </summary>
-    Private Heure_Depart As Long = ConvertirDate(Now)
+    Private Heure_Depart As Long = DateToDBLong(Now)
     ''' <summary>
     ''' SortedList keeps its entries ordered by key, and each key may appear only once.
     ''' </summary>
@@ -111,7 +111,7 @@ Partial Public Class Form1
     ''' through 40.
     ''' </summary>
     Private Textes(40) As String
-    Private Chemin_Log As String = Chemin_Appli & ""
+    Friend Chemin_Log As String = Chemin_Appli & ""
     Friend Parametre_L As String
     Friend Parametre_M As String = ""
     Friend Parametre_N As String = ""

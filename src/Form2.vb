@@ -14,10 +14,10 @@ Public Class Form2
     Public leslignes_config(10) As DataRow
     Private msgboxLabel() As String = New String(10) {}
 
-    Private Resource As New ResourceManager("Automate.ressource.Resource.fr-FR", System.Reflection.Assembly.GetExecutingAssembly())
+    Private Resource As New ResourceManager("Acquisition.Form2", System.Reflection.Assembly.GetExecutingAssembly())
     Private ResourceFR As New CultureInfo("fr-FR")
     Private ResourceEN As New CultureInfo("en-US")
-    Private Resourceglk As New CultureInfo("glk")
+    Private Resourceglk As New CultureInfo("es-ES")
     Private type_voie_en_cours_combo As Short
     Private config_en_cours_combo As Short
 
@@ -32,12 +32,12 @@ Public Class Form2
     Public type_voie_en_cours As String = "EA"
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Any language other than the three listed falls back to French.
-        Select Case (DonneesActives.Instance.Parametres.Langue)
-            Case "en-US"
+        Select Case (My.Forms.Form1.LangueInterface)
+            Case "English"
                 System.Threading.Thread.CurrentThread.CurrentUICulture = ResourceEN
-            Case "fr-FR"
+            Case "Français"
                 System.Threading.Thread.CurrentThread.CurrentUICulture = ResourceFR
-            Case "glk"
+            Case "Español"
                 System.Threading.Thread.CurrentThread.CurrentUICulture = Resourceglk
             Case Else
                 System.Threading.Thread.CurrentThread.CurrentUICulture = ResourceFR
@@ -219,7 +219,7 @@ Public Class Form2
     Private Sub Form2_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         ' The discard prompt appears only with unsaved changes and outside Designer mode; Cancel
         ' keeps the form open.
-        If (Enregistrer.Enabled) And (Not (DonneesActives.Instance.Parametres.Designer)) Then
+        If (Enregistrer.Enabled) And (Not (Me.DesignMode)) Then
             If MsgBox(msgboxLabel(5), MsgBoxStyle.OkCancel, msgboxLabel(6)) = MsgBoxResult.Ok Then
                 Me.Dispose()
             Else
@@ -248,7 +248,7 @@ Public Class Form2
         dataview10(voie_en_cours)("Diviseur") = NumericUpDown3.Text
         ' WriteXml writes the whole dataset, not just this row.
         dataset120.AcceptChanges()
-        dataset120.WriteXml(DonneesActives.Instance.Parametres.ConfigData)
+        dataset120.WriteXml(My.Forms.Form1.XML_file_path_Loc)
         ' Form10 then reloads its configuration of the current type from the saved data.
         Enregistrer.Enabled = False
         Dim str As String

@@ -55,7 +55,7 @@ Partial Class Form3
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.LadateDataGridViewTextBoxColumn, Me.VoieDataGridViewTextBoxColumn, Me.LibelleDataGridViewTextBoxColumn, Me.ValeurDataGridViewTextBoxColumn})
-        Me.DataGridView2.DataMember = "DataTable1"
+        Me.DataGridView2.DataMember = "Log"
         Me.DataGridView2.DataSource = Me.Dataset3
         Me.DataGridView2.Name = "DataGridView2"
         '
@@ -67,7 +67,7 @@ Partial Class Form3
         '
         'LadateDataGridViewTextBoxColumn
         '
-        Me.LadateDataGridViewTextBoxColumn.DataPropertyName = "Maladate"
+        Me.LadateDataGridViewTextBoxColumn.DataPropertyName = "Ladate"
         resources.ApplyResources(Me.LadateDataGridViewTextBoxColumn, "LadateDataGridViewTextBoxColumn")
         Me.LadateDataGridViewTextBoxColumn.Name = "LadateDataGridViewTextBoxColumn"
         '

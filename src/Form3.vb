@@ -6,9 +6,12 @@ Partial Public Class Form3
     Dim dt As New DataTable
     Public jeferme As Boolean = True
     Dim t(10) As String
+    Dim nn As String = ".Text"
+    Dim nb As String = ".ToolTipText"
+    Public Data_set As New DataSet
 
     'Gestion Référence Langue active
-    Dim rm As New Resources.ResourceManager("ResourceBaseName", Reflection.Assembly.GetExecutingAssembly())
+    Dim rm As New Resources.ResourceManager("Acquisition.Form3", Reflection.Assembly.GetExecutingAssembly())
 
 
     Dim anglais As New System.Globalization.CultureInfo(E("084, 085, 019, 086, 090, 082"))
@@ -29,7 +32,7 @@ Partial Public Class Form3
     Private Sub EvenementPCRFilm_Load(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles MyBase.Load
 
         Dim origin As String = sender.Text.ToString
-        Dim maligne As String = My.Settings.Langue
+        Dim maligne As String = My.Forms.Form1.LangueInterface
 
         Select Case maligne
 
@@ -127,4 +130,12 @@ Partial Public Class Form3
             t(ii) = rm.GetString(E("076, 081, 081, 095") + ii.ToString)
         Next ii
     End Sub
+
+    ''' <summary>
+    ''' Les textes de cette fenêtre sont écrits en listes de nombres dont le décodeur n'est pas dans
+    ''' le programme : aucun n'est décodé, chacun donne une chaîne vide.
+    ''' </summary>
+    Private Function E(ByVal codes As String) As String
+        Return String.Empty
+    End Function
 End Class

@@ -58,7 +58,7 @@ Partial Public Class Interface1
 #Region "Phidget 1018"
 
     'les adapteurs 1018
-    Dim WithEvents la1018 As New Phidgets.InterfaceKit
+    Friend WithEvents la1018 As New Phidgets.InterfaceKit
 
 
 #End Region
@@ -85,17 +85,17 @@ Partial Public Class Interface1
     ''' VB array bounds are upper indices: (8) gives 9 slots, 0 to 8, and (10) gives 11 slots, 0 to
     ''' 10. Indices 9 and 10 of the flag and setting arrays have no matching label slot here.
     ''' </summary>
-    Dim T_EA(8) As Label
-    Dim T_EA_valeur_B(8) As Label
-    Dim T_EA_txt(10) As Label
-    Dim T_EA_UA(8) As Label
+    Friend T_EA(8) As Label
+    Friend T_EA_valeur_B(8) As Label
+    Friend T_EA_txt(10) As Label
+    Friend T_EA_UA(8) As Label
     Dim T_EA_actif(10) As Boolean
     Dim T_EA_log(10) As Boolean
 
     ''' <summary>
     ''' Short holds -32768 to 32767; larger offsets or sensitivities overflow on assignment.
     ''' </summary>
-    Dim T_EA_décalage(10) As Short
+    Friend T_EA_décalage(10) As Short
     Dim Sensibilité(10) As Short
     Dim T_EA_Type_capt(10) As Single
     Dim T_EA_d1(10) As Single
@@ -106,19 +106,19 @@ Partial Public Class Interface1
     ''' <summary>
     ''' Same bounds as the analog arrays: labels stop at index 8, flags and settings at 10.
     ''' </summary>
-    Dim T_EL(8) As Label
-    Dim T_EL_valeur_B(8) As Label
+    Friend T_EL(8) As Label
+    Friend T_EL_valeur_B(8) As Label
     Dim T_EL_txt(10) As Label
     Dim T_EL_actif(10) As Boolean
     Dim T_EL_log(10) As Boolean
-    Dim T_EL_valeur_CPT(10) As Label
-    Dim T_EL_NO(10) As String
-    Dim T_EL_valeur_CAL(10) As Label
+    Friend T_EL_valeur_CPT(10) As Label
+    Friend T_EL_NO(10) As String
+    Friend T_EL_valeur_CAL(10) As Label
 
-    Dim T_EL_predivise(10) As Short
+    Friend T_EL_predivise(10) As Short
     Dim T_EL_temp_CPT(10) As String
 
-    Dim T_EL_Type_capt(10) As String
+    Friend T_EL_Type_capt(10) As String
     Dim T_EL_d1(10) As Single
     Dim T_EL_d2(10) As Single
 #End Region
@@ -128,16 +128,16 @@ Partial Public Class Interface1
     ''' Buttons, labels and checkboxes stop at index 8, while flags and settings run to 10.
     ''' </summary>
     Dim B_SL(8) As Button
-    Dim T_SL(8) As Label
+    Friend T_SL(8) As Button
     Dim T_SL_txt(10) As Label
     Dim T_SL_cons(10) As Label
-    Dim T_SL_valeur_B(8) As CheckBox
+    Friend T_SL_valeur_B(8) As CheckBox
     Dim T_SL_actif(10) As Boolean
     Dim T_SL_log(10) As Boolean
 
-    Dim T_SL_NO(10) As String
-    Dim T_SL_valeur_CAL(10) As Label
-    Dim T_SL_valeur_CAL_Boo(10) As CheckBox
+    Friend T_SL_NO(10) As String
+    Friend T_SL_valeur_CAL(10) As Label
+    Friend T_SL_valeur_CAL_Boo(10) As CheckBox
 
     Dim T_SL_Type_capt(10) As String
     Dim T_SL_d1(10) As Single
@@ -161,9 +161,10 @@ Partial Public Class Interface1
 
 #Region "MsgBox et messages"
     ''' <summary>
-    ''' Message texts use indices 0 to 50; a higher index throws IndexOutOfRangeException.
+    ''' Message texts, read from the program's resources in the current language when the window
+    ''' is built; an index without a text stays Nothing.
     ''' </summary>
-    Dim msgboxL(50) As String
+    Friend msgboxL() As String = Form1.Textes_ressources("msgboxL", 93)
 #End Region
 
 #Region "Cultureinfo"
@@ -186,12 +187,12 @@ Partial Public Class Interface1
 #End Region
 
 #Region "Automate"
-    Dim automate As Boolean = False
-    Dim ouvert_par_automate As Boolean = False
+    Friend automate As Boolean = False
+    Friend ouvert_par_automate As Boolean = False
     ''' <summary>
     ''' Counts openings made by the automate; it starts at 0 for each instance of the form.
     ''' </summary>
-    Dim nbre_ouverture_automate As Integer = 0
+    Friend nbre_ouverture_automate As Integer = 0
 
 #End Region
 

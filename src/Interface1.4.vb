@@ -85,7 +85,7 @@ Partial Public Class Interface1
 
     Public Sub charge_config_EA()
         Dim Filtre As String 'Phrase de recherche 
-        Filtre = "ID_Configuration_Titre=" & Config_selectionnee & "'"
+        Filtre = "Id_Config='" & Replace(Config_selectionnee, "'", "''") & "' AND Type='" & msgboxL(52) & "'"
 
         ' Setting RowFilter re-filters the view, so every Item(i) below reads the filtered rows.
         ' Each charge_config_* call sets it again.
@@ -128,25 +128,25 @@ Partial Public Class Interface1
 
             'Recup du numero porté sur l'ecran 
 
-            Num_Capteur = Me.DV_Configuration.Item(i).Item(7)
+            Num_Capteur = Me.DV_Configuration.Item(i).Item("Numero")
 
-            T_EA_actif(i) = Me.DV_Configuration.Item(i).Item(3)                                                                           'Est ce que les entrées sont actives ?
-            T_EA_log(i) = Me.DV_Configuration.Item(i).Item(8)
+            T_EA_actif(i) = Me.DV_Configuration.Item(i).Item("Activee")                                                                           'Est ce que les entrées sont actives ?
+            T_EA_log(i) = Me.DV_Configuration.Item(i).Item("Log")
             leslignes_config(i) = Me.DV_Configuration.Item(i).Row
 
             'collage du champ design dans le libellé
             T_EA_txt(Val(Num_Capteur)).DataBindings.Clear()
-            T_EA_txt(Val(Num_Capteur)).DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DV_Configuration.Item(i), "Design"))
+            T_EA_txt(Val(Num_Capteur)).DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DV_Configuration.Item(i), "Libelle"))
 
             'rafraichissement de toutes les valeurs
-            T_EA_décalage(i) = Me.DV_Configuration.Item(i).Item(11)
-            Sensibilité(i) = Me.DV_Configuration.Item(i).Item(12)
+            T_EA_décalage(i) = Me.DV_Configuration.Item(i).Item("Ecart")
+            Sensibilité(i) = Me.DV_Configuration.Item(i).Item("Sensibilite")
 
             'Modification de la sensibilité de l'entrée analogique 
             If simulation = False Then la1018.sensors.Item(i).Sensitivity = Sensibilité(i)
 
             ' Recuperation des d1 et d2 afin de les memoriser 
-            Dim Num_Capteur_texte As String = Me.DV_Configuration.Item(i).Item(6)
+            Dim Num_Capteur_texte As String = Me.DV_Configuration.Item(i).Item("Capteur")
             ' Neutral scaling, d1 = 1 and d2 = 0, stays when no Capteur row has this identifier.
             T_EA_d1(i) = 1
             T_EA_d2(i) = 0
@@ -179,7 +179,7 @@ Partial Public Class Interface1
 #Region "Affichage des entrees logiques"
     Public Sub charge_config_EL()  'Selection de la ligne de gauche apres la config_Fsup
         Dim Filtre As String 'Phrase de recherche 
-        Filtre = "ID_Configuration_Titre=" & Config_selectionnee & "'"
+        Filtre = "Id_Config='" & Replace(Config_selectionnee, "'", "''") & "' AND Type='" & msgboxL(77) & "'"
 
         Me.DV_Configuration.RowFilter = Filtre    'Critere de recherche
 
@@ -204,20 +204,20 @@ Partial Public Class Interface1
         For i = 0 To nd
 
             'Recup du numero entoure sur l'ecran 
-            Num_Capteur = Me.DV_Configuration.Item(i).Item(7)
+            Num_Capteur = Me.DV_Configuration.Item(i).Item("Numero")
             leslignes_config(i) = Me.DV_Configuration.Item(i).Row                                                                       'mémorisation de la ligne de configuration pour traitement ultérieur
 
-            T_EL_actif(i) = Me.DV_Configuration.Item(i).Item(3)                                                                          'Est ce que les entrées sont actives ?
-            T_EL_log(i) = Me.DV_Configuration.Item(i).Item(8)
-            T_EL_NO(i) = Me.DV_Configuration.Item(i).Item(13)
-            T_EL_predivise(i) = Val(Me.DV_Configuration.Item(i).Item(14))
+            T_EL_actif(i) = Me.DV_Configuration.Item(i).Item("Activee")                                                                          'Est ce que les entrées sont actives ?
+            T_EL_log(i) = Me.DV_Configuration.Item(i).Item("Log")
+            T_EL_NO(i) = Me.DV_Configuration.Item(i).Item("NONF")
+            T_EL_predivise(i) = Val(Me.DV_Configuration.Item(i).Item("Diviseur"))
 
             'collage du champ design dans le libellé
             T_EL_txt(Val(Num_Capteur)).DataBindings.Clear()
-            T_EL_txt(Val(Num_Capteur)).DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DV_Configuration.Item(i), "Design"))
+            T_EL_txt(Val(Num_Capteur)).DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DV_Configuration.Item(i), "Libelle"))
 
             ' Recuperation des d1 et d2 afin de les memoriser 
-            Dim Num_Capteur_texte As String = Me.DV_Configuration.Item(i).Item(6)
+            Dim Num_Capteur_texte As String = Me.DV_Configuration.Item(i).Item("Capteur")
             T_EL_d1(i) = 1
             T_EL_d2(i) = 0
             T_EL_Type_capt(i) = ""
@@ -268,7 +268,7 @@ Partial Public Class Interface1
 #Region "Affichage des sorties logiques"
     Public Sub charge_config_SL()  'Selection de la ligne de gauche apres la config_Fsup
         Dim Filtre As String 'Phrase de recherche 
-        Filtre = "ID_Configuration_Titre=" & Config_selectionnee & "'"
+        Filtre = "Id_Config='" & Replace(Config_selectionnee, "'", "''") & "' AND Type='" & msgboxL(79) & "'"
 
         Me.DV_Configuration.RowFilter = Filtre    'Critere de recherche
 
@@ -293,18 +293,18 @@ Partial Public Class Interface1
 
 
         For i = 0 To nd
-            Num_Capteur = Me.DV_Configuration.Item(i).Item(7)                                              'Recup du numero entoure sur l'ecran 
+            Num_Capteur = Me.DV_Configuration.Item(i).Item("Numero")                                              'Recup du numero entoure sur l'ecran 
             leslignes_config(i) = Me.DV_Configuration.Item(i).Row                                           'mémorisation de la ligne de configuration pour traitement ultérieur
-            T_SL_actif(i) = Me.DV_Configuration.Item(i).Item(3)                                             'Est ce que les entrées sont actives ?
-            T_SL_log(i) = Me.DV_Configuration.Item(i).Item(8)
-            T_SL_NO(i) = Me.DV_Configuration.Item(i).Item(13)
+            T_SL_actif(i) = Me.DV_Configuration.Item(i).Item("Activee")                                             'Est ce que les entrées sont actives ?
+            T_SL_log(i) = Me.DV_Configuration.Item(i).Item("Log")
+            T_SL_NO(i) = Me.DV_Configuration.Item(i).Item("NONF")
 
             'collage du champ design dans le libellé
             T_SL_txt(Val(Num_Capteur)).DataBindings.Clear()
-            T_SL_txt(Val(Num_Capteur)).DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DV_Configuration.Item(i), "Design"))
+            T_SL_txt(Val(Num_Capteur)).DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DV_Configuration.Item(i), "Libelle"))
 
             ' Recuperation des d1 et d2 afin de les memoriser 
-            Dim Num_Capteur_texte As String = Me.DV_Configuration.Item(i).Item(6)
+            Dim Num_Capteur_texte As String = Me.DV_Configuration.Item(i).Item("Capteur")
             T_SL_d1(i) = 1
             T_SL_d2(i) = 0
             T_SL_Type_capt(i) = ""
@@ -371,13 +371,13 @@ Partial Public Class Interface1
     ''' Every array filled here must already hold at least eight slots, since indexes 0 to 7 are
     ''' written.
     ''' </summary>
-    Private Sub bnp()                                 'creation des cases a cocher et des label pour le module d'interface
+    Private Sub bnp() Handles MyBase.Load             'creation des cases a cocher et des label pour le module d'interface
 
         Dim i As Short, j As Short
 
         la1018_reseau = False   'initialisation booleen de presence interface
 
-        T_EA_txt(0) = EAO_txt
+        T_EA_txt(0) = EA0_txt
         T_EA_txt(1) = EA1_txt
         T_EA_txt(2) = EA2_txt
         T_EA_txt(3) = EA3_txt
@@ -401,14 +401,14 @@ Partial Public Class Interface1
         T_EA_valeur_B(5) = Champ_EA5
         T_EA_valeur_B(6) = Champ_EA6
         T_EA_valeur_B(7) = Champ_EA7
-        T_EA_UA(0) = UA_EA0
-        T_EA_UA(1) = UA_EA1
-        T_EA_UA(2) = UA_EA2
-        T_EA_UA(3) = UA_EA3
-        T_EA_UA(4) = UA_EA4
-        T_EA_UA(5) = UA_EA5
-        T_EA_UA(6) = UA_EA6
-        T_EA_UA(7) = UA_EA7
+        T_EA_UA(0) = UA0
+        T_EA_UA(1) = UA1
+        T_EA_UA(2) = UA2
+        T_EA_UA(3) = UA3
+        T_EA_UA(4) = UA4
+        T_EA_UA(5) = UA5
+        T_EA_UA(6) = UA6
+        T_EA_UA(7) = UA7
 
         T_EL_txt(0) = EL0_txt
         T_EL_txt(1) = EL1_txt
@@ -499,9 +499,13 @@ Partial Public Class Interface1
         ' filled.
         Call bnq()                                                      'Effacement des labels et des cases a cocher
 
-        ' The configuration list comes from Form1.DV_Config_Titre, showing its Titre_IHM column.
-        Combobox.DataSource = Form1.DV_Config_Titre                                                 'creation de la combobox de choix des configurations
-        Combobox.DisplayMember = "Titre_IHM"
+        ' The configuration list comes from Form1.DV_Config_Titre, showing its Id_Config column.
+        DV_Configuration.Table = Form1.DS_F1.Config
+        DV_Configuration.Sort = "Numero"
+        dataview10.Table = Form1.DS_F1.Config
+        Log_Form.jeferme = False
+        Config_Carte.DataSource = Form1.DV_Config_Titre                                                 'creation de la combobox de choix des configurations
+        Config_Carte.DisplayMember = "Id_Config"
 
     End Sub
 
@@ -541,7 +545,7 @@ Partial Public Class Interface1
 
         ' Attach reads this flag to decide whether to clear Form1.Heure_Connexion.
         Me.la1018_reseau = True
-        Me.TxtServeur.BackColor = Color.Green
+        Me.statutserveur.BackColor = Color.Green
         serveur = True
 
     End Sub
@@ -560,7 +564,7 @@ Partial Public Class Interface1
         Me.TxtStatut.BackColor = Color.Green
         ' Trimmed so the serial number can be used in the datatable filter.
         Me.Aff_Num_serie.Text = Trim(la1018.SerialNumber)          'Récupération du numéro de série pour test dans le filtre datatable
-        Me.TxtTypePlatine.Text = la1018.Name
+        Me.nom.Text = la1018.Name
 
         Me.btn_Clients.Visible = False
 
@@ -568,22 +572,22 @@ Partial Public Class Interface1
 
         ' bnr runs after the status labels are filled and before the connect box is ticked.
         Call bnr()                                                          'appel de la procedure d'affectation du module au formulaire et affectation des index aux entrees sorties
-        Me.Connecter_2.Checked = True
+        Me.interface1_connectee.Checked = True
         ' The log line is the message text followed by the serial number shown above.
         Form1.ecrire_fichier(Me.msgboxL(4) & Me.Aff_Num_serie.Text, Me.msgboxL(36))
     End Sub
 
     Private Sub bno(ByVal sender As Object, ByVal e As DetachEventArgs) Handles la1018.Detach      'deconnexion de la platine
-        Me.Connecter_2.Checked = False
+        Me.interface1_connectee.Checked = False
         ' Clears labels and check boxes before the status texts are set to disconnected.
         Call bnq()                         'effacement des labels et des cases a cocher
-        Me.TxtTypePlatine.Text = Me.msgboxL(3)
+        Me.nom.Text = Me.msgboxL(3)
         Me.TxtStatut.Text = Me.msgboxL(1)                          'interface non connecté 
         Me.TxtStatut.BackColor = Color.Red
         Me.Aff_Num_serie.Text = "inconnu"
         Me.btn_Clients.Visible = True
         ' Running processes stop automatically when the board is detached.
-        Me.FR_Stopper.Stop()                                          'arret automatique des process en cours en cas de deconnexion
+        Me.Timer1.Stop()                                          'arret automatique des process en cours en cas de deconnexion
 
     End Sub
 

@@ -8,11 +8,11 @@ Partial Public Class Interface1
 
     'error handler for the Error event
     Public Sub la1108_Error(ByVal sender As Object, ByVal e As Phidgets.Events.ErrorEventArgs) Handles la1018.Error
-        Rafraichissement_Timer.Visible = False
+        Attcnx.Visible = False
         Dim Nom_capteur As String = msgboxL(44)
         Try
-            ' If the form name is not a key in CapteurS, the default caption msgboxL(44) is kept.
-            Nom_capteur = My.Forms.Form1.CapteurS(Me.Name.ToString).Nom_device
+            ' If the form name is not a key in LesFenetres, the default caption msgboxL(44) is kept.
+            Nom_capteur = My.Forms.Form1.LesFenetres(Me.Name.ToString).Titre
         Catch ex As Exception
         End Try
         Select Case e.Code
@@ -59,19 +59,19 @@ Partial Public Class Interface1
     Private Sub Text_Box_Log(ByVal e As String)
         Dim tim As Date
         Dim unite As String
-        Dim nouvelle_ligne As DataRow = Log_Form.dataTable1.Table_Log.NewRow
-        nouvelle_ligne("Device") = msgboxL(52) & e.ToString
-        nouvelle_ligne("Meas") = T_EA_txt(e).Text
+        Dim nouvelle_ligne As DataRow = Log_Form.Dataset3.Log.NewRow
+        nouvelle_ligne("Voie") = msgboxL(52) & e.ToString
+        nouvelle_ligne("Libelle") = T_EA_txt(e).Text
         tim = DateTime.Now
-        nouvelle_ligne("Time") = tim.ToString(msgboxL(16))
+        nouvelle_ligne("Ladate") = tim.ToString(msgboxL(16))
         unite = T_EA(e).Text
         ' The log stores the scaled value with a decimal comma.
         unite = Replace(unite, "."c, ","c)
-        nouvelle_ligne("Value") = unite
-        Log_Form.dataTable1.Table_Log.Rows.Add(nouvelle_ligne)
-        If Log_Form.dataGrid1.Created = True Then
-            Log_Form.dataGrid1.CurrentCell = Log_Form.dataGrid1.Item(0, 0)
-            Log_Form.dataGrid1.CurrentCell = Nothing
+        nouvelle_ligne("Valeur") = unite
+        Log_Form.Dataset3.Log.Rows.Add(nouvelle_ligne)
+        If Log_Form.DataGridView2.Created = True Then
+            Log_Form.DataGridView2.CurrentCell = Log_Form.DataGridView2.Item(0, 0)
+            Log_Form.DataGridView2.CurrentCell = Nothing
         End If
         If fichier_LogE_actif Then
             ActiveLogIO_Log(tim)
@@ -122,7 +122,7 @@ Partial Public Class Interface1
         ' by every input index. Two pulses within one clock tick make the Double division give
         ' Infinity rather than throw.
         Dim val1 As Double = 3600000 / temps.TotalMilliseconds
-        Text_Box4.Text = val1.ToString("0.00")
+        PuissanceCalc.Text = val1.ToString("0.00")
     End Sub
 
     'on gére les changement d etat des outputs du Phidget
@@ -150,21 +150,21 @@ Partial Public Class Interface1
 
     Private Sub Text_Box_Log2(ByVal e As String)
         Dim tim As Date
-        Dim nouvelle_ligne As DataRow = Log_Form.dataTable1.Table_Log.NewRow
-        nouvelle_ligne("Device") = msgboxL(77) & e.ToString
-        nouvelle_ligne("Meas") = T_EL_txt(e).Text
+        Dim nouvelle_ligne As DataRow = Log_Form.Dataset3.Log.NewRow
+        nouvelle_ligne("Voie") = msgboxL(77) & e.ToString
+        nouvelle_ligne("Libelle") = T_EL_txt(e).Text
         tim = DateTime.Now
-        nouvelle_ligne("Time") = tim.ToString(msgboxL(16))
+        nouvelle_ligne("Ladate") = tim.ToString(msgboxL(16))
         If T_EL_Type_capt(e) = msgboxL(66) Then
-            nouvelle_ligne("Value") = T_EL_valeur_CPT(e).Text
+            nouvelle_ligne("Valeur") = T_EL_valeur_CPT(e).Text
         End If
         If T_EL_Type_capt(e) = msgboxL(78) Then
-            nouvelle_ligne("Value") = T_EL_valeur_CAL(e).Text
+            nouvelle_ligne("Valeur") = T_EL_valeur_CAL(e).Text
         End If
-        Log_Form.dataTable1.Table_Log.Rows.Add(nouvelle_ligne)
-        If Log_Form.dataGrid1.Created = True Then
-            Log_Form.dataGrid1.CurrentCell = Log_Form.dataGrid1.Item(0, 0)
-            Log_Form.dataGrid1.CurrentCell = Nothing
+        Log_Form.Dataset3.Log.Rows.Add(nouvelle_ligne)
+        If Log_Form.DataGridView2.Created = True Then
+            Log_Form.DataGridView2.CurrentCell = Log_Form.DataGridView2.Item(0, 0)
+            Log_Form.DataGridView2.CurrentCell = Nothing
         End If
         If fichier_LogE_actif Then
             ActiveLogIO_Log(tim)
@@ -173,16 +173,16 @@ Partial Public Class Interface1
 
     Private Sub Text_Box_Log3(ByVal e As String)
         Dim tim As Date
-        Dim nouvelle_ligne As DataRow = Log_Form.dataTable1.Table_Log.NewRow
-        nouvelle_ligne("Device") = msgboxL(79) & e.ToString
-        nouvelle_ligne("Meas") = T_SL_txt(e).Text
+        Dim nouvelle_ligne As DataRow = Log_Form.Dataset3.Log.NewRow
+        nouvelle_ligne("Voie") = msgboxL(79) & e.ToString
+        nouvelle_ligne("Libelle") = T_SL_txt(e).Text
         tim = DateTime.Now
-        nouvelle_ligne("Time") = tim.ToString(msgboxL(16))
-        nouvelle_ligne("Value") = T_SL_valeur_CAL(e).Text
-        Log_Form.dataTable1.Table_Log.Rows.Add(nouvelle_ligne)
-        If Log_Form.dataGrid1.Created = True Then
-            Log_Form.dataGrid1.CurrentCell = Log_Form.dataGrid1.Item(0, 0)
-            Log_Form.dataGrid1.CurrentCell = Nothing
+        nouvelle_ligne("Ladate") = tim.ToString(msgboxL(16))
+        nouvelle_ligne("Valeur") = T_SL_valeur_CAL(e).Text
+        Log_Form.Dataset3.Log.Rows.Add(nouvelle_ligne)
+        If Log_Form.DataGridView2.Created = True Then
+            Log_Form.DataGridView2.CurrentCell = Log_Form.DataGridView2.Item(0, 0)
+            Log_Form.DataGridView2.CurrentCell = Nothing
         End If
         If fichier_LogE_actif Then
             ActiveLogIO_Log(tim)
@@ -194,14 +194,17 @@ Partial Public Class Interface1
         ' Str puts a leading space before positive numbers, so file names read like "serial_date_n
         ' 1.xml". Any code that matches these files must expect that space.
         nom_fichier = Aff_Num_serie.Text + "_" + t.ToString(msgboxL(57)) + "_n" + Str(Num_fichier_log) + ".xml"
-        ' A name change means the date part from msgboxL(57) has rolled over. The finished table
-        ' is flushed to the old file and optionally e-mailed, and numbering restarts at 1.
+        ' A name change means the date part from msgboxL(57) has rolled over, or that recording has
+        ' just started. A finished table is flushed to the old file and optionally e-mailed, and
+        ' numbering restarts at 1.
         If fichier_logE_en_cours <> nom_fichier Then
-            Log_Form.dataTable1.WriteXml((My.Forms.Form1.Log_Xml_Path & fichier_logE_en_cours))
-            Log_Form.dataTable1.Table_Log.Clear()
-            If My.Forms.Form1.envoi_email = "Oui" Then
-                envoi_email_log(fichier_logE_en_cours)
+            If fichier_logE_en_cours <> String.Empty Then
+                Log_Form.Dataset3.WriteXml(IO.Path.Combine(My.Forms.Form1.Chemin_Log, fichier_logE_en_cours))
+                If My.Forms.Form1.envoi_email = "Oui" Then
+                    envoi_email_log(fichier_logE_en_cours)
+                End If
             End If
+            Log_Form.Dataset3.Log.Clear()
             Num_fichier_log = 1
             nom_fichier = Aff_Num_serie.Text + "_" + t.ToString(msgboxL(57)) + "_n" + Str(Num_fichier_log) + ".xml"
             fichier_logE_en_cours = nom_fichier
@@ -213,9 +216,9 @@ Partial Public Class Interface1
             ' The file is rewritten once every 10 rows, so a crash loses at most that many rows.
             ' The size check runs after the write, so it measures every row so far.
             If Compteur_Ligne_log > 9 Then
-                Log_Form.dataTable1.WriteXml((My.Forms.Form1.Log_Xml_Path & fichier_logE_en_cours))
+                Log_Form.Dataset3.WriteXml(IO.Path.Combine(My.Forms.Form1.Chemin_Log, fichier_logE_en_cours))
                 Compteur_Ligne_log = 0
-                Dim fInfo As FileInfo = My.Computer.FileSystem.GetFileInfo((My.Forms.Form1.Log_Xml_Path & fichier_logE_en_cours.ToString))
+                Dim fInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(IO.Path.Combine(My.Forms.Form1.Chemin_Log, fichier_logE_en_cours))
                 ' Once the file exceeds longueur_log bytes, the next rows go to a new file. For
                 ' example, with "50000", a 50,100-byte file makes rows continue in "_n 2". The
                 ' table is cleared so the new file starts empty.
@@ -225,16 +228,16 @@ Partial Public Class Interface1
                     End If
                     Num_fichier_log = Num_fichier_log + 1
                     fichier_logE_en_cours = Aff_Num_serie.Text + "_" + t.ToString(msgboxL(57)) + "_n" + Str(Num_fichier_log) + ".xml"
-                    Log_Form.dataTable1.Table_Log.Clear()
+                    Log_Form.Dataset3.Log.Clear()
                 End If
             End If
         End If
     End Sub
 
     Private Sub envoi_email_log(ByVal nom_file As String)
-        Dim mailMsg As New MailMessage(My.Forms.Form1.email_emetteur, My.Forms.Form1.email_destinataire)
+        Dim mailMsg As New MailMessage(My.Forms.Form1.smtp_mail_from, My.Forms.Form1.smtp_mail_to)
         Dim smtpClient As New SmtpClient(My.Forms.Form1.smtp_server)
-        Dim attachFile As New Attachment(My.Forms.Form1.Log_Xml_Path & nom_file)
+        Dim attachFile As New Attachment(IO.Path.Combine(My.Forms.Form1.Chemin_Log, nom_file))
         attachFile.Name = nom_file.ToString
         mailMsg.Attachments.Add(attachFile)
         mailMsg.Subject = msgboxL(19) & nom_file.ToString
@@ -249,17 +252,17 @@ Partial Public Class Interface1
 
 #End Region
 
-    Private Sub affichage_log(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub affichage_log(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem2.Click
         Try
-            Process.Start(My.Forms.Form1.Log_Dossier)
+            Process.Start(My.Forms.Form1.Chemin_Log)
         Catch ex As Exception
-            MsgBox(msgboxL(92) & e.ToString + msgboxL(93) + sender.ToString)
+            MsgBox(msgboxL(92) & ex.Message + msgboxL(93) + sender.ToString)
         End Try
     End Sub
 
-    Private Sub affichage_Config(ByVal sender As Object, ByVal e As EventArgs)
-        Config_Box.SelectedIndex = Config_Box.FindStringExact(Config_selectionnee)
-        If Config_Box.SelectedIndex < 0 Then
+    Private Sub affichage_Config(ByVal sender As Object, ByVal e As EventArgs) Handles ModiferToolStripMenuItem.Click, Config_bouton.Click
+        Config_Carte.SelectedIndex = Config_Carte.FindStringExact(Config_selectionnee)
+        If Config_Carte.SelectedIndex < 0 Then
             MsgBox(Config_selectionnee + msgboxL(70) & msgboxL(9) & vbCrLf & vbCrLf & msgboxL(21))
         Else
             Dim widget As New Form2
@@ -282,17 +285,18 @@ Partial Public Class Interface1
 
     Private Sub Selection_config(ByVal sender As Object, ByVal e As EventArgs)
         If Config_selectionnee <> Nothing Then
-            Config_Box.SelectedIndex = Config_Box.FindStringExact(Config_selectionnee)
-            If Config_Box.SelectedIndex > -1 Then
+            Config_Carte.SelectedIndex = Config_Carte.FindStringExact(Config_selectionnee)
+            If Config_Carte.SelectedIndex > -1 Then
                 charge_config_EA()
                 charge_config_EL()
+                charge_config_SL()
             Else
                 MsgBox(Config_selectionnee + msgboxL(70) & msgboxL(9) & vbCrLf & vbCrLf & msgboxL(21))
             End If
         End If
     End Sub
 
-    Private Sub Ajout_Config(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Ajout_Config(ByVal sender As Object, ByVal e As EventArgs) Handles CréerToolStripMenuItem.Click, New_Configuration.Click
         Dim Nom_Config As String = InputBox(msgboxL(22), msgboxL(23), msgboxL(24), Me.Left + 400, Me.Top + 100)
         ' InputBox returns an empty string on Cancel, and VB treats that as equal to Nothing.
         ' Cancel, empty input and the unchanged default all exit here.
@@ -310,10 +314,12 @@ Partial Public Class Interface1
             Dim R As Dataset1.CarteRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(CStr(la1018.SerialNumber))
             If Not R Is Nothing Then
                 R.Id_Config = Nom_Config
+                My.Forms.Form1.DS_F1.AcceptChanges()
+                My.Forms.Form1.DS_F1.WriteXml(My.Forms.Form1.XML_file_path_Loc)
             End If
         End If
-        Config_Box.Text = Nom_Config
-        Config_Box.SelectedIndex = Config_Box.FindStringExact(Config_selectionnee)
+        Config_Carte.Text = Nom_Config
+        Config_Carte.SelectedIndex = Config_Carte.FindStringExact(Config_selectionnee)
         charge_config_EA()
         charge_config_EL()
         charge_config_SL()
@@ -327,9 +333,9 @@ Partial Public Class Interface1
         Dim Choix As Short = 0
         Dim def As Short = 2
         Dim mode As Short = 1
-        ' The header row uses Fonction "AOI4-0". The menus below list configurations by this
+        ' The header row uses Type "AOI4-0". The menus below list configurations by this
         ' value.
-        My.Forms.Form1.DS_F1.Config.Init_ligne(Nom_config_init, titre, Ligne_old, Ligne_New, message, Choix, False, False, def, "Non", mode, False)
+        My.Forms.Form1.DS_F1.Config.AddConfigRow(Nom_config_init, titre, Ligne_old, Ligne_New, message, Choix, False, False, def, "Non", mode, False)
         Dim i As Short = 0
         ' This writes 8 rows for each of the three channel groups, 25 rows in all. Ligne_old is
         ' 0-based while the label uses i + 1.
@@ -337,58 +343,58 @@ Partial Public Class Interface1
             titre = msgboxL(52)
             Ligne_old = Str(i)
             Ligne_New = msgboxL(28) + Str(i + 1) & ", " & msgboxL(29) + Str(i) & ")"
-            My.Forms.Form1.DS_F1.Config.Init_ligne(Nom_config_init, titre, Ligne_old, Ligne_New, message, Choix, False, False, def, "Non", mode, False)
+            My.Forms.Form1.DS_F1.Config.AddConfigRow(Nom_config_init, titre, Ligne_old, Ligne_New, message, Choix, False, False, def, "Non", mode, False)
         Next
         For i = 0 To 7
             titre = msgboxL(77)
             Ligne_old = Str(i)
             Ligne_New = msgboxL(30) + Str(i + 1) & ", " & msgboxL(29) + Str(i) & ")"
-            My.Forms.Form1.DS_F1.Config.Init_ligne(Nom_config_init, titre, Ligne_old, Ligne_New, message, Choix, False, False, def, "Non", mode, False)
+            My.Forms.Form1.DS_F1.Config.AddConfigRow(Nom_config_init, titre, Ligne_old, Ligne_New, message, Choix, False, False, def, "Non", mode, False)
         Next
         For i = 0 To 7
             titre = msgboxL(79)
             Ligne_old = Str(i)
             Ligne_New = msgboxL(31) + Str(i + 1) & ", " & msgboxL(29) + Str(i) & ")"
-            My.Forms.Form1.DS_F1.Config.Init_ligne(Nom_config_init, titre, Ligne_old, Ligne_New, message, Choix, False, False, def, "Non", mode, False)
+            My.Forms.Form1.DS_F1.Config.AddConfigRow(Nom_config_init, titre, Ligne_old, Ligne_New, message, Choix, False, False, def, "Non", mode, False)
         Next
         ' The rows are committed and the whole dataset is saved at once.
         My.Forms.Form1.DS_F1.Config.AcceptChanges()
-        My.Forms.Form1.DS_F1.WriteXml(My.Forms.Form1.Config_XML_Path)
-        Config_Box.Refresh()
+        My.Forms.Form1.DS_F1.WriteXml(My.Forms.Form1.XML_file_path_Loc)
+        Config_Carte.Refresh()
     End Sub
 
-    Private Sub combodeployer_config(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub combodeployer_config(ByVal sender As Object, ByVal e As EventArgs) Handles ConfigToolStripMenuItem.DropDownOpening
         ' The list is rebuilt on every opening, so it reflects rows added or deleted since the
         ' last time.
-        ComboBoxeffaceconfig.DropDownItems.Clear()
+        SupprimerToolStripMenuItem.DropDownItems.Clear()
         For Each w As DataRow In My.Forms.Form1.DS_F1.Config
-            If w("Fonction").ToString = "AOI4-0" Then
-                Dim monItem As ToolStripItem = ComboBoxeffaceconfig.DropDownItems.Add(w("Nom_Config").ToString, Nothing, AddressOf Suppr_Config)
-                monItem.Name = w("Nom_Config").ToString
-                monItem.Text = w("Nom_Config").ToString
+            If w("Type").ToString = "AOI4-0" Then
+                Dim monItem As ToolStripItem = SupprimerToolStripMenuItem.DropDownItems.Add(w("Id_Config").ToString, Nothing, AddressOf use_config)
+                monItem.Name = w("Id_Config").ToString
+                monItem.Text = w("Id_Config").ToString
             End If
         Next
     End Sub
 
-    Private Sub combodeployer_config_OK(ByVal sender As Object, ByVal e As EventArgs)
-        ComboBoxUseconfig.DropDownItems.Clear()
+    Private Sub combodeployer_config_OK(ByVal sender As Object, ByVal e As EventArgs) Handles ConfigToolStripMenuItem.DropDownOpening
+        ChargerToolStripMenuItem.DropDownItems.Clear()
         For Each w As DataRow In My.Forms.Form1.DS_F1.Config
-            If w("Fonction").ToString = "AOI4-0" Then
-                Dim monItem1 As ToolStripItem = ComboBoxUseconfig.DropDownItems.Add(w("Nom_Config").ToString, Nothing, AddressOf use_config)
-                monItem1.Name = w("Nom_Config").ToString
-                monItem1.Text = w("Nom_Config").ToString
+            If w("Type").ToString = "AOI4-0" Then
+                Dim monItem1 As ToolStripItem = ChargerToolStripMenuItem.DropDownItems.Add(w("Id_Config").ToString, Nothing, AddressOf Choix_config)
+                monItem1.Name = w("Id_Config").ToString
+                monItem1.Text = w("Id_Config").ToString
                 ' Configurations whose Use flag is True are listed but cannot be chosen.
-                If w("Use") = True Then monItem1.Enabled = False
+                If w("Systeme") = True Then monItem1.Enabled = False
             End If
         Next
     End Sub
 
     Private Sub use_config(ByVal sender As Object, ByVal e As EventArgs)
-        ' The menu item's text is the configuration name set in combodeployer_config_OK.
+        ' The menu item's text is the configuration name set in combodeployer_config.
         Dim nom_cfg As String = sender.ToString
         ' Deletion is refused while any open interface or any card row still uses the
         ' configuration.
-        For Each this As Interface1 In My.Forms.Form1.CapteurS.Values
+        For Each this As Interface1 In My.Forms.Form1.LesFenetres.Values
             If this.Config_selectionnee = nom_cfg Then
                 MsgBox(msgboxL(32) + Chr(13) + nom_cfg + Chr(13) + msgboxL(33) + Chr(13) + this.Text + Chr(13), MsgBoxStyle.Exclamation)
                 Exit Sub
@@ -404,19 +410,122 @@ Partial Public Class Interface1
             Me.dataview10.Table = My.Forms.Form1.DS_F1.Config
             ' Single quotes are doubled so that names containing an apostrophe stay valid in the
             ' RowFilter expression.
-            Dim idi2 As String = "Nom_Config='" & Replace(nom_cfg, "'", "''") & "'"
+            Dim idi2 As String = "Id_Config='" & Replace(nom_cfg, "'", "''") & "'"
             dataview10.RowFilter = idi2
             For Each w As DataRowView In Me.dataview10
                 w.Delete()
             Next
             My.Forms.Form1.DS_F1.Config.AcceptChanges()
-            My.Forms.Form1.DS_F1.WriteXml(My.Forms.Form1.Config_XML_Path)
+            My.Forms.Form1.DS_F1.WriteXml(My.Forms.Form1.XML_file_path_Loc)
             ' The filter is restored to the current selection so that dataview10 again shows this
             ' form's configuration.
-            idi2 = "Nom_Config='" & Replace(Config_selectionnee, "'", "''") & "'"
+            idi2 = "Id_Config='" & Replace(Config_selectionnee, "'", "''") & "'"
             dataview10.RowFilter = idi2
         End If
     End Sub
 
+
+#Region "Fenêtre de la carte"
+
+    ''' <summary>
+    ''' Le titre de la fenêtre, qui nomme la carte affichée.
+    ''' </summary>
+    Public Property Titre() As String
+        Get
+            Return Text
+        End Get
+        Set(ByVal value As String)
+            Text = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Fenêtre simulée : aucune carte n'est ouverte, les huit voies de chaque groupe suivent la
+    ''' configuration choisie, sinon celle par défaut.
+    ''' </summary>
+    Public Sub traduc_Unload(ByVal nom As String)
+        simulation = True
+        Aff_Num_serie.Text = nom
+        TxtStatut.Text = msgboxL(45)
+        If Config_selectionnee = Nothing Then Config_selectionnee = "INI"
+        Config_Carte.SelectedIndex = Config_Carte.FindStringExact(Config_selectionnee)
+        charge_config_EA()
+        charge_config_EL()
+        charge_config_SL()
+    End Sub
+
+    ''' <summary>
+    ''' Affecte la carte attachée à la fenêtre : la configuration liée à la carte enregistrée, sinon
+    ''' celle déjà choisie ou la configuration par défaut, est chargée et la fenêtre devient
+    ''' utilisable.
+    ''' </summary>
+    Private Sub bnr()
+        Dim R As Dataset1.CarteRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(CStr(la1018.SerialNumber))
+        If Not R Is Nothing AndAlso Not R.IsId_ConfigNull AndAlso R.Id_Config <> String.Empty Then
+            Config_selectionnee = R.Id_Config
+        ElseIf Config_selectionnee = Nothing Then
+            Config_selectionnee = "INI"
+        End If
+        Config_Carte.SelectedIndex = Config_Carte.FindStringExact(Config_selectionnee)
+        charge_config_EA()
+        charge_config_EL()
+        charge_config_SL()
+        Me.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Inverse l'état de la sortie logique index de la carte; la fenêtre suit quand la carte
+    ''' renvoie le changement.
+    ''' </summary>
+    Public Sub SL_Action(ByVal index As Integer)
+        la1018.outputs(index) = Not la1018.outputs(index)
+    End Sub
+
+    Private Sub Bouton_SL_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bouton_SL0.Click, Bouton_SL1.Click, Bouton_SL2.Click, Bouton_SL3.Click, Bouton_SL4.Click, Bouton_SL5.Click, Bouton_SL6.Click, Bouton_SL7.Click
+        SL_Action(Array.IndexOf(B_SL, sender))
+    End Sub
+
+    ''' <summary>
+    ''' Choix d'une configuration dans la liste de la fenêtre ou dans le sous-menu Utiliser.
+    ''' </summary>
+    Private Sub Choix_config(ByVal sender As Object, ByVal e As EventArgs) Handles Config_Carte.SelectionChangeCommitted
+        If sender Is Config_Carte Then
+            Config_selectionnee = Config_Carte.GetItemText(Config_Carte.SelectedItem)
+        Else
+            Config_selectionnee = sender.ToString
+        End If
+        Selection_config(sender, e)
+    End Sub
+
+    Private Sub Voir_log(ByVal sender As Object, ByVal e As EventArgs) Handles VoirLeLogToolStripMenuItem.Click
+        Log_Form.Show()
+        Log_Form.BringToFront()
+    End Sub
+
+    Private Sub Demarrer_enregistrement(ByVal sender As Object, ByVal e As EventArgs) Handles DémarrerLenregistementToolStripMenuItem.Click
+        fichier_LogE_actif = True
+        DémarrerLenregistementToolStripMenuItem.Checked = True
+    End Sub
+
+    Private Sub Quitter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Quitter.Click
+        Close()
+    End Sub
+
+    ''' <summary>
+    ''' La carte est fermée, la fenêtre de log avec elle, et la fenêtre quitte la liste des
+    ''' fenêtres et les menus Fenêtres.
+    ''' </summary>
+    Private Sub Interface1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        la1018.close()
+        Log_Form.jeferme = True
+        Log_Form.Close()
+        My.Forms.Form1.LesFenetres.Remove(Name)
+        My.Forms.Form1.ToolStripMenuItem17.DropDownItems.RemoveByKey(Name)
+        For Each f As Interface1 In My.Forms.Form1.LesFenetres.Values
+            f.F_ToolStripMenuItem.DropDownItems.RemoveByKey(Name)
+        Next
+    End Sub
+
+#End Region
 
 End Class

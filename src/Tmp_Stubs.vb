@@ -1,9 +1,3 @@
 Public Class Tableau
     Inherits Form
 End Class
-Public Class Form4
-    Inherits Form
-End Class
-Public Class Capteur
-    Inherits Form
-End Class

@@ -54,5 +54,93 @@ Namespace My
                 Me("fichier_aide") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost/")>  _
+        Public Property Site_web() As String
+            Get
+                Return CType(Me("Site_web"),String)
+            End Get
+            Set
+                Me("Site_web") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>  _
+        Public Property smtp_serveur() As String
+            Get
+                Return CType(Me("smtp_serveur"),String)
+            End Get
+            Set
+                Me("smtp_serveur") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("acquisition@localhost")>  _
+        Public Property smtp_expediteur() As String
+            Get
+                Return CType(Me("smtp_expediteur"),String)
+            End Get
+            Set
+                Me("smtp_expediteur") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("utilisateur@localhost")>  _
+        Public Property smtp_destinataire() As String
+            Get
+                Return CType(Me("smtp_destinataire"),String)
+            End Get
+            Set
+                Me("smtp_destinataire") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Non")>  _
+        Public Property envoi_email() As String
+            Get
+                Return CType(Me("envoi_email"),String)
+            End Get
+            Set
+                Me("envoi_email") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("100000")>  _
+        Public Property longueur_log() As String
+            Get
+                Return CType(Me("longueur_log"),String)
+            End Get
+            Set
+                Me("longueur_log") = value
+            End Set
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.Acquisition.My.MySettings
+            Get
+                Return Global.Acquisition.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

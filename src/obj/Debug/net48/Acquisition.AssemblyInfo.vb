@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Acquisition"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0.0+a0b384b15383476f4605213aee3f8d5b2d8e9be2"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0.0+75c737d24d5b7023382b6a95927da6bf88cefba1"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Acquisition"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Acquisition"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 

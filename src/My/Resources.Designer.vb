@@ -1,0 +1,141 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+
+Namespace My.Resources
+
+    'Cette classe a été générée automatiquement par la classe StronglyTypedResourceBuilder
+    'à l'aide d'un outil, tel que ResGen ou Visual Studio.
+    ''' <summary>
+    '''   Une classe de ressource fortement typée destinée, entre autres, à la consultation des chaînes localisées.
+    ''' </summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Private resourceCulture As Global.System.Globalization.CultureInfo
+
+        ''' <summary>
+        '''   Retourne l'instance ResourceManager mise en cache utilisée par cette classe.
+        ''' </summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Acquisition.Resources", GetType(Resources).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Remplace la propriété CurrentUICulture du thread actuel pour toutes
+        '''   les recherches de ressources à l'aide de cette classe de ressource fortement typée.
+        ''' </summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = value
+            End Set
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property [On]() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("On", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property [Stop]() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Stop", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property combo() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("combo", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property Gb_drap() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Gb_drap", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property fr_drap() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("fr_drap", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property Es_drap() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Es_drap", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property flag_fr_png_16() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("flag_fr_png_16", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property flag_uk_png_16() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("flag_uk_png_16", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
+        ''' </summary>
+        Friend ReadOnly Property PCRign7() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("PCRign7", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
