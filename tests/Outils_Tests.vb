@@ -1,0 +1,155 @@
+' Outils des tests : un fil d'interface unique où tournent toutes les fenêtres du programme (les
+' instances par défaut de My.Forms sont propres à chaque fil), la réponse automatique aux boîtes de
+' dialogue modales et les dossiers de travail.
+Imports System.Reflection
+Imports System.Threading
+
+Public NotInheritable Class Ui
+
+    Private Shared Contexte As SynchronizationContext
+    Private Shared ReadOnly Verrou As New Object
+    Private Shared WithEvents Veilleur As System.Windows.Forms.Timer
+
+    ''' <summary>Textes des boîtes de message et des questions vues depuis le dernier Effacer.</summary>
+    Public Shared ReadOnly Messages As New List(Of String)
+    ''' <summary>Réponses aux boîtes suivantes : texte pour une question, "Cancel" pour annuler.</summary>
+    Public Shared ReadOnly Reponses As New Queue(Of String)
+    ''' <summary>Actions à mener sur une fenêtre modale du programme, par nom de type.</summary>
+    Public Shared ReadOnly Dialogues As New Dictionary(Of String, Action(Of Form))
+
+    Public Shared Sub Effacer()
+        Messages.Clear()
+        Reponses.Clear()
+        Dialogues.Clear()
+    End Sub
+
+    ''' <summary>Exécute l'action sur le fil d'interface et en rend l'exception.</summary>
+    Public Shared Sub Executer(ByVal action As Action)
+        Demarrer()
+        Dim erreur As Exception = Nothing
+        Contexte.Send(Sub()
+                          Try
+                              action()
+                          Catch ex As Exception
+                              erreur = ex
+                          End Try
+                      End Sub, Nothing)
+        If erreur IsNot Nothing Then Throw New Exception(erreur.GetType().Name & ": " & erreur.Message & vbCrLf & erreur.StackTrace, erreur)
+    End Sub
+
+    ''' <summary>Laisse passer les messages du fil jusqu'à la condition, au plus le délai.</summary>
+    Public Shared Function Attendre(ByVal condition As Func(Of Boolean), Optional ByVal millisecondes As Integer = 5000) As Boolean
+        Dim fin As Date = Now.AddMilliseconds(millisecondes)
+        While Now < fin
+            If condition() Then Return True
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+        Return condition()
+    End Function
+
+    Private Shared Sub Demarrer()
+        SyncLock Verrou
+            If Contexte IsNot Nothing Then Return
+            Dim pret As New ManualResetEvent(False)
+            Dim fil As New Thread(Sub()
+                                      Contexte = New WindowsFormsSynchronizationContext()
+                                      SynchronizationContext.SetSynchronizationContext(Contexte)
+                                      Veilleur = New System.Windows.Forms.Timer With {.Interval = 50}
+                                      Veilleur.Start()
+                                      pret.Set()
+                                      Application.Run()
+                                  End Sub)
+            fil.IsBackground = True
+            fil.SetApartmentState(ApartmentState.STA)
+            fil.Start()
+            pret.WaitOne()
+        End SyncLock
+    End Sub
+
+    Private Shared Sub Veilleur_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Veilleur.Tick
+        Dim fenetres As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            fenetres.Add(f)
+        Next
+        For Each f As Form In fenetres
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            Dim nom As String = f.GetType().Name
+            If nom = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(Reponses.Count > 0 AndAlso Reponses.Peek() = "Cancel", DialogResult.Cancel, DialogResult.OK)
+                If Reponses.Count > 0 Then Reponses.Dequeue()
+            ElseIf f.GetType() Is GetType(Form) Then
+                ' La question de Microsoft.VisualBasic.InputBox : un texte, OK et Cancel.
+                For Each c As Control In f.Controls
+                    If TypeOf c Is Label Then Messages.Add(c.Text)
+                Next
+                Dim reponse As String = If(Reponses.Count > 0, Reponses.Dequeue(), Nothing)
+                For Each c As Control In f.Controls
+                    If TypeOf c Is TextBox AndAlso reponse IsNot Nothing Then c.Text = reponse
+                Next
+                f.DialogResult = If(reponse = "Cancel", DialogResult.Cancel, DialogResult.OK)
+            ElseIf Dialogues.ContainsKey(nom) Then
+                Dim action As Action(Of Form) = Dialogues(nom)
+                Dialogues.Remove(nom)
+                action(f)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Appelle une méthode non publique d'un objet (un gestionnaire d'événement, OnLoad).</summary>
+    Public Shared Function Appeler(ByVal objet As Object, ByVal methode As String, ParamArray ByVal arguments() As Object) As Object
+        Dim t As Type = objet.GetType()
+        While t IsNot Nothing
+            For Each m As MethodInfo In t.GetMethods(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+                If m.Name = methode AndAlso m.GetParameters().Length = arguments.Length Then Return m.Invoke(objet, arguments)
+            Next
+            t = t.BaseType
+        End While
+        Throw New MissingMethodException(objet.GetType().Name, methode)
+    End Function
+End Class
+
+''' <summary>Un dossier de travail neuf par test, et le fichier des cartes simulées.</summary>
+Public NotInheritable Class Dossier
+    Public Shared Function Nouveau() As String
+        Dim chemin As String = Path.Combine(Path.GetTempPath(), "acquisition_tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(chemin)
+        Return chemin
+    End Function
+
+    ''' <summary>Écrit le fichier des cartes et le nomme dans PHIDGET_BOARDS.</summary>
+    Public Shared Sub Cartes(ByVal dossier As String, ParamArray ByVal lignes() As String)
+        Dim fichier As String = Path.Combine(dossier, "cartes.txt")
+        File.WriteAllLines(fichier, lignes)
+        Environment.SetEnvironmentVariable("PHIDGET_BOARDS", fichier)
+    End Sub
+End Class
+
+''' <summary>
+''' Le programme tel que le démarre son cadre d'application : l'instance par défaut de Form1, chargée
+''' (Load), sans passer par Shown où la vérification d'installation arrête le programme.
+''' </summary>
+Public NotInheritable Class Programme
+    Public Shared Function Demarrer(ByVal dossier As String) As Form1
+        Dim f As Form1 = Global.Acquisition.My.MyProject.Forms.Form1
+        f.Chemin_Config = dossier
+        f.Chemin_Log = dossier
+        f.Chemin_Aide = dossier
+        Ui.Appeler(f, "OnLoad", EventArgs.Empty)
+        Return f
+    End Function
+
+    ''' <summary>Ferme toutes les fenêtres sans le chemin d'arrêt du programme.</summary>
+    Public Shared Sub Arreter()
+        Dim fenetres As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            fenetres.Add(f)
+        Next
+        For Each f As Form In fenetres
+            f.Dispose()
+        Next
+        Global.Acquisition.My.MyProject.Forms.Form1 = Nothing
+        Ui.Effacer()
+    End Sub
+End Class
