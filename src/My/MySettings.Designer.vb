@@ -126,6 +126,18 @@ Namespace My
                 Me("longueur_log") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Acquisition_Automate.xml")>  _
+        Public Property Fichier_Automate() As String
+            Get
+                Return CType(Me("Fichier_Automate"),String)
+            End Get
+            Set
+                Me("Fichier_Automate") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
