@@ -82,7 +82,9 @@ Partial Public Class Form1
                     End Select
 
                     ' The window is closed after every PhidgetException, whatever the code. A
-                    ' general exception leaves it open.
+                    ' general exception leaves it open. It is enabled first: a disabled window
+                    ' ignores Close.
+                    LesFenetres.Item(name_interf).Enabled = True
                     LesFenetres.Item(name_interf).Close()
 
                 Catch ex As Exception
@@ -200,6 +202,7 @@ Partial Public Class Form1
             If ex.Code = 12 Then
                 MessageBox.Show("This device is already open.", "Duplicate", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 MessageBox.Show(traduc(26), traduc(27), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                LesFenetres.Item(name_interf).Enabled = True
                 LesFenetres.Item(name_interf).close()
             Else
                 Dim message As String = "Error attaching:" & vbCrLf & ex.Message.ToString & vbCrLf + vbCrLf + "Error code " + ex.Code.ToString() + vbCrLf + "Error description:" + ex.Description.ToString + vbCrLf + "Error type: " + ex.Type.ToString()

@@ -58,7 +58,7 @@ Partial Public Class Interface1
 #Region "Phidget 1018"
 
     'les adapteurs 1018
-    Friend WithEvents la1018 As New Phidgets.InterfaceKit
+    Public WithEvents la1018 As New Phidgets.InterfaceKit
 
 
 #End Region

@@ -36,7 +36,8 @@ Partial Public Class Interface1
                 MessageBox.Show(msgboxL(51) & sender.ToString & vbCrLf & e.Description & vbCrLf & "(" & e.Code.ToString & ")" & vbCrLf & e.Type.ToString & vbCrLf & e.exception.Message.ToString, Nom_capteur, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Select
         ' The form closes after every error, including unlisted codes, which are shown with full
-        ' details.
+        ' details. It is enabled first: a disabled window ignores Close.
+        Me.Enabled = True
         Me.Close()
     End Sub
 

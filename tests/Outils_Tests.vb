@@ -132,10 +132,12 @@ End Class
 ''' </summary>
 Public NotInheritable Class Programme
     Public Shared Function Demarrer(ByVal dossier As String) As Form1
+        Arreter()
         Dim f As Form1 = Global.Acquisition.My.MyProject.Forms.Form1
         f.Chemin_Config = dossier
         f.Chemin_Log = dossier
         f.Chemin_Aide = dossier
+        Dim fenetre As IntPtr = f.Handle
         Ui.Appeler(f, "OnLoad", EventArgs.Empty)
         Return f
     End Function
@@ -147,6 +149,7 @@ Public NotInheritable Class Programme
             fenetres.Add(f)
         Next
         For Each f As Form In fenetres
+            If TypeOf f Is Interface1 Then f.Close()
             f.Dispose()
         Next
         Global.Acquisition.My.MyProject.Forms.Form1 = Nothing

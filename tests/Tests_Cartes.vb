@@ -1,0 +1,164 @@
+Public Class Tests_Cartes
+
+    Friend Const Carte_locale As String = "12345;InterfaceKit 8/8/8;;0;;500,120,0,0,1000,0,0,0;1,0,0,0,0,0,0,0"
+    Friend Const Carte_reseau As String = "67890;InterfaceKit 8/8/8;127.0.0.1;5100;secret;250,250,250,250,0,0,0,0;0,1,0,1,0,0,0,0"
+
+    ''' <summary>Le programme démarré avec les deux cartes simulées.</summary>
+    Friend Shared Function Demarrer(ByRef dossier As String) As Form1
+        dossier = Acquisition.Tests.Dossier.Nouveau()
+        Acquisition.Tests.Dossier.Cartes(dossier, Carte_locale, Carte_reseau)
+        Return Programme.Demarrer(dossier)
+    End Function
+
+    ''' <summary>La fenêtre de carte ouverte en dernier.</summary>
+    Friend Shared Function Derniere_fenetre(ByVal f As Form1) As Interface1
+        Dim derniere As Interface1 = Nothing
+        For Each w As Interface1 In f.LesFenetres.Values
+            If derniere Is Nothing OrElse CInt(Mid(w.Name, 10)) > CInt(Mid(derniere.Name, 10)) Then derniere = w
+        Next
+        Return derniere
+    End Function
+
+    Private Shared Sub Reseau(ByVal adresse As String, ByVal port As String, ByVal mdp As String, ByVal serie As String)
+        Ui.Dialogues("Connexion") = Sub(d As Form)
+                                        Dim c As Connexion = CType(d, Connexion)
+                                        c.IP.Text = adresse
+                                        c.Port.Text = port
+                                        c.mdp.Text = mdp
+                                        c.Carte.Text = serie
+                                        Ui.Appeler(c, "Ok_Click", c, EventArgs.Empty)
+                                    End Sub
+    End Sub
+
+    <Fact>
+    Public Sub Connexion_locale_ouvre_la_premiere_carte_et_affiche_ses_valeurs()
+        Ui.Executer(Sub()
+                        Dim dossier As String = Nothing
+                        Dim f As Form1 = Demarrer(dossier)
+                        Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem28, EventArgs.Empty)
+                        Dim w As Interface1 = Derniere_fenetre(f)
+                        Assert.Equal("12345", w.Aff_Num_serie.Text)
+                        Assert.Equal("Interface connectée", w.TxtStatut.Text)
+                        Assert.True(w.Enabled)
+                        Assert.Equal("500", w.T_EA_valeur_B(0).Text)
+                        Assert.Equal("Carte Locale", f.ToolStripMenuItem17.DropDownItems(w.Name).Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Connexion_locale_par_numero_et_carte_deja_ouverte()
+        Ui.Executer(Sub()
+                        Dim dossier As String = Nothing
+                        Dim f As Form1 = Demarrer(dossier)
+                        For i As Integer = 1 To 2
+                            Ui.Dialogues("Connexion") = Sub(d As Form)
+                                                            CType(d, Connexion).Carte.Text = "67890"
+                                                            Ui.Appeler(d, "Ok_Click", d, EventArgs.Empty)
+                                                        End Sub
+                            Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem2, EventArgs.Empty)
+                        Next
+                        Assert.Equal(1, f.LesFenetres.Count)
+                        Assert.Equal("67890", Derniere_fenetre(f).Aff_Num_serie.Text)
+                        Assert.Contains("Cette carte est déjà ouverte.", Ui.Messages)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Connexion_reseau_refuse_le_mot_de_passe_faux_puis_attend_25_secondes()
+        Ui.Executer(Sub()
+                        Dim dossier As String = Nothing
+                        Dim f As Form1 = Demarrer(dossier)
+                        Reseau("127.0.0.1", "5100", "faux", "")
+                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        Assert.Contains("Mot de passe refusé par le serveur de la carte.", Ui.Messages)
+                        Assert.Equal(0, f.LesFenetres.Count)
+                        Reseau("127.0.0.1", "5100", "secret", "")
+                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        Assert.Contains("Attendez 25 secondes entre deux connexions réseau.", Ui.Messages)
+                        f.time_next_connexion = Now.AddSeconds(-30)
+                        Reseau("127.0.0.1", "5100", "secret", "")
+                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        Dim w As Interface1 = Derniere_fenetre(f)
+                        Assert.Equal("67890", w.Aff_Num_serie.Text)
+                        Assert.Equal(Drawing.Color.Green, w.statutserveur.BackColor)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Connexion_reseau_sans_adresse_est_refusee()
+        Ui.Executer(Sub()
+                        Dim dossier As String = Nothing
+                        Dim f As Form1 = Demarrer(dossier)
+                        Reseau("", "", "", "")
+                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        Assert.Contains("Indiquez l'adresse et le port du serveur de la carte.", Ui.Messages)
+                        Assert.Equal(0, f.LesFenetres.Count)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Carte_enregistree_verrouillee_s_ouvre_en_local_une_seule_fois()
+        Ui.Executer(Sub()
+                        Dim dossier As String = Nothing
+                        Dim f As Form1 = Demarrer(dossier)
+                        f.DS_F1.Carte.AddCarteRow("12345", "INI", False, "True", "", "", "")
+                        f.Disconnect("12345", EventArgs.Empty)
+                        f.Disconnect("12345", EventArgs.Empty)
+                        Assert.Equal(1, f.LesFenetres.Count)
+                        Assert.Equal("Interface connectée", Derniere_fenetre(f).TxtStatut.Text)
+                        Assert.Contains("La fenêtre de cette carte est déjà ouverte.", Ui.Messages)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Carte_enregistree_reseau_s_ouvre_avec_son_adresse()
+        Ui.Executer(Sub()
+                        Dim dossier As String = Nothing
+                        Dim f As Form1 = Demarrer(dossier)
+                        f.DS_F1.Carte.AddCarteRow("67890", "INI", False, "False", "127.0.0.1", "5100", "secret")
+                        f.Disconnect("67890", EventArgs.Empty)
+                        Assert.Equal(Drawing.Color.Green, Derniere_fenetre(f).statutserveur.BackColor)
+                        Assert.Equal("67890", Derniere_fenetre(f).Aff_Num_serie.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Fenetre_simulee_et_liste_des_fenetres()
+        Ui.Executer(Sub()
+                        Dim dossier As String = Nothing
+                        Dim f As Form1 = Demarrer(dossier)
+                        Ui.Appeler(f, "traduc_Unload", f.ToolStripMenuItemNouveau, EventArgs.Empty)
+                        Dim simulee As Interface1 = Derniere_fenetre(f)
+                        Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem28, EventArgs.Empty)
+                        Dim locale As Interface1 = Derniere_fenetre(f)
+                        Assert.Equal("Carte Simulée 1", simulee.Titre)
+                        Assert.Equal("Carte Simulée 1", simulee.Text)
+                        Assert.Equal("Carte Locale", simulee.F_ToolStripMenuItem.DropDownItems(locale.Name).Text)
+                        simulee.WindowState = FormWindowState.Minimized
+                        f.AfficheForme(f.ToolStripMenuItem17.DropDownItems(simulee.Name), EventArgs.Empty)
+                        Assert.Equal(FormWindowState.Normal, simulee.WindowState)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Fenetre_de_carte_suit_la_carte_commute_ses_sorties_et_se_ferme()
+        Ui.Executer(Sub()
+                        Dim dossier As String = Nothing
+                        Dim f As Form1 = Demarrer(dossier)
+                        f.DS_F1.Carte.AddCarteRow("12345", "MAN", False, "True", "", "", "")
+                        Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem28, EventArgs.Empty)
+                        Dim w As Interface1 = Derniere_fenetre(f)
+                        Assert.Equal("MAN", w.Config_selectionnee)
+                        Acquisition.Tests.Dossier.Cartes(dossier, Carte_locale.Replace("500,120", "640,120"))
+                        Assert.True(Ui.Attendre(Function() w.T_EA_valeur_B(0).Text = "640"))
+                        w.Bouton_SL2.PerformClick()
+                        Assert.True(w.la1018.outputs(2))
+                        Assert.True(w.T_SL_valeur_CAL_Boo(2).Checked)
+                        w.Quitter.PerformClick()
+                        Assert.Equal(0, f.LesFenetres.Count)
+                        Assert.Null(f.ToolStripMenuItem17.DropDownItems(w.Name))
+                        Assert.False(w.la1018.Attached)
+                    End Sub)
+    End Sub
+
+End Class
