@@ -454,9 +454,9 @@ Public Class Form2
             Case "EL"
                 Form10.T_EL_NO(voie_en_cours) = Combo_nonf.Text
                 ' The shown state is msgboxL(17) when the raw input and the contact type disagree:
-                ' raw True with "NUM", or raw False with "PUL". The raw text must convert to
+                ' raw True with "NUM", or raw False with any other type. The raw text must convert to
                 ' Boolean, or CBool throws.
-                If (CBool(Form10.T_EL_valeur_B(voie_en_cours).Text) And Form10.T_EL_NO(voie_en_cours) = "NUM") Or (Not CBool(Form10.T_EL_valeur_B(voie_en_cours).Text) And Form10.T_EL_NO(voie_en_cours) = "PUL") Then
+                If (CBool(Form10.T_EL_valeur_B(voie_en_cours).Text) And Form10.T_EL_NO(voie_en_cours) = "NUM") Or (Not CBool(Form10.T_EL_valeur_B(voie_en_cours).Text) And Form10.T_EL_NO(voie_en_cours) <> "NUM") Then
                     Form10.T_EL_valeur_CAL(voie_en_cours).Text = Form10.msgboxL(17)
                     Form10.T_EL(voie_en_cours).Hide()
                 Else
@@ -466,7 +466,7 @@ Public Class Form2
             Case "SY"
                 Form10.T_SL_NO(voie_en_cours) = Combo_nonf.Text
                 ' Same rule as for "EL", but read from the checkbox state of the output.
-                If ((Form10.T_SL_valeur_B(voie_en_cours).Checked) And Form10.T_SL_NO(voie_en_cours) = "NUM") Or (Not (Form10.T_SL_valeur_B(voie_en_cours).Checked) And Form10.T_SL_NO(voie_en_cours) = "PUL") Then
+                If ((Form10.T_SL_valeur_B(voie_en_cours).Checked) And Form10.T_SL_NO(voie_en_cours) = "NUM") Or (Not (Form10.T_SL_valeur_B(voie_en_cours).Checked) And Form10.T_SL_NO(voie_en_cours) <> "NUM") Then
                     Form10.T_SL_valeur_CAL(voie_en_cours).Text = Form10.msgboxL(17)
                     Form10.T_SL_valeur_CAL_Boo(voie_en_cours).Checked = False
                     Form10.T_SL(voie_en_cours).Hide()

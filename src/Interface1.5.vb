@@ -83,10 +83,9 @@ Partial Public Class Interface1
     Private Sub Data_input_InputChange(ByVal e As Object, ByVal e1 As Phidgets.Events.InputChangeEventArgs) Handles la1018.InputChange
         If T_EL_actif(e1.Index) = True Then
             T_EL_valeur_B(e1.Index).Text = CStr(e1.Value)
-            ' The shown state is the raw input corrected by the NO setting. True with msgboxL(63),
-            ' or False with "Non", gives the msgboxL(17) state. Any other NO value falls to the
-            ' Else branch.
-            If (e1.Value = True And T_EL_NO(e1.Index) = msgboxL(63)) Or (e1.Value = False And T_EL_NO(e1.Index) = "Non") Then
+            ' The shown state is the raw input corrected by the NO setting. True with msgboxL(63)
+            ' (inverted contact), or False with any other setting, gives the msgboxL(17) state.
+            If (e1.Value = True And T_EL_NO(e1.Index) = msgboxL(63)) Or (e1.Value = False And T_EL_NO(e1.Index) <> msgboxL(63)) Then
                 T_EL_valeur_CAL(e1.Index).Text = msgboxL(17)
                 T_EL(e1.Index).Hide()
                 ' Counter inputs log only on counted active edges, never on the return edge.
@@ -130,7 +129,7 @@ Partial Public Class Interface1
     Private Sub data_input_OutputChange(ByVal e As Object, ByVal e1 As Phidgets.Events.OutputChangeEventArgs) Handles la1018.OutputChange
         If T_SL_actif(e1.Index) = True Then
             T_SL_valeur_B(e1.Index).Checked = e1.Value
-            If (e1.Value = True And T_SL_NO(e1.Index) = msgboxL(63)) Or (e1.Value = False And T_SL_NO(e1.Index) = "Non") Then
+            If (e1.Value = True And T_SL_NO(e1.Index) = msgboxL(63)) Or (e1.Value = False And T_SL_NO(e1.Index) <> msgboxL(63)) Then
                 T_SL_valeur_CAL(e1.Index).Text = msgboxL(17)
                 T_SL(e1.Index).Hide()
                 If T_SL_log(e1.Index) = True Then Text_Box_Log3(e1.Index.ToString)
@@ -140,7 +139,7 @@ Partial Public Class Interface1
                 If T_SL_log(e1.Index) = True Then Text_Box_Log3(e1.Index.ToString)
             End If
         End If
-        If (e1.Value = True And T_SL_NO(e1.Index) = msgboxL(63)) Or (e1.Value = False And T_SL_NO(e1.Index) = "Non") Then
+        If (e1.Value = True And T_SL_NO(e1.Index) = msgboxL(63)) Or (e1.Value = False And T_SL_NO(e1.Index) <> msgboxL(63)) Then
             T_SL_valeur_CAL(e1.Index).Text = msgboxL(17)
             T_SL_valeur_CAL_Boo(e1.Index).Checked = False
         Else

@@ -4,6 +4,10 @@
 Imports System.Reflection
 Imports System.Threading
 
+' Les tests partagent un seul fil d'interface : ils ne tournent pas en parallèle, sinon l'attente
+' d'un test exécuterait le corps d'un autre.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public NotInheritable Class Ui
 
     Private Shared Contexte As SynchronizationContext
