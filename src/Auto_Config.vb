@@ -26,9 +26,9 @@ Public Class Auto_Config
         interface3.Items.Add(String.Empty)
 
         For Each Carte_row As DataRow In Form1.DS_F1.Carte.Rows
-            interface1.Items.Add(Carte_row("NumCarte"))
-            interface2.Items.Add(Carte_row("NumCarte"))
-            interface3.Items.Add(Carte_row("NumCarte"))
+            interface1.Items.Add(Carte_row("Num_serie"))
+            interface2.Items.Add(Carte_row("Num_serie"))
+            interface3.Items.Add(Carte_row("Num_serie"))
         Next
 
         Inp1_LI.Items.AddRange(a_Inp)
@@ -36,9 +36,9 @@ Public Class Auto_Config
 
         ' These boxes are editable, so the saved board number shows even if it is no longer in the
         ' list.
-        interface1.Text = WF_PCR_auto.Conf_active("param_interface1").NumCarte.Text
-        interface2.Text = WF_PCR_auto.Conf_active("param_interface").NumCarte.Text
-        interface3.Text = WF_PCR_auto.Conf_active("param_interface3").NumCarte.Text
+        interface1.Text = Automate.Conf_active("Numero_de_serie_Inter1").Objet.Text
+        interface2.Text = Automate.Conf_active("Inter2").Objet.Text
+        interface3.Text = Automate.Conf_active("Inter3").Objet.Text
 
         Inp1_LI.Text = "GM226"
         Inp1_LV.Text = "SL"
@@ -53,15 +53,15 @@ Public Class Auto_Config
 
     Private Sub Enregistrer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enregistrer.Click
 
-        For Each ligne As DataSet2.AutomateRow In WF_PCR_auto.DS_F1.Automate
+        For Each ligne As DataSet2.AutomateRow In Automate.DS_Automate.Automate
 
         Next
 
         ' la commande de l'update est ici une procédure stockée où l'environnement 
         ' de visual studio ne convient pas. Il est préférable d'utiliser la ligne qui suit :
-        WF_PCR_auto.DS_F1.AcceptChanges()
+        Automate.DS_Automate.AcceptChanges()
 
-        WF_PCR_auto.DS_F1.WriteXml(WF_PCR_auto.Fichier_Automate)
+        Automate.DS_Automate.WriteXml(Automate.Fichier_Automate)
 
         ' Stays disabled until interface1 changes again.
         Enregistrer.Enabled = False

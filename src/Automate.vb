@@ -14,7 +14,7 @@ Public Class Automate
     End Structure
 
     '   Variables de design
-    Public Fichier_Automate As String = maConfig.AppSettings.Item("Fichier_Automate")
+    Public Fichier_Automate As String = IO.Path.Combine(Form1.Chemin_Config, My.Settings.Fichier_Automate)
 
     '   Variables de style
     Private WithEvents unform As Interface1
@@ -94,7 +94,7 @@ Public Class Automate
         ' Config_Click.
         run_Click()
         DV.Table = DS_Automate.Automate
-        DV.Sort = "Objet"
+        DV.Sort = "Nom_Parametre"
 
         ' Num_Serie is only filled by run_Click, so these lines must follow it.
         Num_Inter1.Text = Num_Serie(1)
@@ -113,10 +113,10 @@ Public Class Automate
         If Not démarrée(num_de_serie, Numero_Ordre_Interface) Then
             If liste_carte(num_de_serie) Then
 
-                If Not Gc.DS_F1.Carte.FindByNumero_de_serie(num_de_serie).IsNull("Num") Then
+                If Not Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).IsNull("Num_serie") Then
                     Dim Test As DataRow
-                    Test = Gc.DS_F1.Carte.FindByNumero_de_serie(num_de_serie)
-                    Gc.InterfaceInput(Test.Item("Num"), System.EventArgs.Empty)
+                    Test = Form1.DS_F1.Carte.FindByNum_serie(num_de_serie)
+                    Form1.Disconnect(Test.Item("Num_serie"), System.EventArgs.Empty)
 
                 Else
                     MsgBox("Temporisation faux")
@@ -172,8 +172,8 @@ Public Class Automate
         '----------------------------------------------------------------------------------
         ' Renvoie vrai si le numéro de série spécifié est celui d'une carte présente sur le poste de travail
         '----------------------------------------------------------------------------------
-        For Each item As DataRow In Gc.DS_F1.Carte
-            If num_de_serie = item("Num") Then
+        For Each item As DataRow In Form1.DS_F1.Carte
+            If num_de_serie = item("Num_serie") Then
 
                 Return True
             End If
@@ -181,11 +181,11 @@ Public Class Automate
         Return False
     End Function
     Function démarrée(ByVal num_de_serie As String, ByVal Numero_Ordre_Interface As Short) As Boolean
-        For Each F As Form In Gc.Dictionnaire_form.GetValueList
+        For Each F As Form In Form1.LesFenetres.GetValueList
             ' Matches either the form's serial label or its title "NumSerie" plus the serial.
-            If num_de_serie = Gc.Dictionnaire_form(F.Name).Num_serie.Text Or "NumSerie" + num_de_serie.ToString = Gc.Dictionnaire_form(F.Name).Text Then
-                [Interface](Numero_Ordre_Interface) = Gc.Dictionnaire_form(F.Name)
-                Gc.Dictionnaire_form(F.Name).Automate = True
+            If num_de_serie = Form1.LesFenetres(F.Name).Aff_Num_serie.Text Or "NumSerie" + num_de_serie.ToString = Form1.LesFenetres(F.Name).Text Then
+                [Interface](Numero_Ordre_Interface) = Form1.LesFenetres(F.Name)
+                [Interface](Numero_Ordre_Interface).automate = True
                 ' The interface form cannot be closed while this form uses it. Action_go_Click
                 ' enables it again.
                 [Interface](Numero_Ordre_Interface).Quitter.Enabled = False
@@ -217,7 +217,7 @@ Public Class Automate
         End If
     End Sub
     Private Sub Config_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Config.Click
-        Config_auto.ShowDialog()
+        Auto_Config.ShowDialog()
     End Sub
     Private Sub Action_go_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quitter.Click
         Dim k As Short
@@ -240,53 +240,53 @@ Public Class Automate
         Dim item As DataRow
         For Each item In DS_Automate.Automate.Rows
 
-            temp.siv = item("siv").ToString
-            temp.Nom = item("Objet").ToString
-            temp.numero_de_serie = item("Numero_de_serie").ToString
-            temp.unite = item("unite").ToString
-            temp.interacteur = item("interacteur").ToString
+            temp.siv = item("Id_Automate").ToString
+            temp.Nom = item("Nom_Parametre").ToString
+            temp.numero_de_serie = item("Lib_Parametre").ToString
+            temp.unite = item("Num_Interface").ToString
+            temp.interacteur = item("Type_Data").ToString
             temp.Objet = New Windows.Forms.Label()
             ' Added to the form so the label's bindings get a binding context. The same applies to
             ' the checkbox below.
             Me.Controls.Add(temp.Objet)
             temp.Objet.Visible = False
 
-            temp.Objet.Text = item("Status").ToString
-            temp.cmd = item("cmd").ToString
+            temp.Objet.Text = item("Val_Num").ToString
+            temp.cmd = item("Val_Text").ToString
             ' For example, Shoot_Valve gives Shoot_Valve_cmd. Str_ctr_I_p binds that label's
             ' Visible to the output state.
-            temp.pc = item("Objet").ToString + "_cmd"
+            temp.pc = item("Nom_Parametre").ToString + "_cmd"
             ' The hidden checkbox mirrors the output state, and Tempo reads it to decide whether
             ' to toggle.
             temp.cmd_time_out = New Windows.Forms.CheckBox()
             Me.Controls.Add(temp.cmd_time_out)
             temp.cmd_time_out.Visible = False
 
-            ' SortedList.Add throws on a duplicate key, so each Objet value in the XML must be
+            ' SortedList.Add throws on a duplicate key, so each Nom_Parametre value in the XML must be
             ' unique.
-            Conf_active.Add(item("Objet").ToString, temp)
+            Conf_active.Add(item("Nom_Parametre").ToString, temp)
 
             Dim temp2 As ac
-            temp2 = Conf_active(item("Objet").ToString)
+            temp2 = Conf_active(item("Nom_Parametre").ToString)
 
-            ' Ties the hidden label to the row's Status column with OnPropertyChanged, so values
+            ' Ties the hidden label to the row's Val_Num column with OnPropertyChanged, so values
             ' set by Equal_state reach the dataset before WriteXml.
-            temp2.Objet.DataBindings.Add(New Binding("Text", item, "Status", True, DataSourceUpdateMode.OnPropertyChanged))
+            temp2.Objet.DataBindings.Add(New Binding("Text", item, "Val_Num", True, DataSourceUpdateMode.OnPropertyChanged))
 
-            If item("interacteur").ToString = "Temporisation" Then
+            If item("Type_Data").ToString = "Temporisation" Then
                 ' Converts the stored seconds back for display, for example "20" becomes 00:00:20.
                 ' change_de_valeur is still False here, so the ValueChanged handlers do not
                 ' rewrite the file.
-                Me.Controls(item("Objet")).Text = TimeSpan.FromSeconds(Conf_active(item("Objet")).Objet.Text).ToString
+                Me.Controls(item("Nom_Parametre")).Text = TimeSpan.FromSeconds(Conf_active(item("Nom_Parametre")).Objet.Text).ToString
             End If
-            If item("interacteur").ToString = "Numéro de série" Then
+            If item("Type_Data").ToString = "Numéro de série" Then
                 ' unite is used as the slot index, so it must convert to a number from 0 to 10.
-                Num_Serie(item("unite").ToString) = item("Status").ToString
+                Num_Serie(item("Num_Interface").ToString) = item("Val_Num").ToString
             End If
-            If item("interacteur").ToString = "Carte" Then
+            If item("Type_Data").ToString = "Carte" Then
                 ' Main_Motor_Current_Threshold accepts 0 to 40. A stored value outside that range
                 ' throws when assigned.
-                Me.Controls(item("Objet")).Value = Conf_active(item("Objet")).Objet.Text
+                Me.Controls(item("Nom_Parametre")).Value = Conf_active(item("Nom_Parametre")).Objet.Text
             End If
         Next
         ' Set only after every row is loaded, so that filling the pickers and the threshold during

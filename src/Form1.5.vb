@@ -416,4 +416,11 @@ Partial Public Class Form1
     Private Sub Interface_Click_Menu(ByVal sender As Object, ByVal e As ErrorEventArgs)
 
     End Sub
+
+    ''' <summary>
+    ''' Menu Fenêtres / Automate : ouvre la fenêtre de l'automate.
+    ''' </summary>
+    Private Sub Automate_Click_Menu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
+        Automate.Show()
+    End Sub
 End Class
