@@ -61,7 +61,7 @@ Partial Class Auto_Config
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(64, 13)
         Me.Label3.TabIndex = 258
-        Me.Label3.Text = "Interface 1 :"
+        Me.Label3.Text = "Interface 3 :"
         '
         'Label5
         '
@@ -81,7 +81,7 @@ Partial Class Auto_Config
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(64, 13)
         Me.Label4.TabIndex = 256
-        Me.Label4.Text = "Interface 3 :"
+        Me.Label4.Text = "Interface 1 :"
         '
         'Quitter
         '

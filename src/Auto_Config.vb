@@ -54,7 +54,11 @@ Public Class Auto_Config
     Private Sub Enregistrer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enregistrer.Click
 
         For Each ligne As DataSet2.AutomateRow In Automate.DS_Automate.Automate
-
+            ' Le numéro de série choisi pour l'interface de la ligne passe par l'étiquette liée à
+            ' la ligne, comme les délais de l'automate.
+            If ligne.Type_Data = "Numéro de série" Then
+                Automate.Conf_active(ligne.Nom_Parametre).Objet.Text = Controls("interface" + ligne.Num_Interface).Text
+            End If
         Next
 
         ' la commande de l'update est ici une procédure stockée où l'environnement 
