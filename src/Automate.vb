@@ -155,9 +155,9 @@ Public Class Automate
                 Controls(Conf_active(ee.Key.ToString()).pc).DataBindings.Clear()
                 ' Both the _cmd label and the hidden checkbox follow the output given by
                 ' Objet.Text on the interface chosen by unite.
-                Controls(Conf_active(ee.Key.ToString()).pc).DataBindings.Add(New Binding("Visible", [Interface](Conf_active(ee.Key.ToString()).unite).T_SL_valeur_CAL_Boo(Conf_active(ee.Key.ToString()).Objet.Text), "checked"))
+                Controls(Conf_active(ee.Key.ToString()).pc).DataBindings.Add(New Binding("Visible", [Interface](Conf_active(ee.Key.ToString()).unite).T_SL_valeur_CAL_Boo(Conf_active(ee.Key.ToString()).Objet.Text), "Checked"))
                 Conf_active(ee.Key.ToString()).cmd_time_out.DataBindings.Clear()
-                Conf_active(ee.Key.ToString()).cmd_time_out.DataBindings.Add(New Binding("checked", [Interface](Conf_active(ee.Key.ToString()).unite).T_SL_valeur_CAL_Boo(Conf_active(ee.Key.ToString()).Objet.Text), "checked"))
+                Conf_active(ee.Key.ToString()).cmd_time_out.DataBindings.Add(New Binding("Checked", [Interface](Conf_active(ee.Key.ToString()).unite).T_SL_valeur_CAL_Boo(Conf_active(ee.Key.ToString()).Objet.Text), "Checked"))
             End If
         Next ee
         ' Sends every output to off once the bindings exist.
@@ -189,6 +189,7 @@ Public Class Automate
                 ' The interface form cannot be closed while this form uses it. Action_go_Click
                 ' enables it again.
                 [Interface](Numero_Ordre_Interface).Quitter.Enabled = False
+                Interface_démarrage(Numero_Ordre_Interface) = True
                 Return True
             End If
         Next
