@@ -471,8 +471,9 @@ Partial Public Class Form1
 
         'Charger le dataView_config pour le dataset importé ou généré
         DV_Config_Titre.Table = DS_F1.Config
-        ' RowFilter keeps only active rows, and the sort orders them by Id_Config.
-        DV_Config_Titre.RowFilter = "Activee='True'"
+        ' RowFilter keeps only the header row of each configuration (its Numero is empty), and the
+        ' sort orders them by Id_Config.
+        DV_Config_Titre.RowFilter = "Numero=''"
         DV_Config_Titre.Sort = "Id_Config ASC"
 
 

@@ -50,7 +50,7 @@ Public Class Form2
         NumericUpDown3.Minimum = 1
 
         Combo_Num_voie.DataSource = dataview10
-        Combo_Num_voie.DisplayMember = "Type_voie"
+        Combo_Num_voie.DisplayMember = "Numero"
         Combo_Num_voie.SelectedText = String.Empty
         Combo_Num_voie.Enabled = True
 
@@ -88,7 +88,7 @@ Public Class Form2
 
         ' Single quotes are doubled so a configuration name with an apostrophe cannot break the
         ' RowFilter expression.
-        Dim test As String = "Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "'"
+        Dim test As String = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(52) + "'"
 
         dataview10.RowFilter = test
 
@@ -106,21 +106,21 @@ Public Class Form2
         Val_C.DataBindings.Add(New Binding("Text", Form10.T_EA(voie_en_cours), "Text"))
 
         Libelle.Text = dataview10(voie_en_cours)("Libelle")
-        CheckBox_log.Checked = dataview10(voie_en_cours)("Surveillance")
-        CheckBox_Actif.Checked = dataview10(voie_en_cours)("Active")
+        CheckBox_log.Checked = dataview10(voie_en_cours)("Log")
+        CheckBox_Actif.Checked = dataview10(voie_en_cours)("Activee")
 
-        NumericUpDown1.Text = CStr(dataview10(voie_en_cours)("Decalage"))
+        NumericUpDown1.Text = CStr(dataview10(voie_en_cours)("Ecart"))
         NumericUpDown2.Text = CStr(dataview10(voie_en_cours)("Sensibilite"))
 
         ' Only the EA view sets dataview11.Table; afficher_EL and afficher_SL rely on it having
         ' been set here, which Form2_Load does first.
         dataview11.Table = dataset120.Tables("Capteur")
-        dataview11.Sort = "Capteur"
+        dataview11.Sort = "Id_Capteur"
         ' Each channel type lists only sensors of its own Type_capteur code: E_ANA here, L_NUM for
         ' EL and S_TOR for SY.
         dataview11.RowFilter = "Type_capteur = 'E_ANA'"
         Combo_capteur.DataSource = dataview11
-        Combo_capteur.DisplayMember = "Capteur"
+        Combo_capteur.DisplayMember = "Id_Capteur"
         ' Set after DataSource so that the saved sensor is the one selected.
         Combo_capteur.Text = CStr(dataview10(voie_en_cours)("Capteur"))
 
@@ -138,7 +138,7 @@ Public Class Form2
         nonf_texte.Show()
 
 
-        Dim test As String = "Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "'"
+        Dim test As String = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(77) + "'"
         dataview10.RowFilter = test
 
         voie_en_cours = CShort(Val(v))
@@ -160,17 +160,17 @@ Public Class Form2
             Diviseur.Visible = False
         End If
         Libelle.Text = dataview10(voie_en_cours)("Libelle")
-        CheckBox_log.Checked = dataview10(voie_en_cours)("Surveillance")
-        CheckBox_Actif.Checked = dataview10(voie_en_cours)("Active")
+        CheckBox_log.Checked = dataview10(voie_en_cours)("Log")
+        CheckBox_Actif.Checked = dataview10(voie_en_cours)("Activee")
 
-        Combo_nonf.Text = dataview10(voie_en_cours)("Type_capteur")
+        Combo_nonf.Text = dataview10(voie_en_cours)("NONF")
         NumericUpDown3.Text = Val(dataview10(voie_en_cours)("Diviseur"))
         If CheckBox_Actif.Checked Then NumericUpDown3.Enabled = True
 
-        dataview11.Sort = "Capteur"
+        dataview11.Sort = "Id_Capteur"
         dataview11.RowFilter = "Type_capteur = 'L_NUM'"
         Combo_capteur.DataSource = dataview11
-        Combo_capteur.DisplayMember = "Capteur"
+        Combo_capteur.DisplayMember = "Id_Capteur"
         Combo_capteur.Text = CStr(dataview10(voie_en_cours)("Capteur"))
     End Sub
 
@@ -184,7 +184,7 @@ Public Class Form2
         Etat_repos.Show()
         nonf_texte.Show()
 
-        Dim test As String = "Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "'"
+        Dim test As String = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(79) + "'"
         dataview10.RowFilter = test
 
         'Traduction du N°renseigné en valeur numérique
@@ -198,16 +198,16 @@ Public Class Form2
         Val_C.DataBindings.Add(New Binding("Text", Form10.T_SL_valeur_CAL(voie_en_cours), "Text"))
 
         Libelle.Text = dataview10(voie_en_cours)("Libelle")
-        CheckBox_log.Checked = dataview10(voie_en_cours)("Surveillance")
-        CheckBox_Actif.Checked = dataview10(voie_en_cours)("Active")
+        CheckBox_log.Checked = dataview10(voie_en_cours)("Log")
+        CheckBox_Actif.Checked = dataview10(voie_en_cours)("Activee")
 
-        Combo_nonf.Text = dataview10(voie_en_cours)("Type_capteur")
+        Combo_nonf.Text = dataview10(voie_en_cours)("NONF")
 
-        dataview11.Sort = "Capteur"
+        dataview11.Sort = "Id_Capteur"
         dataview11.RowFilter = "Type_capteur = 'S_TOR'"
 
         Combo_capteur.DataSource = dataview11
-        Combo_capteur.DisplayMember = "Capteur"
+        Combo_capteur.DisplayMember = "Id_Capteur"
         Combo_capteur.Text = dataview10(voie_en_cours)("Capteur")
 
     End Sub
@@ -236,15 +236,15 @@ Public Class Form2
     Private Sub Apply()
         ' Every column is written whatever the channel type, so values of hidden controls are
         ' stored too.
-        dataview10(voie_en_cours)("Surveillance") = CheckBox_log.Checked
-        dataview10(voie_en_cours)("Active") = CheckBox_Actif.Checked
+        dataview10(voie_en_cours)("Log") = CheckBox_log.Checked
+        dataview10(voie_en_cours)("Activee") = CheckBox_Actif.Checked
 
         dataview10(voie_en_cours)("Libelle") = Libelle.Text
-        dataview10(voie_en_cours)("Decalage") = NumericUpDown1.Text
+        dataview10(voie_en_cours)("Ecart") = NumericUpDown1.Text
         dataview10(voie_en_cours)("Sensibilite") = NumericUpDown2.Text
 
         dataview10(voie_en_cours)("Capteur") = Combo_capteur.Text
-        dataview10(voie_en_cours)("Type_capteur") = Combo_nonf.Text
+        dataview10(voie_en_cours)("NONF") = Combo_nonf.Text
         dataview10(voie_en_cours)("Diviseur") = NumericUpDown3.Text
         ' WriteXml writes the whole dataset, not just this row.
         dataset120.AcceptChanges()
@@ -334,19 +334,19 @@ Public Class Form2
         Select Case type_voie_choisi
             Case "EA"
                 Dim test As String
-                test = "Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "'"
+                test = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(52) + "'"
                 dataview10.RowFilter = test
                 afficher_EA(Combo_Num_voie.Text)
                 Type_voie.Text = msgboxLabel(1)
             Case "EL"
                 Dim test As String
-                test = "Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "'"
+                test = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(77) + "'"
                 dataview10.RowFilter = test
                 afficher_EL(Combo_Num_voie.Text)
                 Type_voie.Text = msgboxLabel(2)
             Case "SY"
                 Dim test As String
-                test = "Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "'"
+                test = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(79) + "'"
                 dataview10.RowFilter = test
                 afficher_SL(Combo_Num_voie.Text)
                 Type_voie.Text = msgboxLabel(3)
@@ -363,13 +363,13 @@ Public Class Form2
             If MsgBox(msgboxLabel(5), MsgBoxStyle.OkCancel, msgboxLabel(6)) = MsgBoxResult.Ok Then
                 Select Case type_voie_en_cours
                     Case "EA"
-                        afficher_EA(type_voie_en_cours)
+                        afficher_EA(CStr(voie_en_cours))
                         Form10.charge_config_EA()
                     Case "EL"
-                        afficher_EL(type_voie_en_cours)
+                        afficher_EL(CStr(voie_en_cours))
                         Form10.charge_config_EL()
                     Case "SY"
-                        afficher_SL(type_voie_en_cours)
+                        afficher_SL(CStr(voie_en_cours))
                         Form10.charge_config_SL()
                 End Select
             Else

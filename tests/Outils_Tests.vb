@@ -20,6 +20,8 @@ Public NotInheritable Class Ui
     Public Shared ReadOnly Reponses As New Queue(Of String)
     ''' <summary>Actions à mener sur une fenêtre modale du programme, par nom de type.</summary>
     Public Shared ReadOnly Dialogues As New Dictionary(Of String, Action(Of Form))
+    Private Shared ReadOnly Ouvertes As New Dictionary(Of Form, Date)
+    Private Shared ReadOnly Erreurs As New List(Of Exception)
 
     Public Shared Sub Effacer()
         Messages.Clear()
@@ -38,6 +40,8 @@ Public NotInheritable Class Ui
                               erreur = ex
                           End Try
                       End Sub, Nothing)
+        If erreur Is Nothing AndAlso Erreurs.Count > 0 Then erreur = Erreurs(0)
+        Erreurs.Clear()
         If erreur IsNot Nothing Then Throw New Exception(erreur.GetType().Name & ": " & erreur.Message & vbCrLf & erreur.StackTrace, erreur)
     End Sub
 
@@ -96,7 +100,21 @@ Public NotInheritable Class Ui
             ElseIf Dialogues.ContainsKey(nom) Then
                 Dim action As Action(Of Form) = Dialogues(nom)
                 Dialogues.Remove(nom)
-                action(f)
+                ' Lancée hors du Tick, pour que les boîtes que l'action ouvre soient fermées à leur tour.
+                Contexte.Post(Sub(etat)
+                                  Try
+                                      action(f)
+                                  Catch ex As Exception
+                                      Erreurs.Add(ex)
+                                  End Try
+                              End Sub, Nothing)
+            ElseIf Not Ouvertes.ContainsKey(f) Then
+                Ouvertes(f) = Now
+            ElseIf Now > Ouvertes(f).AddSeconds(10) Then
+                ' Une fenêtre modale que le test n'attendait pas : elle est fermée pour que les tests
+                ' ne restent pas bloqués, et nommée dans les messages.
+                Messages.Add("Fenêtre modale restée ouverte : " & nom)
+                f.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub
