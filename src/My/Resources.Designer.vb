@@ -137,5 +137,149 @@ Namespace My.Resources
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à Pave.
+        ''' </summary>
+        Friend ReadOnly Property ObjectPointIDCore() As String
+            Get
+                Return ResourceManager.GetString("ObjectPointIDCore", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à  .
+        ''' </summary>
+        Friend ReadOnly Property ObjectPointIDGlue() As String
+            Get
+                Return ResourceManager.GetString("ObjectPointIDGlue", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _.
+        ''' </summary>
+        Friend ReadOnly Property OutputIDGlue() As String
+            Get
+                Return ResourceManager.GetString("OutputIDGlue", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL.
+        ''' </summary>
+        Friend ReadOnly Property OutputIDCore() As String
+            Get
+                Return ResourceManager.GetString("OutputIDCore", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à Analogique.
+        ''' </summary>
+        Friend ReadOnly Property OutputOutputAnalogField() As String
+            Get
+                Return ResourceManager.GetString("OutputOutputAnalogField", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à Double.
+        ''' </summary>
+        Friend ReadOnly Property AnalogField() As String
+            Get
+                Return ResourceManager.GetString("AnalogField", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à Boolean.
+        ''' </summary>
+        Friend ReadOnly Property VFData() As String
+            Get
+                Return ResourceManager.GetString("VFData", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à  : .
+        ''' </summary>
+        Friend ReadOnly Property InterfaceT_vb_9() As String
+            Get
+                Return ResourceManager.GetString("InterfaceT_vb_9", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL0.
+        ''' </summary>
+        Friend ReadOnly Property InputIDCoreOutputIDCore() As String
+            Get
+                Return ResourceManager.GetString("InputIDCoreOutputIDCore", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL1.
+        ''' </summary>
+        Friend ReadOnly Property OutputIDCoreInputIDCore() As String
+            Get
+                Return ResourceManager.GetString("OutputIDCoreInputIDCore", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL2.
+        ''' </summary>
+        Friend ReadOnly Property OutputIDCoreOutputIDCore() As String
+            Get
+                Return ResourceManager.GetString("OutputIDCoreOutputIDCore", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL3.
+        ''' </summary>
+        Friend ReadOnly Property InputIDCoreInputIDCore() As String
+            Get
+                Return ResourceManager.GetString("InputIDCoreInputIDCore", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL4.
+        ''' </summary>
+        Friend ReadOnly Property OutputIDCoreOutputIDCore2() As String
+            Get
+                Return ResourceManager.GetString("OutputIDCoreOutputIDCore2", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL5.
+        ''' </summary>
+        Friend ReadOnly Property InputIDCoreString() As String
+            Get
+                Return ResourceManager.GetString("InputIDCoreString", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL6.
+        ''' </summary>
+        Friend ReadOnly Property InputIDCoreString2() As String
+            Get
+                Return ResourceManager.GetString("InputIDCoreString2", resourceCulture)
+            End Get
+        End Property
+
+        ''' <summary>
+        '''   Recherche une chaîne localisée semblable à _SL7.
+        ''' </summary>
+        Friend ReadOnly Property InputIDCoreString3() As String
+            Get
+                Return ResourceManager.GetString("InputIDCoreString3", resourceCulture)
+            End Get
+        End Property
     End Module
 End Namespace
