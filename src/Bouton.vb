@@ -23,26 +23,26 @@ Public Class Bouton
     Dim rm As System.Resources.ResourceManager = New System.Resources.ResourceManager("Acquisition.TRADUCTION", System.Reflection.Assembly.GetExecutingAssembly())
     Dim monCulture As System.Globalization.CultureInfo = New System.Globalization.CultureInfo("fr-FR")
     Dim monCultureUS As System.Globalization.CultureInfo = New System.Globalization.CultureInfo("en-US")
-    Dim monCultureCH As System.Globalization.CultureInfo = New System.Globalization.CultureInfo("zh-CH")
+    Dim monCultureCH As System.Globalization.CultureInfo = New System.Globalization.CultureInfo("zh-CN")
 
     Private Sub Bouton_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the instance created in the field initialiser; Load needs MdiParent to be set.
         Tableau_Objets = Me.MdiParent.FindForm
-        Dim ceculture As String = Info_Generale.Langue_uti
-            If CeCulture = "Anglais" Then System.Threading.Thread.CurrentThread.CurrentUICulture = monCultureUS
+        Dim ceculture As String = Form1.LangueInterface
+            If CeCulture = "English" Then System.Threading.Thread.CurrentThread.CurrentUICulture = monCultureUS
             If CeCulture = "Français" Then System.Threading.Thread.CurrentThread.CurrentUICulture = monCulture
             If CeCulture = "Chinois" Then System.Threading.Thread.CurrentThread.CurrentUICulture = monCultureCH
             ' Any other language value falls back to French.
-            If CeCulture <> "Anglais" And ceculture <> "Français" And CeCulture <> "Chinois" Then System.Threading.Thread.CurrentThread.CurrentUICulture = monCulture
+            If CeCulture <> "English" And ceculture <> "Français" And CeCulture <> "Chinois" Then System.Threading.Thread.CurrentThread.CurrentUICulture = monCulture
         ' Must run before Nom_Objet is built, since it replaces Str_Suffix_Central_Sortie_nom from
         ' the resources.
         Traduction()
 
         '=== position attribuée à una création automatique de sortie
         Sortie_Pos_X.Text = Me.Left + 39
-        Sortie_Pos_Y.Text = Me.Top + Tableau_Objets.Decalage_Haut + 26
+        Sortie_Pos_Y.Text = Me.Top + Tableau_Objets.Decalage_Y + 26
         '=== position attribuée à un démarrage par liste
-        Lib_Text.DataBindings.Add(New Binding("text", Button1, "text", True, DataSourceUpdateMode.OnPropertyChanged))
+        Lib_Text.DataBindings.Add(New Binding("Text", Button1, "Text", True, DataSourceUpdateMode.OnPropertyChanged))
         Nom_Objet.Text = Str_Suffix_Central_Sortie_nom & "" & chaine
 
         '---- creation sortie
@@ -56,16 +56,16 @@ Public Class Bouton
         Determine_Robinet_2.Type_Sortie = "Analogique"
         Determine_Robinet_2.Type_data = "Boolean"
         '---- ajout au tableau + prise en charge valeur initiale chaine
-        Tableau_Objets.Objects_Sorties.Add(Determine_Robinet_2.Id_Sortie, Determine_Robinet_2)
+        Tableau_Objets.Hashtable_Sorties_P.Add(Determine_Robinet_2.Id_Sortie, Determine_Robinet_2)
         '---- ajout dans le xml
-        Tableau_Objets.Dataset.Table_objet.Addobject_Objetdefinirsortie(Determine_Robinet_2.Id_Sortie, Str_Suffix_Central_Sortie_nom & "" & chaine & "_" & Text_Périod_evenement_27, "Boolean")
+        Tableau_Objets.DataSet51.Sorties.AddSortiesRow(Determine_Robinet_2.Id_Sortie, Str_Suffix_Central_Sortie_nom & "" & chaine & "_" & Text_Périod_evenement_27, "Boolean")
 
 
-        If Info_Generale.Case_A_Cocher_Agrandissement_form Then
+        If Tableau_Objets.Case_A_Cocher_Agrandissement_form Then
             For Each f As Control In Controls
                 ' Only direct child controls are enlarged, each by increm_agrandissement points.
                 Dim taille As Single = f.Font.SizeInPoints
-                taille += Info_Generale.increm_agrandissement
+                taille += Tableau_Objets.increm_agrandissement
                 f.Font = New Font(f.Font.Name, taille, f.Font.Style)
             Next
         End If
@@ -76,7 +76,7 @@ Public Class Bouton
         Me.Width = Ecran_petit_X
         Me.Height = Ecran_petit_Y
     End Sub
-    Private Sub Bouton_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseDown, Me.DoubleClick, Button1.MouseDown, TestToolStripMenuItem.Click, Nom_Objet.DoubleClick, Nom_Objet.MouseDown ' mini-maxi parent
+    Private Sub Bouton_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.DoubleClick, TestToolStripMenuItem.Click, Nom_Objet.DoubleClick ' mini-maxi parent
         ' Static, so it is kept between calls on this instance. Each handled event flips the panel
         ' between the expanded and compact sizes.
         Static x As Short = 0
@@ -104,17 +104,17 @@ Public Class Bouton
         ' Saves the whole dataset to XML on every move or mouse-up, but only in edit mode.
         If Tableau_Objets.mode_edition <> True Then Exit Sub
         ' ------ sortie 
-        Pos_X.Text = sender.Top.ToString
-        Pos_Y.Text = sender.Left.ToString
-        Info_Generale.Dataset.AcceptChanges()
-        Info_Generale.Dataset.WriteXml(Tableau_Objets.Dataset_XmlPath)
+        Pos_X.Text = sender.Left.ToString
+        Pos_Y.Text = sender.Top.ToString
+        Form1.DataSet41.AcceptChanges()
+        Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
     End Sub
     ''' <summary>
     ''' The whole XML file is rewritten on every mouse move and every label text change.
     ''' </summary>
     Private Sub Bouton_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseMove, Lib_Text.TextChanged ' on bouge la souris sur le contrôle
-        Info_Generale.Dataset.AcceptChanges()
-        Info_Generale.Dataset.WriteXml(Tableau_Objets.Dataset_XmlPath)
+        Form1.DataSet41.AcceptChanges()
+        Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
     End Sub
     Private Sub TestToolStripMenuItem1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T2ToolStripMenuItem.Click
         Dim valCnt As Integer = 1
@@ -125,22 +125,22 @@ Public Class Bouton
         Dim keycolumns(1) As String
         keycolumns(0) = Tableau_Objets.Name
         keycolumns(1) = Me.Name
-        ' Objets rows are keyed on (Form_panel, Name).
-        Dim row As DataRow = Info_Generale.Dataset.Objets.Rows.Find(keycolumns)
-        Dim newRow As DataRow = Info_Generale.Dataset.Objets.NewRow()
-        newRow("Form_panel") = row("Form_panel")   'Form_panel
-        newRow("Name") = "Bouton" & valCnt.ToString
-        newRow("Index ") = valCnt.ToString
-        newRow("Parent") = row("Parent")
+        ' Bouton rows are keyed on (Id_Tableau, Id_Element).
+        Dim row As DataRow = Form1.DataSet41.Bouton.Rows.Find(keycolumns)
+        Dim newRow As DataRow = Form1.DataSet41.Bouton.NewRow()
+        newRow("Id_Tableau") = row("Id_Tableau")   'Form_panel
+        newRow("Id_Element") = "Bouton" & valCnt.ToString
+        newRow("num_ordre") = valCnt.ToString
+        newRow("Bouton_Lib") = row("Bouton_Lib")
         ' The copy is placed 10 px right and down so it does not cover the original.
         newRow("Pos_X") = row("Pos_X") + 10
         newRow("Pos_Y") = row("Pos_Y") + 10
         newRow("Impulsion") = row("Impulsion")
         newRow("Duree_Impulsion") = row("Duree_Impulsion")
-        Info_Generale.Dataset.Objets.Rows.Add(newRow)
-        Info_Generale.Dataset.AcceptChanges()
+        Form1.DataSet41.Bouton.Rows.Add(newRow)
+        Form1.DataSet41.AcceptChanges()
         '----- ecriture xml ------
-        Info_Generale.Dataset.WriteXml(Tableau_Objets.Dataset_XmlPath)
+        Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
         ' Edit mode is off while the copy loads, so its location and value handlers do not rewrite
         ' the XML during creation. It is set back to True afterwards, whatever it was before.
         Tableau_Objets.mode_edition = False
@@ -151,28 +151,28 @@ Public Class Bouton
         ' Linked comments and wires are cleared first, while this control's entries still exist.
         ' Close comes last.
         REMOVE_SORTIE()
-        Tableau_Objets.Objects_Sorties.Remove(Me.Name & "_Impulsion")
+        Tableau_Objets.Hashtable_Sorties_P.Remove(Me.Name & "_Sortie")
         Tableau_Objets.Objects_Bouton.Remove(Me.Name)
         '------- supression data xml ---------
-        Tableau_Objets.Dataset.Table_objet.Rows.Find(Me.Name & "_Impulsion").Delete()
-        Info_Generale.Dataset.Objets.FindByForm_panelName(Tableau_Objets.Name, Me.Name).Delete()
-        Info_Generale.Dataset.AcceptChanges()
+        Tableau_Objets.DataSet51.Sorties.Rows.Find(Me.Name & "_Sortie").Delete()
+        Form1.DataSet41.Bouton.FindById_TableauId_Element(Tableau_Objets.Name, Me.Name).Delete()
+        Form1.DataSet41.AcceptChanges()
         '----- ecriture xml ------
-        Info_Generale.Dataset.WriteXml(Tableau_Objets.Dataset_XmlPath)
+        Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
         Tableau_Objets.Refresh()
         Me.Close()
     End Sub
     Private Sub REMOVE_SORTIE() '--- supprime sortie automatique 
         mode_Selection = True
         Dim older As New SortedList(Of String, System.Windows.Forms.Label)
-        For Each kpv As KeyValuePair(Of String, Tableau.structure_Shape_Com) In Tableau_Objets.Objects_ALL_Commentaire
+        For Each kpv As KeyValuePair(Of String, Tableau.structure_Liaisons) In Tableau_Objets.Hashtable_Liaisons_P
             Dim objectglobalbouton = kpv.Value
-            If objectglobalbouton.Nom_Objet = Me.Name & "_Impulsion" Then
+            If objectglobalbouton.Id_Sortie = Me.Name & "_Sortie" Then
                 objectglobalbouton = kpv.Value
-                Dim CurrentControl As Label = objectglobalbouton.Form_Central_Com.Controls(kpv.Value.Id_Com & "_Pos_Y")
-                ' Labels are gathered by Id_Event. SortedList.Add throws if two matches share the
-                ' same Id_Event.
-                older.Add(kpv.Value.Id_Event, CurrentControl)
+                Dim CurrentControl As Label = objectglobalbouton.La_Form_Entree.Controls(kpv.Value.Id_Entree & "_txt")
+                ' Labels are gathered by Nom_Objet_Sortie. SortedList.Add throws if two matches
+                ' share the same Nom_Objet_Sortie.
+                older.Add(kpv.Value.Nom_Objet_Sortie, CurrentControl)
             End If
         Next kpv
 
@@ -182,9 +182,9 @@ Public Class Bouton
         Next
 
         '------- suppression enregistrement data - xml ------------------
-        Info_Generale.Dataset.AcceptChanges()
+        Form1.DataSet41.AcceptChanges()
         '----- ecriture xml ------
-        Info_Generale.Dataset.WriteXml(Tableau_Objets.Dataset_XmlPath)
+        Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
         '------ suppression des lignes -----
 Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Ligne) In Tableau_Objets.Objects_ALL_Lignes
             Dim objectglobalbouton = kpv.Value
@@ -239,9 +239,9 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
     Private Sub Duree_Impulsion_set_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Duree_Impulsion_set.ValueChanged 'duree impulsion
         If Tableau_Objets.mode_edition <> True Then Exit Sub
         Duree_Impulsion.Text = sender.Value.ToString
-        Info_Generale.Dataset.AcceptChanges()
+        Form1.DataSet41.AcceptChanges()
         '----- ecriture xml ------
-        Info_Generale.Dataset.WriteXml(Tableau_Objets.Dataset_XmlPath)
+        Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
 
     End Sub
     Private Sub Impulsion_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Impulsion.CheckedChanged 'impulsion
@@ -255,20 +255,26 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
         End If
     End Sub
     Private Sub Button1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseDown
-        ' Ctrl+left drag without Shift starts a drag carrying "<Name>_Impulsion". Ctrl+Shift is
-        ' left to the removal handler.
+        ' Ctrl+left drag without Shift starts a drag carrying "<Name>_Sortie". Ctrl+Shift is left
+        ' to the removal handler.
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If My.Computer.Keyboard.CtrlKeyDown = False Then Exit Sub
         If My.Computer.Keyboard.ShiftKeyDown = True Then Exit Sub
-        Button1.DoDragDrop(Me.Name.ToString & "_Impulsion", DragDropEffects.Copy Or DragDropEffects.Move)
+        Button1.DoDragDrop(Me.Name.ToString & "_Sortie", DragDropEffects.Copy Or DragDropEffects.Move)
     End Sub
-    Private Sub Bouton_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.Click ' RESORE ARRANGEMENT 
+    Private Sub Bouton_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseClick ' RESORE ARRANGEMENT 
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If My.Computer.Keyboard.CtrlKeyDown = False Then Exit Sub
         If My.Computer.Keyboard.ShiftKeyDown = False Then Exit Sub
         REMOVE_SORTIE()
     End Sub
     '----- déplacement controle ---
+    Private Sub Pos_Depart(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseDown, Nom_Objet.MouseDown 'bouge le controle départ
+        If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
+        restore = Me.PointToScreen(New Point(e.X, e.Y))
+        offset = Me.Location
+        mode_MouseMove = True
+    End Sub
     Private Sub Sub_Pos(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseUp, Nom_Objet.MouseUp 'bouge le controle stop
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If mode_MouseMove = False Then Exit Sub
@@ -300,11 +306,11 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
     End Sub
     '----sous rputine importante
     Public Sub tracefil() Handles Me.Nouvelle_Pos_Sortie
-        ' Wire anchor is 39 px right of the form's left edge and Decalage_Haut + 26 below its top.
-        ' Example: Left 100, Top 50, Decalage_Haut 30 gives (139, 106). Keep this in step with the
+        ' Wire anchor is 39 px right of the form's left edge and Decalage_Y + 26 below its top.
+        ' Example: Left 100, Top 50, Decalage_Y 30 gives (139, 106). Keep this in step with the
         ' same formula in Bouton_Load.
         Sortie_Pos_X.Text = Me.Left + 39
-        Sortie_Pos_Y.Text = Me.Top + Tableau_Objets.Decalage_Haut + 26   ' position vertical du controle dans sa forme
+        Sortie_Pos_Y.Text = Me.Top + Tableau_Objets.Decalage_Y + 26   ' position vertical du controle dans sa forme
         ' ---- pour toutes les lignes reliées à la sortie du controle
         For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Ligne) In Tableau_Objets.Objects_ALL_Lignes
             Dim boutnregle = kpv.Value

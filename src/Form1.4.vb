@@ -598,4 +598,12 @@ Partial Public Class Form1
         Next
         Return resultat
     End Function
+
+    ''' <summary>
+    ''' Ouvre le tableau de bord avec sa disposition enregistrée.
+    ''' </summary>
+    Private Sub ToolStripMenuItemModifierPavé_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemModifierPavé.Click
+        Tableau.Show()
+        Tableau.Activate()
+    End Sub
 End Class

@@ -2,12 +2,12 @@ Partial Public Class InterfaceT
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds and places every control on this panel. It runs from the form's Load event, so the
-    ''' control fields are filled only once the form loads. The debugger steps over this method
-    ''' rather than into it.
+    ''' Builds and places the controls of another panel that shares this class's name. Nothing calls
+    ''' it, so this panel keeps the controls of its own InitializeComponent. The debugger steps over this
+    ''' method rather than into it.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub bud() Handles MyBase.Load
+    Private Sub bud()
         ' Components placed in this container are disposed together with it.
         Me.components = New System.ComponentModel.Container()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -1470,5 +1470,110 @@ Partial Public Class InterfaceT
         Me.PerformLayout()
 
     End Sub
+
+    ' Contrôles de l'autre panneau que construit bud.
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents LineShape8 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape7 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape6 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape5 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape4 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape19 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape11 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape17 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape18 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RevealFileInExplorerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _ChannelBaud As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents SettleTimer As System.Windows.Forms.Timer
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents _controlPort As System.Windows.Forms.ComboBox
+    Friend WithEvents label21 As System.Windows.Forms.ComboBox
+    Friend WithEvents _P As System.Windows.Forms.CheckBox
+    Friend WithEvents label59 As System.Windows.Forms.Label
+    Friend WithEvents label60 As System.Windows.Forms.Label
+    Friend WithEvents shape1 As System.Windows.Forms.CheckBox
+    Friend WithEvents label20 As System.Windows.Forms.CheckBox
+    Friend WithEvents CustomDataLabel As System.Windows.Forms.Label
+    Friend WithEvents ddA1 As System.Windows.Forms.Label
+    Friend WithEvents ddA2 As System.Windows.Forms.Label
+    Friend WithEvents ddAll As System.Windows.Forms.Label
+    Friend WithEvents PMTlabel As System.Windows.Forms.Label
+    Friend WithEvents PMT2label As System.Windows.Forms.Label
+    Friend WithEvents DAP1CB As System.Windows.Forms.Label
+    Friend WithEvents DAP2CB As System.Windows.Forms.Label
+    Friend WithEvents mzd As System.Windows.Forms.Label
+    Friend WithEvents DBS As System.Windows.Forms.Label
+    Friend WithEvents LLB1AP As System.Windows.Forms.Label
+    Friend WithEvents LLB1BP As System.Windows.Forms.Label
+    Friend WithEvents DAP3Label As System.Windows.Forms.Label
+    Friend WithEvents APT2Label As System.Windows.Forms.Label
+    Friend WithEvents APTLabel As System.Windows.Forms.Label
+    Friend WithEvents comboGalvoYAttach As System.Windows.Forms.ComboBox
+    Friend WithEvents DBScomboatt2 As System.Windows.Forms.ComboBox
+    Friend WithEvents LLB1AcomboApdG As System.Windows.Forms.ComboBox
+    Friend WithEvents LLB1AcomboApdS As System.Windows.Forms.ComboBox
+    Friend WithEvents comboLLB1Ato As System.Windows.Forms.ComboBox
+    Friend WithEvents LLB1BcomboApdS As System.Windows.Forms.ComboBox
+    Friend WithEvents EditableLiteraDAP2 As System.Windows.Forms.CheckBox
+    Friend WithEvents LiteralDAP1 As System.Windows.Forms.CheckBox
+    Friend WithEvents LiteralDAI5 As System.Windows.Forms.CheckBox
+    Friend WithEvents LiteralDAI4 As System.Windows.Forms.CheckBox
+    Friend WithEvents LiteralDAI3 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboboxDAO5 As System.Windows.Forms.CheckBox
+    Friend WithEvents labelunit7 As System.Windows.Forms.Label
+    Friend WithEvents labelunit6 As System.Windows.Forms.Label
+    Friend WithEvents labelunit5 As System.Windows.Forms.Label
+    Friend WithEvents labelunit4 As System.Windows.Forms.Label
+    Friend WithEvents labelunit3 As System.Windows.Forms.Label
+    Friend WithEvents labelunit2 As System.Windows.Forms.Label
+    Friend WithEvents labelunit1 As System.Windows.Forms.Label
+    Friend WithEvents labelunit0 As System.Windows.Forms.Label
+    Friend WithEvents D7LPcheck As System.Windows.Forms.CheckBox
+    Friend WithEvents D6LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents D5LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents D4LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboboxDO4 As System.Windows.Forms.CheckBox
+    Friend WithEvents D3LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents D2LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents D1LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents labelunit15 As System.Windows.Forms.Label
+    Friend WithEvents labelunit14 As System.Windows.Forms.Label
+    Friend WithEvents labelunit13 As System.Windows.Forms.Label
+    Friend WithEvents labelunit12 As System.Windows.Forms.Label
+    Friend WithEvents labelunit11 As System.Windows.Forms.Label
+    Friend WithEvents labelunit10 As System.Windows.Forms.Label
+    Friend WithEvents labelunit9 As System.Windows.Forms.Label
+    Friend WithEvents labelunit8 As System.Windows.Forms.Label
+    Friend WithEvents DAI8CB As System.Windows.Forms.Label
+    Friend WithEvents DAI9CB As System.Windows.Forms.Label
+    Friend WithEvents DAO10CB As System.Windows.Forms.Label
+    Friend WithEvents DAO11CB As System.Windows.Forms.Label
+    Friend WithEvents DAO8LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DAO7LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DAO6LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DAI5LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DAI3LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DAI4LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DAO4LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DAO3LPCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents dds0 As System.Windows.Forms.Label
+    Friend WithEvents odd7 As System.Windows.Forms.Label
+    Friend WithEvents _odd10 As System.Windows.Forms.Label
+    Friend WithEvents odd6 As System.Windows.Forms.Label
+    Friend WithEvents odd5 As System.Windows.Forms.Label
+    Friend WithEvents odd4 As System.Windows.Forms.Label
+    Friend WithEvents odd3 As System.Windows.Forms.Label
+    Friend WithEvents odd2 As System.Windows.Forms.Label
+    Friend WithEvents labelunit17 As System.Windows.Forms.Label
+    Friend WithEvents labelunit16 As System.Windows.Forms.Label
+    Friend WithEvents labelunit18 As System.Windows.Forms.Label
+    Friend WithEvents labelunit19 As System.Windows.Forms.Label
+    Friend WithEvents Heading As System.Windows.Forms.Label
 
 End Class

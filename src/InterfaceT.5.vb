@@ -29,15 +29,15 @@ Partial Public Class InterfaceT
     Private Sub InterfaceT_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The parent form holds the shared output, link and wire tables used throughout this form.
         objCAO = MdiParent.FindForm
-        Dim valeur As String = General_P.configuration_Generale.Language
-        If valeur = "en" Then
-            Thread.CurrentThread.CurrentUICulture = cultInfo_en
-        ElseIf valeur = "fr" Then
-            Thread.CurrentThread.CurrentUICulture = cultInfo
+        Dim valeur As String = Form1.LangueInterface
+        If valeur = "English" Then
+            Thread.CurrentThread.CurrentUICulture = Culture_B
+        ElseIf valeur = "Français" Then
+            Thread.CurrentThread.CurrentUICulture = Culture_A
         ElseIf valeur = "de" Then
-            Thread.CurrentThread.CurrentUICulture = cultInfo_de
+            Thread.CurrentThread.CurrentUICulture = Culture_C
         Else
-            Thread.CurrentThread.CurrentUICulture = cultInfo
+            Thread.CurrentThread.CurrentUICulture = Culture_A
         End If
         Traduction()
 
@@ -102,7 +102,7 @@ Partial Public Class InterfaceT
             ' The output id here is the same string the closing code rebuilds to find and delete
             ' this row. Both places must use the same format. The index i ties terminal number i
             ' to input i.
-            objCAO.DataSet51.Tableau_Liaisons.AddTableau_LiaisonsRow(new_Line_I.Id_Sortie, Type_Objet & My.Resources.ObjectPointIDGlue & Obj & My.Resources.InterfaceT_vb_9 & id_Inputs & i.ToString, My.Resources.AnalogField)
+            objCAO.DataSet51.Sorties.AddSortiesRow(new_Line_I.Id_Sortie, Type_Objet & My.Resources.ObjectPointIDGlue & Obj & My.Resources.InterfaceT_vb_9 & id_Inputs & i.ToString, My.Resources.AnalogField)
 
             i = i + 1
         Next
@@ -134,7 +134,7 @@ Partial Public Class InterfaceT
             new_Line_E.Type_data = My.Resources.AnalogField
             objCAO.Hashtable_Sorties_P.Add(new_Line_E.Id_Sortie, new_Line_E)
 
-            objCAO.DataSet51.Tableau_Liaisons.AddTableau_LiaisonsRow(new_Line_E.Id_Sortie, Type_Objet & My.Resources.ObjectPointIDGlue & Obj & My.Resources.InterfaceT_vb_9 & id_Outputs & i.ToString, My.Resources.AnalogField)
+            objCAO.DataSet51.Sorties.AddSortiesRow(new_Line_E.Id_Sortie, Type_Objet & My.Resources.ObjectPointIDGlue & Obj & My.Resources.InterfaceT_vb_9 & id_Outputs & i.ToString, My.Resources.AnalogField)
 
             i = i + 1
         Next
@@ -189,20 +189,20 @@ Partial Public Class InterfaceT
             new_Line_cc.Type_data = My.Resources.VFData
             objCAO.Hashtable_Sorties_P.Add(new_Line_cc.Id_Sortie, new_Line_cc)
 
-            objCAO.DataSet51.Tableau_Liaisons.AddTableau_LiaisonsRow(new_Line_cc.Id_Sortie, Type_Objet & My.Resources.ObjectPointIDGlue & Obj & My.Resources.InterfaceT_vb_9 & id_Spare & i.ToString, My.Resources.VFData)
+            objCAO.DataSet51.Sorties.AddSortiesRow(new_Line_cc.Id_Sortie, Type_Objet & My.Resources.ObjectPointIDGlue & Obj & My.Resources.InterfaceT_vb_9 & id_Spare & i.ToString, My.Resources.VFData)
 
             i = i + 1
         Next
 
         ' This runs after every dynamic label has been added, so those labels are enlarged by
         ' PictureIncrease points too.
-        If General_P.configuration_Generale.HighContrast Then
+        If objCAO.Case_A_Cocher_Agrandissement_form Then
 
             For Each Objet As Control In Me.Controls
 
                 Dim SizeF As Single
                 SizeF = Objet.Font.SizeInPoints
-                SizeF = SizeF + General_P.configuration_Generale.PictureIncrease
+                SizeF = SizeF + objCAO.increm_agrandissement
                 Dim ft As New Font(Objet.Font.Name, SizeF, Objet.Font.Style)
                 Objet.Font = ft
 
@@ -211,10 +211,7 @@ Partial Public Class InterfaceT
         End If
 
     End Sub
-    ''' <summary>
-    ''' This also runs on every mouse down, resetting the size to Taille_X_P by Taille_Y_P.
-    ''' </summary>
-    Private Sub InterfaceT_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown, Me.MouseDown
+    Private Sub InterfaceT_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
 
         Me.Width = Taille_X_P
         Me.Height = Taille_Y_P
@@ -233,26 +230,8 @@ Partial Public Class InterfaceT
             AddHandler Me.Controls(valtext + "_txt").TextChanged, AddressOf Analog_txt_TextChanged
         Next
 
-        For Each valtext In text_End_Inputs
-
-            AddHandler Me.Controls(valtext + "_cosse").MouseDown, AddressOf Ea0_Cosse_MouseDown_1
-            AddHandler Me.Controls(valtext + "_cosse").Click, AddressOf Ea0_Cosse_Click_1
-        Next
-
-        For Each valtext In text_End_Outputs
-
-            AddHandler Me.Controls(valtext + "_cosse").MouseDown, AddressOf Ea0_Cosse_MouseDown_1
-            AddHandler Me.Controls(valtext + "_cosse").Click, AddressOf Ea0_cosse_Click_2
-        Next
-
-        For Each valtext In text_Spare
-
-            AddHandler Me.Controls(valtext + "_cosse").MouseDown, AddressOf Ea0_Cosse_MouseDown_1
-            AddHandler Me.Controls(valtext + "_cosse").Click, AddressOf ET0_cosse_Click_Spare
-        Next
-
         If Analog_Subject_Out_P.Text <> String.Empty Then
-            Nouvelle_SL(Analog_Subject_Out_P.Text)
+            ZZNouvelle_SL(Analog_Subject_Out_P.Text)
             Timer_P.Interval = 1
             Timer_P.Start()
 
@@ -261,25 +240,37 @@ Partial Public Class InterfaceT
 
     Private Sub InterfaceT_MouseMove(sender As Object, e As System.EventArgs) Handles Me.MouseUp, Me.LocationChanged
 
-        ' While Iteration_P is False (during duplication), moves are neither recorded nor saved.
-        If objCAO.Iteration_P = False Then
+        ' While mode_edition is False (during loading or duplication), moves are neither recorded nor
+        ' saved.
+        If objCAO.mode_edition = False Then
             Exit Sub
         End If
-        Analog_Current_X_P.Text = sender.Left.ToString
-        Analog_Current_Y_P.Text = sender.Top.ToString
+        Pos_X.Text = sender.Left.ToString
+        Pos_Y.Text = sender.Top.ToString
 
         ' AcceptChanges makes rows marked by Delete() actually go away, so the written XML matches
         ' what is on screen.
-        General_P.configuration_Generale.DataSet.AcceptChanges()
-        General_P.configuration_Generale.DataSet.WriteXml(objCAO.Fichier_Acquisition)
+        Form1.DataSet41.AcceptChanges()
+        Form1.DataSet41.WriteXml(objCAO.Dataset_XmlPath)
 
+    End Sub
+
+    ''' <summary>
+    ''' Le texte de l'étiquette d'un emplacement est la sortie qui lui est liée : quand il change, le
+    ''' tableau retrace le fil de l'emplacement, et la disposition est enregistrée hors chargement.
+    ''' </summary>
+    Private Sub Analog_txt_TextChanged(sender As Object, e As System.EventArgs)
+        objCAO.chargement_Liaison(Name & My.Resources.OutputIDGlue & Mid(sender.Name, 1, 3))
+        If objCAO.mode_edition = False Then Exit Sub
+        Form1.DataSet41.AcceptChanges()
+        Form1.DataSet41.WriteXml(objCAO.Dataset_XmlPath)
     End Sub
 
     Public Sub ZZNouvelle_SL(ByVal val As String)
         Obj_SL.Text = val
     End Sub
 
-    Private Sub InterfaceT_MouseDown(sender As Object, e As System.EventArgs) Handles Me.MouseMove
+    Private Sub InterfaceT_MouseDown(sender As Object, e As System.EventArgs) Handles T2ToolStripMenuItem.Click
 
         ' This picks the lowest free suffix, not the highest plus one. For example, with prefix1
         ' and prefix3 taken, the copy gets 2.
@@ -297,29 +288,29 @@ Partial Public Class InterfaceT
 
         ' The key is (parent form name, this form name) in that order. The row must exist: Find
         ' returns Nothing otherwise, and copying ItemArray then fails.
-        Dim dRow As DataRow = General_P.configuration_Generale.DataSet.Tableau_Interface.Rows.Find(value)
-        Dim drNewRow As DataRow = General_P.configuration_Generale.DataSet.Tableau_Interface.NewRow()
+        Dim dRow As DataRow = Form1.DataSet41.Interf.Rows.Find(value)
+        Dim drNewRow As DataRow = Form1.DataSet41.Interf.NewRow()
         ' All columns are copied, then the key, UID and position are overridden. The copy sits 10
         ' pixels right and down, e.g. X 120 becomes 130.
         drNewRow.ItemArray = dRow.ItemArray
-        drNewRow("Obj") = My.Resources.ObjectPointIDCore.ToString & Itère.ToString
-        drNewRow("Analog_Current_UID_P") = Itère.ToString
-        drNewRow("Analog_Current_X_P") = dRow("Analog_Current_X_P") + 10
-        drNewRow("Analog_Current_Y_P") = dRow("Analog_Current_Y_P") + 10
+        drNewRow("Id_Element") = My.Resources.ObjectPointIDCore.ToString & Itère.ToString
+        drNewRow("num_ordre") = Itère.ToString
+        drNewRow("Pos_X") = dRow("Pos_X") + 10
+        drNewRow("Pos_Y") = dRow("Pos_Y") + 10
 
-        General_P.configuration_Generale.DataSet.Tableau_Interface.Rows.Add(drNewRow)
-        General_P.configuration_Generale.DataSet.AcceptChanges()
+        Form1.DataSet41.Interf.Rows.Add(drNewRow)
+        Form1.DataSet41.AcceptChanges()
 
-        General_P.configuration_Generale.DataSet.WriteXml(objCAO.Fichier_Acquisition)
+        Form1.DataSet41.WriteXml(objCAO.Dataset_XmlPath)
 
-        ' Iteration_P is switched off while the copy loads so that its LocationChanged handler
+        ' mode_edition is switched off while the copy loads so that its LocationChanged handler
         ' does not save the file halfway through. It is switched back on before the links are
         ' reloaded.
-        objCAO.Iteration_P = False
+        objCAO.mode_edition = False
 
         objCAO.chargement_Interface(My.Resources.ObjectPointIDCore.ToString & Itère.ToString)
 
-        objCAO.Iteration_P = True
+        objCAO.mode_edition = True
 
         ' Links are reloaded for each of the eight fixed suffixes under the new object name.
         objCAO.chargement_Liaison(My.Resources.ObjectPointIDCore.ToString & Itère.ToString & My.Resources.InputIDCoreOutputIDCore)
@@ -333,11 +324,14 @@ Partial Public Class InterfaceT
 
     End Sub
 
-    Private Sub InterfaceT_Closing(sender As Object, e As System.EventArgs)
+    Private Sub InterfaceT_Closing(sender As Object, e As System.EventArgs) Handles Me.FormClosing, T3ToolStripMenuItem.Click
 
+        ' Seul le menu Supprimer retire le pavé et ses lignes enregistrées. Le Close() de la fin
+        ' revient ici une fois le pavé retiré; fermer le tableau ou le programme le garde.
+        If is_Deleting Or sender IsNot T3ToolStripMenuItem Then Exit Sub
         is_Deleting = True
 
-        General_P.configuration_Generale.DataSet.Tableau_Interface.FindByTableauObj(objCAO.Name, Me.Name).Delete()
+        Form1.DataSet41.Interf.FindById_TableauId_Element(objCAO.Name, Me.Name).Delete()
 
         objCAO.Hashtable_Objet_Form_P.Remove(Me.Name)
 
@@ -345,7 +339,7 @@ Partial Public Class InterfaceT
 
         For Each Valeur As String In text_End_Outputs
             objCAO.Hashtable_Sorties_P.Remove(Me.Name & My.Resources.OutputIDGlue & Valeur)
-            objCAO.DataSet51.Tableau_Liaisons.FindById_Sortie(Me.Name & My.Resources.OutputIDGlue & Valeur).Delete()
+            objCAO.DataSet51.Sorties.FindById_Sortie(Me.Name & My.Resources.OutputIDGlue & Valeur).Delete()
             For Each KeyValue As KeyValuePair(Of String, Tableau.structure_Liaisons) In objCAO.Hashtable_Liaisons_P
                 ' Links whose input is on this same form are skipped, since that form is being
                 ' removed anyway.
@@ -361,7 +355,7 @@ Partial Public Class InterfaceT
         For Each Valeur As String In text_Spare
 
             objCAO.Hashtable_Sorties_P.Remove(Me.Name & My.Resources.OutputIDGlue & Valeur)
-            objCAO.DataSet51.Tableau_Liaisons.FindById_Sortie(Me.Name & My.Resources.OutputIDGlue & Valeur).Delete()
+            objCAO.DataSet51.Sorties.FindById_Sortie(Me.Name & My.Resources.OutputIDGlue & Valeur).Delete()
 
             For Each KeyValue As KeyValuePair(Of String, Tableau.structure_Liaisons) In objCAO.Hashtable_Liaisons_P
                 If KeyValue.Value.Id_Sortie = Me.Name & My.Resources.OutputIDGlue & Valeur And KeyValue.Value.Nom_Form_Entree <> Me.Name Then
@@ -374,7 +368,7 @@ Partial Public Class InterfaceT
         For Each Valeur As String In text_End_Inputs
 
             objCAO.Hashtable_Sorties_P.Remove(Me.Name & My.Resources.OutputIDGlue & Valeur)
-            objCAO.DataSet51.Tableau_Liaisons.FindById_Sortie(Me.Name & My.Resources.OutputIDGlue & Valeur).Delete()
+            objCAO.DataSet51.Sorties.FindById_Sortie(Me.Name & My.Resources.OutputIDGlue & Valeur).Delete()
 
             For Each KeyValue As KeyValuePair(Of String, Tableau.structure_Liaisons) In objCAO.Hashtable_Liaisons_P
                 If KeyValue.Value.Id_Sortie = Me.Name & My.Resources.OutputIDGlue & Valeur And KeyValue.Value.Nom_Form_Entree <> Me.Name Then
@@ -399,8 +393,8 @@ Partial Public Class InterfaceT
 
         ' This commits the Delete() calls above on the interface row and the link rows before the
         ' file is rewritten.
-        General_P.configuration_Generale.DataSet.AcceptChanges()
-        General_P.configuration_Generale.DataSet.WriteXml(objCAO.Fichier_Acquisition)
+        Form1.DataSet41.AcceptChanges()
+        Form1.DataSet41.WriteXml(objCAO.Dataset_XmlPath)
 
         objCAO.Refresh()
         Me.Close()
@@ -417,14 +411,14 @@ Partial Public Class InterfaceT
     ''' </summary>
     Private Sub Ea0_Cosse_MouseDown_1(ByVal id_sortie As String, ByVal Valeur As String)
 
-        If objCAO.Hashtable_Fils_P.IndexOfKey(id_sortie & My.Resources.OutputIDGlue & Valeur) > -1 Then
-            objCAO.Hashtable_Fils_P(id_sortie & My.Resources.OutputIDGlue & Valeur).line6.Dispose()
-            objCAO.Hashtable_Fils_P(id_sortie & My.Resources.OutputIDGlue & Valeur).line7.Dispose()
-            objCAO.Hashtable_Fils_P(id_sortie & My.Resources.OutputIDGlue & Valeur).line8.Dispose()
-            objCAO.Hashtable_Fils_P(id_sortie & My.Resources.OutputIDGlue & Valeur).line9.Dispose()
-            objCAO.Hashtable_Fils_P(id_sortie & My.Resources.OutputIDGlue & Valeur).shp_O.Dispose()
+        If objCAO.Objects_ALL_Lignes.IndexOfKey(id_sortie & My.Resources.OutputIDGlue & Valeur) > -1 Then
+            objCAO.Objects_ALL_Lignes(id_sortie & My.Resources.OutputIDGlue & Valeur).Ligne_dep.Dispose()
+            objCAO.Objects_ALL_Lignes(id_sortie & My.Resources.OutputIDGlue & Valeur).Ligne_fil_1.Dispose()
+            objCAO.Objects_ALL_Lignes(id_sortie & My.Resources.OutputIDGlue & Valeur).Ligne_fil_2.Dispose()
+            objCAO.Objects_ALL_Lignes(id_sortie & My.Resources.OutputIDGlue & Valeur).Ligne_fil_3.Dispose()
+            objCAO.Objects_ALL_Lignes(id_sortie & My.Resources.OutputIDGlue & Valeur).Ligne_fil_com.Dispose()
 
-            objCAO.Hashtable_Fils_P.Remove(id_sortie & My.Resources.OutputIDGlue & Valeur)
+            objCAO.Objects_ALL_Lignes.Remove(id_sortie & My.Resources.OutputIDGlue & Valeur)
         End If
     End Sub
 

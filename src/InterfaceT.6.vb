@@ -13,23 +13,45 @@ Partial Class InterfaceT
     Dim btu() As String
     Dim btv As Tableau
     Dim btw As Boolean
+
+    ' Noms et textes employés plus bas. Ceux dont un travail du pavé a besoin sont pris des noms du
+    ' programme : les contrôles d'un emplacement (SL0, SL0_set, SL0_txt), la colonne du numéro de
+    ' série des cartes, les colonnes de la table des sorties, la liaison des identifiants de sortie
+    ' et le type de donnée logique. Les autres ne sont pas connus et restent vides.
+    Private ReadOnly bAK As String = NameOf(SL0).Substring(0, 2)
+    Private ReadOnly cbo As String = NameOf(SL0_set).Substring(NameOf(SL0).Length)
+    Private ReadOnly cbl As String = NameOf(SL0_txt).Substring(NameOf(SL0).Length)
+    Private ReadOnly cbm As String = My.Resources.OutputIDGlue
+    Private ReadOnly cbn As String = NameOf(Dataset1.CarteRow.Num_serie)
+    Private ReadOnly cbp As String = NameOf(DataSet5.SortiesRow.Id_Sortie_Aff)
+    Private ReadOnly cbq As String = NameOf(DataSet5.SortiesRow.Id_Sortie)
+    Private ReadOnly bAP As String = My.Resources.VFData
+    Private ReadOnly cma As String = NameOf(Label.Text)
+    Private ReadOnly cmb As String = NameOf(Label.BackColor)
+    Private ReadOnly cmc As String = NameOf(CheckBox.Checked)
+    Private ReadOnly bAL As String = String.Empty
+    Private ReadOnly cbw As String = String.Empty
+    Private ReadOnly cbx As String = String.Empty
+    Private ReadOnly cby As String = String.Empty
+    Private ReadOnly cbz As String = String.Empty
+
     Private Sub Effacer_Ligne(ByVal ligne As String)
 
-        ' btk stays True until the end so that Combo_SelectedValueChanged ignores the changes made
+        ' Etat_A stays True until the end so that Combo_SelectedValueChanged ignores the changes made
         ' here.
-        btk = True
+        Etat_A = True
 
         Dim dMsgDispTBoxLastRow As SortedList(Of String, Label)
         dMsgDispTBoxLastRow = New SortedList(Of String, Label)
 
-        For Each element As KeyValuePair(Of String, Tableau.ca) In btv.bzv
+        For Each element As KeyValuePair(Of String, Tableau.structure_Liaisons) In objCAO.Hashtable_Liaisons_P
 
-            If element.Value.ccd = Name & ligne Then
+            If element.Value.Id_Sortie = Name & ligne Then
                 Dim etiquette As Label
-                etiquette = CType(element.Value.cbz.Controls.Item(element.Value.ccb & cbl), Label)
+                etiquette = CType(element.Value.La_Form_Entree.Controls.Item(element.Value.Id_Entree & cbl), Label)
                 ' Labels are gathered first and cleared afterwards. A duplicate cbx key would make
                 ' Add throw.
-                dMsgDispTBoxLastRow.Add(element.Value.cbx, etiquette)
+                dMsgDispTBoxLastRow.Add(element.Value.Nom_Objet_Sortie, etiquette)
             End If
 
         Next
@@ -38,53 +60,53 @@ Partial Class InterfaceT
             paire.Value.Text = String.Empty
         Next
 
-        My.Forms.gi.DS_Tableau.AcceptChanges()
-        My.Forms.gi.DS_Tableau.WriteXml(btv.byu)
+        My.Forms.Form1.DataSet41.AcceptChanges()
+        My.Forms.Form1.DataSet41.WriteXml(objCAO.Dataset_XmlPath)
 
 Repeat:
 
-        For Each trace As KeyValuePair(Of String, Tableau.cb) In btv.bzh
+        For Each trace As KeyValuePair(Of String, Tableau.structure_shape_Ligne) In objCAO.Objects_ALL_Lignes
 
-            If trace.Value.cch = Name Then
-                If trace.Value.cci = ligne Then
+            If trace.Value.Nom_cont = Name Then
+                If trace.Value.Id_Event = ligne Then
                     ' Removing from bzh inside its own For Each invalidates the enumerator, so
                     ' after each removal the scan restarts from the top. It ends only when no
                     ' trace of this panel and row is left.
-                    btv.bzh(trace.Value.cce & cbm & trace.Value.ccf & cbm & trace.Value.cch & cbm & trace.Value.cci).cck.Dispose()
-                    btv.bzh(trace.Value.cce & cbm & trace.Value.ccf & cbm & trace.Value.cch & cbm & trace.Value.cci).ccl.Dispose()
-                    btv.bzh(trace.Value.cce & cbm & trace.Value.ccf & cbm & trace.Value.cch & cbm & trace.Value.cci).ccm.Dispose()
-                    btv.bzh(trace.Value.cce & cbm & trace.Value.ccf & cbm & trace.Value.cch & cbm & trace.Value.cci).ccn.Dispose()
-                    btv.bzh(trace.Value.cce & cbm & trace.Value.ccf & cbm & trace.Value.cch & cbm & trace.Value.cci).cco.Dispose()
-                    btv.bzh.Remove(trace.Value.cce & cbm & trace.Value.ccf & cbm & trace.Value.cch & cbm & trace.Value.cci)
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_dep.Dispose()
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_fil_1.Dispose()
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_fil_2.Dispose()
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_fil_3.Dispose()
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_fil_com.Dispose()
+                    objCAO.Objects_ALL_Lignes.Remove(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event)
                     GoTo Repeat
                 End If
             End If
 
         Next
 
-        btv.Refresh()
+        objCAO.Refresh()
 
-        btk = False
+        Etat_A = False
 
     End Sub
-    Private Sub InterfaceT_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
+    Private Sub InterfaceT_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick, ShapeContainer1.DoubleClick, TestToolStripMenuItem.Click
         Static bub As Short = 0
 
-        ' btl is the expanded state. Expanding fills the card list, with a blank first entry, and
+        ' Etat_B is the expanded state. Expanding fills the card list, with a blank first entry, and
         ' binds the eight slot combos; collapsing unbinds them.
-        If btl = False Then
+        If Etat_B = False Then
 
-            btl = True
+            Etat_B = True
 
-            btk = True
+            Etat_A = True
 
-            CmbCarte.Enabled = True
+            num_serie_liste.Enabled = True
 
-            CmbCarte.Items.Clear()
-            CmbCarte.Items.Add(String.Empty)
+            num_serie_liste.Items.Clear()
+            num_serie_liste.Items.Add(String.Empty)
 
-            For Each ligne As System.Data.DataRow In My.Forms.gi.DS_F1.Carte.Rows
-                CmbCarte.Items.Add(ligne.Item(cbn))
+            For Each ligne As System.Data.DataRow In My.Forms.Form1.DS_F1.Carte.Rows
+                num_serie_liste.Items.Add(ligne.Item(cbn))
             Next
 
             Dim index As Integer
@@ -93,29 +115,29 @@ Repeat:
                 Dim combo As ComboBox = CType(Controls.Item(bAK & index.ToString() & cbo), System.Windows.Forms.ComboBox)
                 ' Each combo gets its own BindingSource. Combos sharing one source would share one
                 ' current position, so choosing in one slot would move all eight.
-                btm(index) = New BindingSource
-                btm(index).DataSource = btv.bzx
-                combo.DataSource = btm(index)
+                Sources_Liaison(index) = New BindingSource
+                Sources_Liaison(index).DataSource = objCAO.DataSet51.Sorties
+                combo.DataSource = Sources_Liaison(index)
                 combo.DisplayMember = cbp
                 combo.ValueMember = cbq
-                btm(index).RaiseListChangedEvents = False
+                Sources_Liaison(index).RaiseListChangedEvents = False
                 combo.SelectedValue = Controls.Item(bAK & index.ToString() & cbl).Text
             Next
 
-            btk = False
+            Etat_A = False
 
-            Width = bsz
-            Height = bta
+            Width = Taille_X_G
+            Height = Taille_Y_G
             Focus()
 
         Else
 
-            btl = False
+            Etat_B = False
 
             Width = Taille_X_P
             Height = Taille_Y_P
 
-            CmbCarte.Enabled = False
+            num_serie_liste.Enabled = False
 
             Dim index As Integer
             index = 0
@@ -124,12 +146,12 @@ Repeat:
                 combo.DataSource = Nothing
             Next
 
-            btv.Refresh()
+            objCAO.Refresh()
 
         End If
 
     End Sub
-    Private Sub Label_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles EA0_txt.MouseDown, EA1_txt.MouseDown, EA2_txt.MouseDown, EA3_txt.MouseDown, EA4_txt.MouseDown, EA5_txt.MouseDown, EA6_txt.MouseDown, EA7_txt.MouseDown, ET0_txt.MouseDown, ET1_txt.MouseDown, ET2_txt.MouseDown, ET3_txt.MouseDown, ET4_txt.MouseDown, ET5_txt.MouseDown, ET6_txt.MouseDown, ET7_txt.MouseDown, EL0_txt.MouseDown, EL1_txt.MouseDown, EL2_txt.MouseDown, EL3_txt.MouseDown, EL4_txt.MouseDown, EL5_txt.MouseDown, EL6_txt.MouseDown, EL7_txt.MouseDown
 
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
 
@@ -143,45 +165,56 @@ Repeat:
         sender.DoDragDrop(Name.ToString() & cbm & sender.Name.ToString.Substring(0, 3), DragDropEffects.Copy Or DragDropEffects.Move)
 
     End Sub
-    Private Sub InterfaceT_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    ''' <summary>
+    ''' Un appui gauche sur le fond du pavé commence un déplacement : la position du curseur et celle
+    ''' du pavé sont notées, les mouvements qui suivent portent le pavé.
+    ''' </summary>
+    Private Sub InterfaceT_Debut_Deplacement(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, ShapeContainer1.MouseDown
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
-        If Not btn Then Exit Sub
 
-        bsx = Nothing
-        bsy = Nothing
+        Position_Souris = PointToScreen(New Point(e.X, e.Y))
+        Position_Forme = Location
+        Etat_C = True
+    End Sub
+    Private Sub InterfaceT_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp, ShapeContainer1.MouseUp
+        If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
+        If Not Etat_C Then Exit Sub
+
+        Position_Souris = Nothing
+        Position_Forme = Nothing
         tracefil()
 
-        btn = False
+        Etat_C = False
     End Sub
-    Private Sub InterfaceT_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub InterfaceT_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, ShapeContainer1.MouseMove
 
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
 
-        If Not btn Then Exit Sub
+        If Not Etat_C Then Exit Sub
 
         Dim pointEcran As Point = PointToScreen(New Point(e.X, e.Y))
 
         ' New position is the form's start location plus how far the cursor moved. Example: start
         ' (100,50), press point (300,200), cursor now (310,205) gives (110,55).
-        Dim posX As Long = bsy.X + pointEcran.X - bsx.X
-        Dim posY As Long = bsy.Y + pointEcran.Y - bsx.Y
+        Dim posX As Long = Position_Forme.X + pointEcran.X - Position_Souris.X
+        Dim posY As Long = Position_Forme.Y + pointEcran.Y - Position_Souris.Y
 
-        ' Within btv.bys of the left or top edge the form snaps to it; holding Alt turns snapping
-        ' off.
+        ' Within objCAO.Valeur_magnetique of the left or top edge the form snaps to it; holding Alt
+        ' turns snapping off.
         If Not My.Computer.Keyboard.AltKeyDown Then
-            If Math.Abs(posX) < btv.bys Then posX = 0
-            If Math.Abs(posY) < btv.bys Then posY = 0
+            If Math.Abs(posX) < objCAO.Valeur_magnetique Then posX = 0
+            If Math.Abs(posY) < objCAO.Valeur_magnetique Then posY = 0
         End If
         ' Keeps the form from passing the right and bottom edges of the primary screen's working
         ' area.
-        If posX + btv.bys > Screen.PrimaryScreen.WorkingArea.Width - Width Then posX = Screen.PrimaryScreen.WorkingArea.Width - Width
-        If posY + btv.bys > Screen.PrimaryScreen.WorkingArea.Height - Height Then posY = Screen.PrimaryScreen.WorkingArea.Height - Height
+        If posX + objCAO.Valeur_magnetique > Screen.PrimaryScreen.WorkingArea.Width - Width Then posX = Screen.PrimaryScreen.WorkingArea.Width - Width
+        If posY + objCAO.Valeur_magnetique > Screen.PrimaryScreen.WorkingArea.Height - Height Then posY = Screen.PrimaryScreen.WorkingArea.Height - Height
 
         Left = posX
         Top = posY
 
     End Sub
-    Private Sub Label_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SL0_txt.MouseClick, SL1_txt.MouseClick, SL2_txt.MouseClick, SL3_txt.MouseClick, SL4_txt.MouseClick, SL5_txt.MouseClick, SL6_txt.MouseClick, SL7_txt.MouseClick
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
 
         If Not My.Computer.Keyboard.CtrlKeyDown Then Exit Sub
@@ -204,70 +237,79 @@ Repeat:
         Effacer_Ligne(cbm & Mid(sender.Name.ToString(), 1, 3))
 
     End Sub
-    Private Sub Label_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub Label_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles SL0_txt.DragEnter, SL1_txt.DragEnter, SL2_txt.DragEnter, SL3_txt.DragEnter, SL4_txt.DragEnter, SL5_txt.DragEnter, SL6_txt.DragEnter, SL7_txt.DragEnter
         If e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
         End If
     End Sub
-    Private Sub Label_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub Label_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles SL0_txt.DragDrop, SL1_txt.DragDrop, SL2_txt.DragDrop, SL3_txt.DragDrop, SL4_txt.DragDrop, SL5_txt.DragDrop, SL6_txt.DragDrop, SL7_txt.DragDrop
         Dim prefixe As String = Mid(sender.Name.ToString(), 1, 3)
 
-        If btv.Liste_Variables.IndexOfKey(e.Data.GetData(DataFormats.Text & String.Empty)) > -1 Then
+        If objCAO.Hashtable_Sorties_P.IndexOfKey(e.Data.GetData(DataFormats.Text & String.Empty)) > -1 Then
             ' Only variables whose Type_data equals bAP may fill a slot.
-            If btv.Liste_Variables.Item(e.Data.GetData(DataFormats.Text)).Type_data <> bAP Then
-                MsgBox(btu(1))
+            If objCAO.Hashtable_Sorties_P.Item(e.Data.GetData(DataFormats.Text)).Type_data <> bAP Then
+                MsgBox(Tableau_Textes(1))
             Else
                 Controls.Item(prefixe.ToString & cbl).Text = e.Data.GetData(DataFormats.Text).ToString
             End If
         Else
-            MsgBox(btu(2) & cbw)
+            MsgBox(Tableau_Textes(2) & cbw)
             MsgBox(sender.Name + cbx + e.Data.GetData(DataFormats.Text))
         End If
     End Sub
-    Private Sub Carte_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Carte_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles num_serie_liste.SelectedIndexChanged
 
-        If Not btv.byv Then Exit Sub
+        If Not objCAO.mode_edition Then Exit Sub
 
-        ' Once a non-empty card is chosen, the timer polls the start-up every 300 ms; an empty
-        ' choice resets the status and unchecks the switch. The layout is saved in both cases.
+        ' Once a non-empty card is chosen, the timer polls the start-up after 300 ms, then every
+        ' 500 ms; an empty choice resets the status and unchecks the switch. The layout is saved in
+        ' both cases.
         buf()
-        If CmbCarte.Text <> String.Empty Then
+        If num_serie_liste.Text <> String.Empty Then
 
-            bue(CmbCarte.Text)
+            bue(num_serie_liste.Text)
 
-            My.Forms.gq.chargement_Interface(CmbCarte.Text)
+            objCAO.chargement_Interface(num_serie_liste.Text)
 
-            ButtonMarche_Arret.Interval = 300
-            ButtonMarche_Arret.Start()
+            Sequenceur.Interval = 300
+            Sequenceur.Start()
 
         Else
-            LblStatutG.Text = btu(4)
-            LblStatutG.ForeColor = Color.White
-            LblStatutG.BackColor = Color.Transparent
-            ChkBoxMarcheArret.Checked = False
+            Status_Inter.Text = Tableau_Textes(4)
+            Status_Inter.ForeColor = Color.White
+            Status_Inter.BackColor = Color.Transparent
+            Interface_connectee.Checked = False
         End If
 
-        My.Forms.gi.DS_Tableau.AcceptChanges()
-        My.Forms.gi.DS_Tableau.WriteXml(btv.byu)
+        My.Forms.Form1.DataSet41.AcceptChanges()
+        My.Forms.Form1.DataSet41.WriteXml(objCAO.Dataset_XmlPath)
 
     End Sub
-    Private Sub Verifier_Demarrage()
-        If démarrée(CmbCarte.Text) Then
+    ''' <summary>
+    ''' Lâche la fenêtre de la carte choisie avant : le statut et la case ne la suivent plus.
+    ''' </summary>
+    Private Sub buf()
+        Status_Inter.DataBindings.Clear()
+        Interface_connectee.DataBindings.Clear()
+        form_interface1 = Nothing
+    End Sub
+    Private Sub Verifier_Demarrage() Handles Sequenceur.Tick
+        If démarrée(num_serie_liste.Text) Then
             ' The timer stops once the window is found. Otherwise it polls again every 500 ms.
             form_interface1.nbre_ouverture_automate = form_interface1.nbre_ouverture_automate + 1
-            ' btw is set only when bue launched the window, so ouvert_par_automate marks windows
+            ' Etat_D is set only when bue launched the window, so ouvert_par_automate marks windows
             ' opened from this panel.
-            If btw Then
+            If Etat_D Then
                 form_interface1.ouvert_par_automate = True
-                btw = False
+                Etat_D = False
             End If
-            ButtonMarche_Arret.Stop()
+            Sequenceur.Stop()
             MdiParent.Focus()
         Else
-            ButtonMarche_Arret.Interval = 500
-            ButtonMarche_Arret.Start()
+            Sequenceur.Interval = 500
+            Sequenceur.Start()
         End If
     End Sub
     Friend Sub bue(ByVal e As String)
@@ -275,50 +317,50 @@ Repeat:
             ' The window is launched only for a card present in the card table that has a value in
             ' cbn; otherwise the timer stops.
             If liste_carte(e) Then
-                If Not My.Forms.gi.DS_F1.Carte.zn(e).IsNull(cbn) Then
-                    Dim ligne As DataRow = My.Forms.gi.DS_F1.Carte.zn(e)
-                    My.Forms.gi.bao(ligne.Item(cbn), EventArgs.Empty)
-                    btw = True
+                If Not My.Forms.Form1.DS_F1.Carte.FindByNum_serie(e).IsNull(cbn) Then
+                    Dim ligne As DataRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(e)
+                    My.Forms.Form1.Disconnect(ligne.Item(cbn), EventArgs.Empty)
+                    Etat_D = True
                 Else
-                    MsgBox(btu(2) & cby)
-                    ButtonMarche_Arret.Stop()
+                    MsgBox(Tableau_Textes(2) & cby)
+                    Sequenceur.Stop()
                 End If
             Else
-                ButtonMarche_Arret.Stop()
-                LblStatutG.Text = btu(3)
-                LblStatutG.BackColor = Color.Red
+                Sequenceur.Stop()
+                Status_Inter.Text = Tableau_Textes(3)
+                Status_Inter.BackColor = Color.Red
             End If
         End If
     End Sub
     Public Function démarrée(ByVal num_de_serie As String) As Boolean
 
-        For Each formulaire As System.Windows.Forms.Form In My.Forms.gi.Liste_Interfaces.GetValueList
+        For Each formulaire As System.Windows.Forms.Form In My.Forms.Form1.LesFenetres.GetValueList
             ' Matches either the exact serial or the trimmed text after the first cbz in the
             ' window's cma property. Mid is 1-based and IndexOf is 0-based, so "+ 2" starts just
             ' past the separator: with the separator at index 1, Mid starts at character 3. If cbz
             ' is absent, IndexOf is -1 and the whole text is compared.
-            If num_de_serie = CallByName(My.Forms.gi.Liste_Interfaces(formulaire.Name).num_de_serie, cma, CallType.Get) Or _
-            (Trim(num_de_serie) = Trim(Mid(CStr(CallByName(My.Forms.gi.Liste_Interfaces(formulaire.Name), cma, CallType.Get)), 2 + CallByName(My.Forms.gi.Liste_Interfaces(formulaire.Name), cma, CallType.Get).ToString.IndexOf(cbz)))) Then
-                form_interface1 = CType(My.Forms.gi.Liste_Interfaces(formulaire.Name), Interface1)
-                My.Forms.gi.Liste_Interfaces(formulaire.Name).Status_ouv = True
+            If num_de_serie = CallByName(My.Forms.Form1.LesFenetres(formulaire.Name).Aff_Num_serie, cma, CallType.Get) Or _
+            (Trim(num_de_serie) = Trim(Mid(CStr(CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), cma, CallType.Get)), 2 + CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), cma, CallType.Get).ToString.IndexOf(cbz)))) Then
+                form_interface1 = CType(My.Forms.Form1.LesFenetres(formulaire.Name), Interface1)
+                form_interface1.automate = True
                 form_interface1.Quitter.Enabled = False
-                form_interface1.Close_interf.Enabled = False
-                form_interface1.Loading_Set.Enabled = False
-                form_interface1.Save_IDinter.Enabled = False
-                form_interface1.ParamètresInterfaceExplorerToolStripMenuItem.Enabled = False
-                form_interface1.TargetsTemperatureProfilesToolStripMenuItem.Enabled = False
-                form_interface1.UnlockWriteProtectionOnDiskToolStripMenuItem.Enabled = False
-                form_interface1.ToolStripMenuItem1.Enabled = False
-                form_interface1.MesurerVariationTempératureToolStripMenuItem.Enabled = False
+                form_interface1.New_Configuration.Enabled = False
+                form_interface1.ChargerToolStripMenuItem.Enabled = False
+                form_interface1.Config_bouton.Enabled = False
+                form_interface1.ConfigToolStripMenuItem.Enabled = False
+                form_interface1.CréerToolStripMenuItem.Enabled = False
+                form_interface1.SupprimerToolStripMenuItem.Enabled = False
+                form_interface1.ModiferToolStripMenuItem.Enabled = False
+                form_interface1.Config_Carte.Enabled = False
                 ' Bindings are cleared before adding, because binding the same property twice
                 ' throws. DataSourceUpdateMode.Never keeps the link one-way, from the interface
                 ' window to this panel.
-                LblStatutG.DataBindings.Clear()
-                LblStatutG.DataBindings.Add(New Binding(cma, form_interface1.TxtStatut, cma, True, DataSourceUpdateMode.Never))
-                LblStatutG.DataBindings.Add(New Binding(cmb, form_interface1.TxtStatut, cmb, True, DataSourceUpdateMode.Never))
-                ChkBoxMarcheArret.DataBindings.Clear()
-                LblNomInterf.Text = form_interface1.Name
-                ChkBoxMarcheArret.DataBindings.Add(New Binding(cmc, form_interface1.mention_marche_arret, cmc, True, DataSourceUpdateMode.Never))
+                Status_Inter.DataBindings.Clear()
+                Status_Inter.DataBindings.Add(New Binding(cma, form_interface1.TxtStatut, cma, True, DataSourceUpdateMode.Never))
+                Status_Inter.DataBindings.Add(New Binding(cmb, form_interface1.TxtStatut, cmb, True, DataSourceUpdateMode.Never))
+                Interface_connectee.DataBindings.Clear()
+                Nom_Interface1.Text = form_interface1.Name
+                Interface_connectee.DataBindings.Add(New Binding(cmc, form_interface1.interface1_connectee, cmc, True, DataSourceUpdateMode.Never))
                 Return True
             End If
         Next
@@ -328,7 +370,7 @@ Repeat:
     End Function
     Public Function liste_carte(ByVal num_de_serie As String) As Boolean
 
-        For Each DR As Dataset1.CarteRow In My.Forms.gi.DS_F1.Carte
+        For Each DR As Dataset1.CarteRow In My.Forms.Form1.DS_F1.Carte
             If num_de_serie = DR.Item(cbn) Then
                 Return True
             End If
@@ -340,10 +382,10 @@ Repeat:
 
     Private Sub Combo_SelectedValueChanged(ByVal sender As System.Windows.Forms.ComboBox, ByVal e As System.EventArgs)
 
-        If Not btv.byv Then Exit Sub
-        If btk Then Exit Sub
+        If Not objCAO.mode_edition Then Exit Sub
+        If Etat_A Then Exit Sub
 
-        ' Slot text is copied only on a real user choice: not while btk is set and not when the
+        ' Slot text is copied only on a real user choice: not while Etat_A is set and not when the
         ' selection is empty.
         If sender.SelectedValue Is Nothing Then Exit Sub
 
@@ -353,13 +395,13 @@ Repeat:
     Private Sub Combo_DropDown(ByVal sender As System.Windows.Forms.ComboBox, ByVal e As System.EventArgs)
         Dim source As BindingSource
 
-        btk = True
+        Etat_A = True
 
         ' The combo is rebound on every drop-down, and its selection is restored from the paired
         ' label.
         With sender
             source = New BindingSource
-            source.DataSource = btv.bzx
+            source.DataSource = objCAO.DataSet51.Sorties
             .DataSource = source
             .DisplayMember = cbp
             .ValueMember = cbq
@@ -368,7 +410,7 @@ Repeat:
             .SelectedValue = Controls.Item(.Name & bAL).Text
         End With
 
-        btk = False
+        Etat_A = False
 
         Ajuster_Largeur(sender)
 
@@ -387,6 +429,6 @@ Repeat:
 
         ' Widest column-1 text, rounded, times gi.azs. Example: 120.4 px gives 120 × azs. An empty
         ' list gives 0.
-        combo.DropDownWidth = CInt(CInt(Val(largeurMax)) * My.Forms.gi.azs)
+        combo.DropDownWidth = CInt(CInt(Val(largeurMax)) * My.Forms.Form1.Echelle)
     End Sub
 End Class

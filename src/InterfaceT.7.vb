@@ -51,8 +51,8 @@ Partial Public Class InterfaceT
     Private Bouton_Traduction As String
 
     ''' <summary>
-    ''' Traduction fills every element, so its length sets how many "BoutonN" keys are read,
-    ''' starting at "Bouton0".
+    ''' These are the texts that InterfaceT.vb names Tableau_Textes. Traduction fills every element
+    ''' of that array, so its length sets how many "BoutonN" keys are read, starting at "Bouton0".
     ''' </summary>
     Private PDIA_Traduction As String()
 
@@ -66,7 +66,7 @@ Partial Public Class InterfaceT
     Private Sub BoutonA_Click(ByVal sender As Object, ByVal e As EventArgs) ''''' dispositif
 
         ' Clicks are ignored until the table reports that it has loaded.
-        If CBool(Me.boutonTableau.Etat_Chargement_Table) = False Then
+        If CBool(objCAO.mode_edition) = False Then
             Exit Sub
         End If
 
@@ -76,17 +76,16 @@ Partial Public Class InterfaceT
 
         End If
 
-        ' The first three characters name the checkbox and its "_Select" and "_LabelLaboratoire"
-        ' controls.
+        ' The first three characters name the checkbox and its "_Select" and "_txt" controls.
         Dim _ID_Valeur_Controle As String = Mid(sender.ID.ToString, 1, 3)
 
-        CType(Me.Controls(_ID_Valeur_Controle.ToString & "_Select"), ComboBox).SelectedValue = Me.Controls(_ID_Valeur_Controle.ToString & "_LabelLaboratoire").Text
+        CType(Me.Controls(_ID_Valeur_Controle.ToString & "_Select"), ComboBox).SelectedValue = Me.Controls(_ID_Valeur_Controle.ToString & "_txt").Text
 
         ' The whole table is written to the acquisition file on every assignment, replacing its
         ' contents.
-        Table_Memoire.Table_lExport_Pour_Laboratoire_Partielle.AcceptChanges()
+        Form1.DataSet41.AcceptChanges()
 
-        Table_Memoire.Table_lExport_Pour_Laboratoire_Partielle.WriteXml(Me.boutonTableau.Fichier_Acquisition)
+        Form1.DataSet41.WriteXml(objCAO.Dataset_XmlPath)
 
         ' This digit is also the third character of the prefix above, and it must be a digit
         ' because it is used as an array index.
@@ -99,36 +98,36 @@ Partial Public Class InterfaceT
 
         _Suppression_Carre.Checked = False
 
-        Dim _Suppression_Liason As Tableau.clsLien = Me.boutonTableau.Collection_Liaison_Utilisateur(Me.Name.ToString & "_" & _ID_Valeur_Controle)
+        Dim _Suppression_Liason As Tableau.structure_Liaisons = objCAO.Hashtable_Liaisons_P(Me.Name.ToString & "_" & _ID_Valeur_Controle)
 
-        _Suppression_Liason.Liason_Condition_1 = Me.Controls(_ID_Valeur_Controle & "_LabelLaboratoire").Text
+        _Suppression_Liason.Id_Sortie = Me.Controls(_ID_Valeur_Controle & "_txt").Text
 
-        Me.boutonTableau.Collection_Liaison_Utilisateur(Me.Name.ToString & "_" & _ID_Valeur_Controle) = _Suppression_Liason
+        objCAO.Hashtable_Liaisons_P(Me.Name.ToString & "_" & _ID_Valeur_Controle) = _Suppression_Liason
 
         ''''' *** La condition
 
-        If Me.boutonTableau.List_Composant_Utilisateur.IndexOfKey(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)) > -1 Then
+        If objCAO.Objects_ALL_Lignes.IndexOfKey(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)) > -1 Then
 
             ' The five wire shapes are disposed before the entry is removed, because nothing here
             ' references them afterwards.
-            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne1.Dispose()
+            objCAO.Objects_ALL_Lignes(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne_dep.Dispose()
 
-            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne2.Dispose()
+            objCAO.Objects_ALL_Lignes(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne_fil_1.Dispose()
 
-            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne3.Dispose()
+            objCAO.Objects_ALL_Lignes(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne_fil_2.Dispose()
 
-            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne4.Dispose()
+            objCAO.Objects_ALL_Lignes(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne_fil_3.Dispose()
 
-            Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne5.Dispose()
+            objCAO.Objects_ALL_Lignes(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton)).Ligne_fil_com.Dispose()
 
-            Me.boutonTableau.List_Composant_Utilisateur.Remove(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton))
+            objCAO.Objects_ALL_Lignes.Remove(Me.Name & "_" & _ID_Valeur_Controle.ToString & "_" & Me.boutonA_Dispositif(_Position_Bouton))
 
-            boutonTableau.Refresh()
+            objCAO.Refresh()
 
         End If
 
         ' Redraws the link for this checkbox from the updated condition.
-        boutonTableau.Chargement_Liaison(Me.Name.ToString & "_" & _ID_Valeur_Controle.ToString)
+        objCAO.Chargement_Liaison(Me.Name.ToString & "_" & _ID_Valeur_Controle.ToString)
 
         ' This must come last, because the lookup above uses the previously chosen device to build
         ' the old key.
@@ -136,31 +135,30 @@ Partial Public Class InterfaceT
 
     End Sub
 
-    Private Sub BTA_N_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BTA_N_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SL0.CheckedChanged, SL1.CheckedChanged, SL2.CheckedChanged, SL3.CheckedChanged, SL4.CheckedChanged, SL5.CheckedChanged, SL6.CheckedChanged, SL7.CheckedChanged
 
-        ' Outputs do nothing unless activation is on.
-        If Me.CheckActivation.Checked = False Then
+        ' Outputs do nothing unless the board's window is connected.
+        If Me.Interface_connectee.Checked = False Then
 
             Exit Sub
 
         End If
 
-        ' SL_Action runs only when the button state and the matching checkbox differ. For an ID
-        ' whose characters from the third one are "12", this uses "Check12" and output 12. Val
-        ' returns 0 for non-numeric text.
-        If sender.Check = True And Not (CType(Me.Controls("Check" & Mid(sender.ID, 3)), CheckBox).Checked) Or sender.Check = False And CType(Me.Controls("Check" & Mid(sender.ID, 3)), CheckBox).Checked Then
+        ' SL_Action runs only when the slot's checkbox and the board output differ. For the slot
+        ' "SL3" this compares with output 3 of the board and switches it.
+        If sender.Checked = True And Not (form_interface1.la1018.outputs(Mid(sender.Name, 3))) Or sender.Checked = False And form_interface1.la1018.outputs(Mid(sender.Name, 3)) Then
 
-            form_interface1.SL_Action(Val(Mid(sender.ID, 3)))
+            form_interface1.SL_Action(Val(Mid(sender.Name, 3)))
 
         End If
 
-        If sender.Check Then
+        If sender.Checked Then
 
-            Me.Controls(sender.ID.ToString & "_Label").BackColor = BTA_N_Couleur
+            Me.Controls(sender.Name.ToString & "_txt").BackColor = Couleur_Cosse1
 
         Else
 
-            Me.Controls(sender.ID.ToString & "_Label").BackColor = BTA_V_Couleur
+            Me.Controls(sender.Name.ToString & "_txt").BackColor = Couleur_Lib1
 
         End If
 
@@ -174,11 +172,11 @@ Partial Public Class InterfaceT
 
         If sender.Check Then
 
-            Me.Controls(sender.ID.ToString & "_Label").BackColor = GOX_Couleur
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = Couleur_Cosse2
 
         Else
 
-            Me.Controls(sender.ID.ToString & "_Label").BackColor = PDA_Couleur
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = Couleur_Lib2
 
         End If
 
@@ -188,11 +186,11 @@ Partial Public Class InterfaceT
 
         If sender.Check Then
 
-            Me.Controls(sender.ID.ToString & "_Label").BackColor = GOX_Couleur
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = Couleur_Cosse2
 
         Else
 
-            Me.Controls(sender.ID.ToString & "_Label").BackColor = PDA_Couleur
+            Me.Controls(sender.ID.ToString & "_Label").BackColor = Couleur_Lib2
 
         End If
 
@@ -210,25 +208,13 @@ Partial Public Class InterfaceT
 
         Dim _Compteur As Integer = 0
 
-        For Each _Nom As String In BoutonA_IDLabel
+        For Each _Nom As String In text_Analogs_Output
 
             ' Terminals are 29 px apart. With Left=100, the third entry (_Compteur=2) gets x =
             ' 100+15+58 = 173.
-            Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 15 + (_Compteur * 29)
+            Me.Controls(_Nom.ToString & "_cosse").Text = Me.Left + 15 + (_Compteur * 29)
 
-            Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + Me.boutonTableau.AjustementHaut + 2
-
-            _Compteur += 1
-
-        Next
-
-        _Compteur = 0
-
-        For Each _Nom As String In boutonB_Dispositif
-
-            Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 15 + (_Compteur * 29)
-
-            Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + Me.boutonTableau.AjustementHaut + 99
+            Me.Controls(_Nom.ToString & "_cossetop").Text = Me.Top + objCAO.Decalage_Y + 2
 
             _Compteur += 1
 
@@ -236,12 +222,24 @@ Partial Public Class InterfaceT
 
         _Compteur = 0
 
-        For Each _Nom As String In boutonC_Dispositif
+        For Each _Nom As String In text_End_Inputs
+
+            Me.Controls(_Nom.ToString & "_cosse").Text = Me.Left + 15 + (_Compteur * 29)
+
+            Me.Controls(_Nom.ToString & "_cossetop").Text = Me.Top + objCAO.Decalage_Y + 99
+
+            _Compteur += 1
+
+        Next
+
+        _Compteur = 0
+
+        For Each _Nom As String In text_End_Outputs
 
             ' Row C sits 15 px to the right of row A, on the same y.
-            Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 15 + (_Compteur * 29) + 15
+            Me.Controls(_Nom.ToString & "_cosse").Text = Me.Left + 15 + (_Compteur * 29) + 15
 
-            Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + Me.boutonTableau.AjustementHaut + 2
+            Me.Controls(_Nom.ToString & "_cossetop").Text = Me.Top + objCAO.Decalage_Y + 2
 
             _Compteur += 1
 
@@ -249,29 +247,29 @@ Partial Public Class InterfaceT
 
         _Compteur = 0
 
-        For Each _Nom As String In boutonD_Dispositif
+        For Each _Nom As String In text_Spare
 
             ' The first four entries form a left column at Left+2, and the rest form a right
             ' column at Left+235.
             If _Compteur < 4 Then
 
-                Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 2
+                Me.Controls(_Nom.ToString & "_cosse").Text = Me.Left + 2
 
             Else
 
-                Me.Controls(_Nom.ToString & "_Cube").Text = Me.Left + 235
+                Me.Controls(_Nom.ToString & "_cosse").Text = Me.Left + 235
 
             End If
 
             If _Compteur < 4 Then
 
-                Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + (_Compteur * 14) + Me.boutonTableau.AjustementHaut + 36
+                Me.Controls(_Nom.ToString & "_cossetop").Text = Me.Top + (_Compteur * 14) + objCAO.Decalage_Y + 36
 
             Else
 
                 ' The right column restarts at the top. Entry 5 gets (5-4)*14 = 14, so y =
                 ' Top+AjustementHaut+50.
-                Me.Controls(_Nom.ToString & "_Label").Text = Me.Top + ((_Compteur - 4) * 14) + Me.boutonTableau.AjustementHaut + 36
+                Me.Controls(_Nom.ToString & "_cossetop").Text = Me.Top + ((_Compteur - 4) * 14) + objCAO.Decalage_Y + 36
 
             End If
 
@@ -282,97 +280,63 @@ Partial Public Class InterfaceT
 
         ' This loop must run first, so the loops below build Ligne2 from the current Ligne1 end.
         ' Here Ligne5 still has its end from the last placement.
-        For Each _Nom As String In BoutonA_IDLabel
+        For Each _Nom As String In text_Analogs_Output
 
-            If Me.boutonTableau.List_Composant_Utilisateur.IndexOfKey(Me.Name & "_" & _Nom.ToString & "_" & Me.Controls(_Nom & "_LabelLaboratoire").Text) > -1 Then
+            If objCAO.Objects_ALL_Lignes.IndexOfKey(Me.Name & "_" & _Nom.ToString & "_" & Me.Controls(_Nom & "_txt").Text) > -1 Then
 
-                Dim _Control_Liaison As Tableau.clsComposant = Me.boutonTableau.List_Composant_Utilisateur(Me.Name & "_" & _Nom.ToString & "_" & Me.Controls(_Nom & "_LabelLaboratoire").Text)
+                Dim _Control_Liaison As Tableau.structure_shape_Ligne = objCAO.Objects_ALL_Lignes(Me.Name & "_" & _Nom.ToString & "_" & Me.Controls(_Nom & "_txt").Text)
 
-                _Control_Liaison.Ligne1.StartPoint = New Point(CType(Me.Controls(_Nom.ToString & "_Cube").Text, Integer), CType(Me.Controls(_Nom.ToString & "_Label").Text, Integer))
+                _Control_Liaison.Ligne_dep.StartPoint = New Point(CType(Me.Controls(_Nom.ToString & "_cosse").Text, Integer), CType(Me.Controls(_Nom.ToString & "_cossetop").Text, Integer))
 
-                _Control_Liaison.Ligne1.EndPoint = New Point(CType(Me.Controls(_Nom.ToString & "_Cube").Text, Integer), CType(Me.Controls(_Nom.ToString & "_Label").Text, Integer)) + Me.boutonTableau.direction_cosse(_Control_Liaison.Ligne_Direction_Fil1)
+                _Control_Liaison.Ligne_dep.EndPoint = New Point(CType(Me.Controls(_Nom.ToString & "_cosse").Text, Integer), CType(Me.Controls(_Nom.ToString & "_cossetop").Text, Integer)) + objCAO.direction_cosse(_Control_Liaison.Id_Couche)
 
-                _Control_Liaison.Ligne2.StartPoint = New Point(_Control_Liaison.Ligne1.EndPoint)
+                _Control_Liaison.Ligne_fil_1.StartPoint = New Point(_Control_Liaison.Ligne_dep.EndPoint)
 
                 ' Ligne2 must be set before Ligne4, because Ligne4's offset reads Ligne2.EndPoint.
-                _Control_Liaison.Ligne2.EndPoint = New Point(_Control_Liaison.Ligne1.EndPoint) + Me.boutonTableau.coordonnees_fil2(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne1.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+                _Control_Liaison.Ligne_fil_1.EndPoint = New Point(_Control_Liaison.Ligne_dep.EndPoint) + objCAO.coordonnees_fil2(_Control_Liaison.Id_Couche, _Control_Liaison.Id_Cosse, _Control_Liaison.Ligne_dep.EndPoint, _Control_Liaison.Ligne_fil_com.EndPoint)
 
-                _Control_Liaison.Ligne4.StartPoint = New Point(_Control_Liaison.Ligne5.EndPoint)
+                _Control_Liaison.Ligne_fil_3.StartPoint = New Point(_Control_Liaison.Ligne_fil_com.EndPoint)
 
-                _Control_Liaison.Ligne4.EndPoint = New Point(_Control_Liaison.Ligne5.EndPoint) + Me.boutonTableau.coordonnees_fil4(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne2.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+                _Control_Liaison.Ligne_fil_3.EndPoint = New Point(_Control_Liaison.Ligne_fil_com.EndPoint) + objCAO.coordonnees_fil4(_Control_Liaison.Id_Couche, _Control_Liaison.Id_Cosse, _Control_Liaison.Ligne_fil_1.EndPoint, _Control_Liaison.Ligne_fil_com.EndPoint)
 
                 ' Ligne3 closes the path from the end of Ligne2 to the end of Ligne4, so it is set
                 ' last.
-                _Control_Liaison.Ligne3.StartPoint = New Point(_Control_Liaison.Ligne2.EndPoint)
+                _Control_Liaison.Ligne_fil_2.StartPoint = New Point(_Control_Liaison.Ligne_fil_1.EndPoint)
 
-                _Control_Liaison.Ligne3.EndPoint = New Point(_Control_Liaison.Ligne4.EndPoint)
+                _Control_Liaison.Ligne_fil_2.EndPoint = New Point(_Control_Liaison.Ligne_fil_3.EndPoint)
 
             End If
 
         Next
 
-        For Each _Nom As String In boutonB_Dispositif
+        For Each _Nom As String In text_End_Inputs
 
-            For Each _Liaison As KeyValuePair(Of String, Tableau.clsComposant) In Me.boutonTableau.List_Composant_Utilisateur
+            For Each _Liaison As KeyValuePair(Of String, Tableau.structure_shape_Ligne) In objCAO.Objects_ALL_Lignes
 
                 ' Every link whose far end is on this screen is redrawn, whichever screen holds
                 ' its Ligne1.
-                If _Liaison.Value.Ecran_Define = Me.Name Then
+                If _Liaison.Value.Nom_cont = Me.Name Then
 
-                    If _Liaison.Value.PR_Define = _Nom Then
+                    If _Liaison.Value.Id_Event = _Nom Then
 
-                        Dim _Control_Liaison As Tableau.clsComposant = _Liaison.Value
+                        Dim _Control_Liaison As Tableau.structure_shape_Ligne = _Liaison.Value
 
                         ' Ligne5 is placed first, because Ligne2 and Ligne4 below read its end.
-                        _Control_Liaison.Ligne5.StartPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer))
+                        _Control_Liaison.Ligne_fil_com.StartPoint = New Point(CType(Me.Controls(_Nom & "_cosse").Text, Integer), CType(Me.Controls(_Nom & "_cossetop").Text, Integer))
 
-                        _Control_Liaison.Ligne5.EndPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer)) + Me.boutonTableau.direction_cosse(_Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR)
+                        _Control_Liaison.Ligne_fil_com.EndPoint = New Point(CType(Me.Controls(_Nom & "_cosse").Text, Integer), CType(Me.Controls(_Nom & "_cossetop").Text, Integer)) + objCAO.direction_cosse(_Control_Liaison.Id_Cosse)
 
-                        _Control_Liaison.Ligne2.StartPoint = New Point(_Control_Liaison.Ligne1.EndPoint)
+                        _Control_Liaison.Ligne_fil_1.StartPoint = New Point(_Control_Liaison.Ligne_dep.EndPoint)
 
-                        _Control_Liaison.Ligne2.EndPoint = New Point(_Control_Liaison.Ligne1.EndPoint) + Me.boutonTableau.coordonnees_fil2(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne1.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+                        _Control_Liaison.Ligne_fil_1.EndPoint = New Point(_Control_Liaison.Ligne_dep.EndPoint) + objCAO.coordonnees_fil2(_Control_Liaison.Id_Couche, _Control_Liaison.Id_Cosse, _Control_Liaison.Ligne_dep.EndPoint, _Control_Liaison.Ligne_fil_com.EndPoint)
 
-                        _Control_Liaison.Ligne4.StartPoint = New Point(_Control_Liaison.Ligne5.EndPoint)
+                        _Control_Liaison.Ligne_fil_3.StartPoint = New Point(_Control_Liaison.Ligne_fil_com.EndPoint)
 
-                        _Control_Liaison.Ligne4.EndPoint = New Point(_Control_Liaison.Ligne5.EndPoint) + Me.boutonTableau.coordonnees_fil4(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne2.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+                        _Control_Liaison.Ligne_fil_3.EndPoint = New Point(_Control_Liaison.Ligne_fil_com.EndPoint) + objCAO.coordonnees_fil4(_Control_Liaison.Id_Couche, _Control_Liaison.Id_Cosse, _Control_Liaison.Ligne_fil_1.EndPoint, _Control_Liaison.Ligne_fil_com.EndPoint)
 
-                        _Control_Liaison.Ligne3.StartPoint = New Point(_Control_Liaison.Ligne2.EndPoint)
+                        _Control_Liaison.Ligne_fil_2.StartPoint = New Point(_Control_Liaison.Ligne_fil_1.EndPoint)
 
-                        _Control_Liaison.Ligne3.EndPoint = New Point(_Control_Liaison.Ligne4.EndPoint)
-
-                    End If
-
-                End If
-
-            Next
-
-        Next
-
-        For Each _Nom As String In boutonC_Dispositif
-
-            For Each _Liaison As KeyValuePair(Of String, Tableau.clsComposant) In Me.boutonTableau.List_Composant_Utilisateur
-
-                If _Liaison.Value.Ecran_Define = Me.Name Then
-
-                    If _Liaison.Value.PR_Define = _Nom Then
-
-                        Dim _Control_Liaison As Tableau.clsComposant = _Liaison.Value
-
-                        _Control_Liaison.Ligne5.StartPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), Me.Controls(_Nom & "_Label").Text + 0)
-
-                        _Control_Liaison.Ligne5.EndPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer)) + Me.boutonTableau.direction_cosse(_Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR)
-
-                        _Control_Liaison.Ligne2.StartPoint = New Point(_Control_Liaison.Ligne1.EndPoint)
-
-                        _Control_Liaison.Ligne2.EndPoint = New Point(_Control_Liaison.Ligne1.EndPoint) + Me.boutonTableau.coordonnees_fil2(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne1.EndPoint, _Control_Liaison.Ligne5.EndPoint)
-
-                        _Control_Liaison.Ligne4.StartPoint = New Point(_Control_Liaison.Ligne5.EndPoint)
-
-                        _Control_Liaison.Ligne4.EndPoint = New Point(_Control_Liaison.Ligne5.EndPoint) + Me.boutonTableau.coordonnees_fil4(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne2.EndPoint, _Control_Liaison.Ligne5.EndPoint)
-
-                        _Control_Liaison.Ligne3.StartPoint = New Point(_Control_Liaison.Ligne2.EndPoint)
-
-                        _Control_Liaison.Ligne3.EndPoint = New Point(_Control_Liaison.Ligne4.EndPoint)
+                        _Control_Liaison.Ligne_fil_2.EndPoint = New Point(_Control_Liaison.Ligne_fil_3.EndPoint)
 
                     End If
 
@@ -382,31 +346,31 @@ Partial Public Class InterfaceT
 
         Next
 
-        For Each _Nom As String In boutonD_Dispositif
+        For Each _Nom As String In text_End_Outputs
 
-            For Each _Liaison As KeyValuePair(Of String, Tableau.clsComposant) In Me.boutonTableau.List_Composant_Utilisateur
+            For Each _Liaison As KeyValuePair(Of String, Tableau.structure_shape_Ligne) In objCAO.Objects_ALL_Lignes
 
-                If _Liaison.Value.Ecran_Define = Me.Name Then
+                If _Liaison.Value.Nom_cont = Me.Name Then
 
-                    If _Liaison.Value.PR_Define = _Nom Then
+                    If _Liaison.Value.Id_Event = _Nom Then
 
-                        Dim _Control_Liaison As Tableau.clsComposant = _Liaison.Value
+                        Dim _Control_Liaison As Tableau.structure_shape_Ligne = _Liaison.Value
 
-                        _Control_Liaison.Ligne5.StartPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer))
+                        _Control_Liaison.Ligne_fil_com.StartPoint = New Point(CType(Me.Controls(_Nom & "_cosse").Text, Integer), Me.Controls(_Nom & "_cossetop").Text + 0)
 
-                        _Control_Liaison.Ligne5.EndPoint = New Point(CType(Me.Controls(_Nom & "_Cube").Text, Integer), CType(Me.Controls(_Nom & "_Label").Text, Integer)) + Me.boutonTableau.direction_cosse(_Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR)
+                        _Control_Liaison.Ligne_fil_com.EndPoint = New Point(CType(Me.Controls(_Nom & "_cosse").Text, Integer), CType(Me.Controls(_Nom & "_cossetop").Text, Integer)) + objCAO.direction_cosse(_Control_Liaison.Id_Cosse)
 
-                        _Control_Liaison.Ligne2.StartPoint = New Point(_Control_Liaison.Ligne1.EndPoint)
+                        _Control_Liaison.Ligne_fil_1.StartPoint = New Point(_Control_Liaison.Ligne_dep.EndPoint)
 
-                        _Control_Liaison.Ligne2.EndPoint = New Point(_Control_Liaison.Ligne1.EndPoint) + Me.boutonTableau.coordonnees_fil2(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne1.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+                        _Control_Liaison.Ligne_fil_1.EndPoint = New Point(_Control_Liaison.Ligne_dep.EndPoint) + objCAO.coordonnees_fil2(_Control_Liaison.Id_Couche, _Control_Liaison.Id_Cosse, _Control_Liaison.Ligne_dep.EndPoint, _Control_Liaison.Ligne_fil_com.EndPoint)
 
-                        _Control_Liaison.Ligne4.StartPoint = New Point(_Control_Liaison.Ligne5.EndPoint)
+                        _Control_Liaison.Ligne_fil_3.StartPoint = New Point(_Control_Liaison.Ligne_fil_com.EndPoint)
 
-                        _Control_Liaison.Ligne4.EndPoint = New Point(_Control_Liaison.Ligne5.EndPoint) + Me.boutonTableau.coordonnees_fil4(_Control_Liaison.Ligne_Direction_Fil1, _Control_Liaison.Ligne_Direction_Fil_Ecran_ou_PR, _Control_Liaison.Ligne2.EndPoint, _Control_Liaison.Ligne5.EndPoint)
+                        _Control_Liaison.Ligne_fil_3.EndPoint = New Point(_Control_Liaison.Ligne_fil_com.EndPoint) + objCAO.coordonnees_fil4(_Control_Liaison.Id_Couche, _Control_Liaison.Id_Cosse, _Control_Liaison.Ligne_fil_1.EndPoint, _Control_Liaison.Ligne_fil_com.EndPoint)
 
-                        _Control_Liaison.Ligne3.StartPoint = New Point(_Control_Liaison.Ligne2.EndPoint)
+                        _Control_Liaison.Ligne_fil_2.StartPoint = New Point(_Control_Liaison.Ligne_fil_1.EndPoint)
 
-                        _Control_Liaison.Ligne3.EndPoint = New Point(_Control_Liaison.Ligne4.EndPoint)
+                        _Control_Liaison.Ligne_fil_2.EndPoint = New Point(_Control_Liaison.Ligne_fil_3.EndPoint)
 
                     End If
 
@@ -416,7 +380,41 @@ Partial Public Class InterfaceT
 
         Next
 
-        boutonTableau.Refresh()
+        For Each _Nom As String In text_Spare
+
+            For Each _Liaison As KeyValuePair(Of String, Tableau.structure_shape_Ligne) In objCAO.Objects_ALL_Lignes
+
+                If _Liaison.Value.Nom_cont = Me.Name Then
+
+                    If _Liaison.Value.Id_Event = _Nom Then
+
+                        Dim _Control_Liaison As Tableau.structure_shape_Ligne = _Liaison.Value
+
+                        _Control_Liaison.Ligne_fil_com.StartPoint = New Point(CType(Me.Controls(_Nom & "_cosse").Text, Integer), CType(Me.Controls(_Nom & "_cossetop").Text, Integer))
+
+                        _Control_Liaison.Ligne_fil_com.EndPoint = New Point(CType(Me.Controls(_Nom & "_cosse").Text, Integer), CType(Me.Controls(_Nom & "_cossetop").Text, Integer)) + objCAO.direction_cosse(_Control_Liaison.Id_Cosse)
+
+                        _Control_Liaison.Ligne_fil_1.StartPoint = New Point(_Control_Liaison.Ligne_dep.EndPoint)
+
+                        _Control_Liaison.Ligne_fil_1.EndPoint = New Point(_Control_Liaison.Ligne_dep.EndPoint) + objCAO.coordonnees_fil2(_Control_Liaison.Id_Couche, _Control_Liaison.Id_Cosse, _Control_Liaison.Ligne_dep.EndPoint, _Control_Liaison.Ligne_fil_com.EndPoint)
+
+                        _Control_Liaison.Ligne_fil_3.StartPoint = New Point(_Control_Liaison.Ligne_fil_com.EndPoint)
+
+                        _Control_Liaison.Ligne_fil_3.EndPoint = New Point(_Control_Liaison.Ligne_fil_com.EndPoint) + objCAO.coordonnees_fil4(_Control_Liaison.Id_Couche, _Control_Liaison.Id_Cosse, _Control_Liaison.Ligne_fil_1.EndPoint, _Control_Liaison.Ligne_fil_com.EndPoint)
+
+                        _Control_Liaison.Ligne_fil_2.StartPoint = New Point(_Control_Liaison.Ligne_fil_1.EndPoint)
+
+                        _Control_Liaison.Ligne_fil_2.EndPoint = New Point(_Control_Liaison.Ligne_fil_3.EndPoint)
+
+                    End If
+
+                End If
+
+            Next
+
+        Next
+
+        objCAO.Refresh()
 
     End Sub
 
@@ -439,17 +437,17 @@ Partial Public Class InterfaceT
         Bta_Traduction = boutonTraduction.GetString("Bta")
 
         ' These three captions are assigned even when the key is missing.
-        Me.BtaAClose.Text = boutonTraduction.GetString("BtaAClose_Traduction")
+        Me.num_serie_lib.Text = boutonTraduction.GetString("BtaAClose_Traduction")
 
-        Me.BoutonCheck1.Text = boutonTraduction.GetString("BoutonCheck1")
+        Me.Interface_connectee.Text = boutonTraduction.GetString("BoutonCheck1")
 
-        Me.BoutonCheck2.Text = boutonTraduction.GetString("BoutonCheck2")
+        Me.Nom_interface.Text = boutonTraduction.GetString("BoutonCheck2")
 
         i = 0
 
-        For i = 0 To PDIA_Traduction.Length - 1 Step 1
+        For i = 0 To Tableau_Textes.Length - 1 Step 1
 
-            PDIA_Traduction(i) = boutonTraduction.GetString("Bouton" & i.ToString)
+            Tableau_Textes(i) = boutonTraduction.GetString("Bouton" & i.ToString)
 
         Next
 
@@ -466,15 +464,15 @@ Partial Public Class InterfaceT
         For i = 0 To 7
 
             ' With the caption "X", channel 3 shows "X3:".
-            Me.Controls("LabelLIAL_Traduction" & i.ToString & "_Double_Click").Text = BoutonA_Traduction & i.ToString & ":"
+            Me.Controls("sl" & i.ToString & "_lib").Text = BoutonA_Traduction & i.ToString & ":"
 
-            Me.Controls("BtaA_Traduction" & i.ToString & "_Label").Text = BoutonA_Traduction & i.ToString
+            Me.Controls("SL" & i.ToString).Text = BoutonA_Traduction & i.ToString
 
-            Me.Controls("BtaB_Traduction" & i.ToString & "_Label").Text = Bouton1_Traduction & i.ToString
+            Me.Controls("EA" & i.ToString & "_txt").Text = Bouton1_Traduction & i.ToString
 
-            Me.Controls("Check" & i.ToString & "_Label").Text = Bouton0_Traduction & i.ToString
+            Me.Controls("EL" & i.ToString & "_txt").Text = Bouton0_Traduction & i.ToString
 
-            Me.Controls("Bada_Traduction" & i.ToString & "_Label").Text = Bouton_Traduction & i.ToString
+            Me.Controls("ET" & i.ToString & "_txt").Text = Bouton_Traduction & i.ToString
 
         Next
 

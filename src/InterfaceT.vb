@@ -133,6 +133,19 @@ Partial Public Class InterfaceT
         InitializeComponent()
 
         ' Ajoutez du code d'initialisation après l'appel InitializeComponent().
+        ' Les bornes portent les noms des contrôles du pavé : emplacements SL et sorties ET en haut,
+        ' entrées analogiques EA en bas, entrées logiques EL sur les côtés.
+        text_Analogs_Output = New String() {SL0.Name, SL1.Name, SL2.Name, SL3.Name, SL4.Name, SL5.Name, SL6.Name, SL7.Name}
+        text_End_Inputs = New String() {EA0.Name, EA1.Name, EA2.Name, EA3.Name, EA4.Name, EA5.Name, EA6.Name, EA7.Name}
+        text_End_Outputs = New String() {ET0.Name, ET1.Name, ET2.Name, ET3.Name, ET4.Name, ET5.Name, ET6.Name, ET7.Name}
+        text_Spare = New String() {EL0.Name, EL1.Name, EL2.Name, EL3.Name, EL4.Name, EL5.Name, EL6.Name, EL7.Name}
+        text_Analogs_Input = New String(7) {}
+        Type_Objet = My.Resources.ObjectPointIDCore
+        id_Inputs = "EA"
+        id_Outputs = "ET"
+        id_Spare = "EL"
+        ' Les libellés viennent des ressources du programme.
+        boutonTraduction = My.Resources.ResourceManager
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _

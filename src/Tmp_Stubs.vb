@@ -1,3 +1,0 @@
-Public Class Tableau
-    Inherits Form
-End Class
