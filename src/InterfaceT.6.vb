@@ -343,6 +343,8 @@ Repeat:
             (Trim(num_de_serie) = Trim(Mid(CStr(CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), cma, CallType.Get)), 2 + CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), cma, CallType.Get).ToString.IndexOf(cbz)))) Then
                 form_interface1 = CType(My.Forms.Form1.LesFenetres(formulaire.Name), Interface1)
                 form_interface1.automate = True
+                ' Tant que le pavé la commande, la fenêtre de la carte ne se ferme ni ne change de
+                ' configuration par ses boutons et ses menus.
                 form_interface1.Quitter.Enabled = False
                 form_interface1.New_Configuration.Enabled = False
                 form_interface1.ChargerToolStripMenuItem.Enabled = False
