@@ -693,7 +693,7 @@ Partial Class Interface1
         'Champ_EL0
         '
         Me.Champ_EL0.Location = New System.Drawing.Point(390, 118)
-        Me.Champ_EL0.Size = New System.Drawing.Size(55, 20)
+        Me.Champ_EL0.Size = New System.Drawing.Size(45, 20)
         Me.Champ_EL0.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Champ_EL0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Champ_EL0.TabIndex = 49
@@ -701,7 +701,7 @@ Partial Class Interface1
         '
         'EL0
         '
-        Me.EL0.Location = New System.Drawing.Point(450, 118)
+        Me.EL0.Location = New System.Drawing.Point(440, 118)
         Me.EL0.Size = New System.Drawing.Size(20, 20)
         Me.EL0.BackColor = System.Drawing.Color.LimeGreen
         Me.EL0.TabIndex = 50
@@ -709,8 +709,8 @@ Partial Class Interface1
         '
         'Champ_fixe0
         '
-        Me.Champ_fixe0.Location = New System.Drawing.Point(475, 118)
-        Me.Champ_fixe0.Size = New System.Drawing.Size(40, 20)
+        Me.Champ_fixe0.Location = New System.Drawing.Point(463, 118)
+        Me.Champ_fixe0.Size = New System.Drawing.Size(38, 20)
         Me.Champ_fixe0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Champ_fixe0.Text = "0"
         Me.Champ_fixe0.TabIndex = 51
@@ -718,8 +718,8 @@ Partial Class Interface1
         '
         'CAL_LOG0
         '
-        Me.CAL_LOG0.Location = New System.Drawing.Point(520, 118)
-        Me.CAL_LOG0.Size = New System.Drawing.Size(100, 20)
+        Me.CAL_LOG0.Location = New System.Drawing.Point(503, 118)
+        Me.CAL_LOG0.Size = New System.Drawing.Size(122, 20)
         Me.CAL_LOG0.TabIndex = 52
         Me.CAL_LOG0.Name = "CAL_LOG0"
         '
@@ -734,7 +734,7 @@ Partial Class Interface1
         'Champ_EL1
         '
         Me.Champ_EL1.Location = New System.Drawing.Point(390, 146)
-        Me.Champ_EL1.Size = New System.Drawing.Size(55, 20)
+        Me.Champ_EL1.Size = New System.Drawing.Size(45, 20)
         Me.Champ_EL1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Champ_EL1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Champ_EL1.TabIndex = 54
@@ -742,7 +742,7 @@ Partial Class Interface1
         '
         'EL1
         '
-        Me.EL1.Location = New System.Drawing.Point(450, 146)
+        Me.EL1.Location = New System.Drawing.Point(440, 146)
         Me.EL1.Size = New System.Drawing.Size(20, 20)
         Me.EL1.BackColor = System.Drawing.Color.LimeGreen
         Me.EL1.TabIndex = 55
@@ -750,8 +750,8 @@ Partial Class Interface1
         '
         'Champ_fixe1
         '
-        Me.Champ_fixe1.Location = New System.Drawing.Point(475, 146)
-        Me.Champ_fixe1.Size = New System.Drawing.Size(40, 20)
+        Me.Champ_fixe1.Location = New System.Drawing.Point(463, 146)
+        Me.Champ_fixe1.Size = New System.Drawing.Size(38, 20)
         Me.Champ_fixe1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Champ_fixe1.Text = "0"
         Me.Champ_fixe1.TabIndex = 56
@@ -759,8 +759,8 @@ Partial Class Interface1
         '
         'CAL_LOG1
         '
-        Me.CAL_LOG1.Location = New System.Drawing.Point(520, 146)
-        Me.CAL_LOG1.Size = New System.Drawing.Size(100, 20)
+        Me.CAL_LOG1.Location = New System.Drawing.Point(503, 146)
+        Me.CAL_LOG1.Size = New System.Drawing.Size(122, 20)
         Me.CAL_LOG1.TabIndex = 57
         Me.CAL_LOG1.Name = "CAL_LOG1"
         '
@@ -775,7 +775,7 @@ Partial Class Interface1
         'Champ_EL2
         '
         Me.Champ_EL2.Location = New System.Drawing.Point(390, 174)
-        Me.Champ_EL2.Size = New System.Drawing.Size(55, 20)
+        Me.Champ_EL2.Size = New System.Drawing.Size(45, 20)
         Me.Champ_EL2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Champ_EL2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Champ_EL2.TabIndex = 59
@@ -783,7 +783,7 @@ Partial Class Interface1
         '
         'EL2
         '
-        Me.EL2.Location = New System.Drawing.Point(450, 174)
+        Me.EL2.Location = New System.Drawing.Point(440, 174)
         Me.EL2.Size = New System.Drawing.Size(20, 20)
         Me.EL2.BackColor = System.Drawing.Color.LimeGreen
         Me.EL2.TabIndex = 60
@@ -791,8 +791,8 @@ Partial Class Interface1
         '
         'Champ_fixe2
         '
-        Me.Champ_fixe2.Location = New System.Drawing.Point(475, 174)
-        Me.Champ_fixe2.Size = New System.Drawing.Size(40, 20)
+        Me.Champ_fixe2.Location = New System.Drawing.Point(463, 174)
+        Me.Champ_fixe2.Size = New System.Drawing.Size(38, 20)
         Me.Champ_fixe2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Champ_fixe2.Text = "0"
         Me.Champ_fixe2.TabIndex = 61
@@ -800,8 +800,8 @@ Partial Class Interface1
         '
         'CAL_LOG2
         '
-        Me.CAL_LOG2.Location = New System.Drawing.Point(520, 174)
-        Me.CAL_LOG2.Size = New System.Drawing.Size(100, 20)
+        Me.CAL_LOG2.Location = New System.Drawing.Point(503, 174)
+        Me.CAL_LOG2.Size = New System.Drawing.Size(122, 20)
         Me.CAL_LOG2.TabIndex = 62
         Me.CAL_LOG2.Name = "CAL_LOG2"
         '
@@ -816,7 +816,7 @@ Partial Class Interface1
         'Champ_EL3
         '
         Me.Champ_EL3.Location = New System.Drawing.Point(390, 202)
-        Me.Champ_EL3.Size = New System.Drawing.Size(55, 20)
+        Me.Champ_EL3.Size = New System.Drawing.Size(45, 20)
         Me.Champ_EL3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Champ_EL3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Champ_EL3.TabIndex = 64
@@ -824,7 +824,7 @@ Partial Class Interface1
         '
         'EL3
         '
-        Me.EL3.Location = New System.Drawing.Point(450, 202)
+        Me.EL3.Location = New System.Drawing.Point(440, 202)
         Me.EL3.Size = New System.Drawing.Size(20, 20)
         Me.EL3.BackColor = System.Drawing.Color.LimeGreen
         Me.EL3.TabIndex = 65
@@ -832,8 +832,8 @@ Partial Class Interface1
         '
         'Champ_fixe3
         '
-        Me.Champ_fixe3.Location = New System.Drawing.Point(475, 202)
-        Me.Champ_fixe3.Size = New System.Drawing.Size(40, 20)
+        Me.Champ_fixe3.Location = New System.Drawing.Point(463, 202)
+        Me.Champ_fixe3.Size = New System.Drawing.Size(38, 20)
         Me.Champ_fixe3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Champ_fixe3.Text = "0"
         Me.Champ_fixe3.TabIndex = 66
@@ -841,8 +841,8 @@ Partial Class Interface1
         '
         'CAL_LOG3
         '
-        Me.CAL_LOG3.Location = New System.Drawing.Point(520, 202)
-        Me.CAL_LOG3.Size = New System.Drawing.Size(100, 20)
+        Me.CAL_LOG3.Location = New System.Drawing.Point(503, 202)
+        Me.CAL_LOG3.Size = New System.Drawing.Size(122, 20)
         Me.CAL_LOG3.TabIndex = 67
         Me.CAL_LOG3.Name = "CAL_LOG3"
         '
@@ -857,7 +857,7 @@ Partial Class Interface1
         'Champ_EL4
         '
         Me.Champ_EL4.Location = New System.Drawing.Point(390, 230)
-        Me.Champ_EL4.Size = New System.Drawing.Size(55, 20)
+        Me.Champ_EL4.Size = New System.Drawing.Size(45, 20)
         Me.Champ_EL4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Champ_EL4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Champ_EL4.TabIndex = 69
@@ -865,7 +865,7 @@ Partial Class Interface1
         '
         'EL4
         '
-        Me.EL4.Location = New System.Drawing.Point(450, 230)
+        Me.EL4.Location = New System.Drawing.Point(440, 230)
         Me.EL4.Size = New System.Drawing.Size(20, 20)
         Me.EL4.BackColor = System.Drawing.Color.LimeGreen
         Me.EL4.TabIndex = 70
@@ -873,8 +873,8 @@ Partial Class Interface1
         '
         'Champ_fixe4
         '
-        Me.Champ_fixe4.Location = New System.Drawing.Point(475, 230)
-        Me.Champ_fixe4.Size = New System.Drawing.Size(40, 20)
+        Me.Champ_fixe4.Location = New System.Drawing.Point(463, 230)
+        Me.Champ_fixe4.Size = New System.Drawing.Size(38, 20)
         Me.Champ_fixe4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Champ_fixe4.Text = "0"
         Me.Champ_fixe4.TabIndex = 71
@@ -882,8 +882,8 @@ Partial Class Interface1
         '
         'CAL_LOG4
         '
-        Me.CAL_LOG4.Location = New System.Drawing.Point(520, 230)
-        Me.CAL_LOG4.Size = New System.Drawing.Size(100, 20)
+        Me.CAL_LOG4.Location = New System.Drawing.Point(503, 230)
+        Me.CAL_LOG4.Size = New System.Drawing.Size(122, 20)
         Me.CAL_LOG4.TabIndex = 72
         Me.CAL_LOG4.Name = "CAL_LOG4"
         '
@@ -898,7 +898,7 @@ Partial Class Interface1
         'Champ_EL5
         '
         Me.Champ_EL5.Location = New System.Drawing.Point(390, 258)
-        Me.Champ_EL5.Size = New System.Drawing.Size(55, 20)
+        Me.Champ_EL5.Size = New System.Drawing.Size(45, 20)
         Me.Champ_EL5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Champ_EL5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Champ_EL5.TabIndex = 74
@@ -906,7 +906,7 @@ Partial Class Interface1
         '
         'EL5
         '
-        Me.EL5.Location = New System.Drawing.Point(450, 258)
+        Me.EL5.Location = New System.Drawing.Point(440, 258)
         Me.EL5.Size = New System.Drawing.Size(20, 20)
         Me.EL5.BackColor = System.Drawing.Color.LimeGreen
         Me.EL5.TabIndex = 75
@@ -914,8 +914,8 @@ Partial Class Interface1
         '
         'Champ_fixe5
         '
-        Me.Champ_fixe5.Location = New System.Drawing.Point(475, 258)
-        Me.Champ_fixe5.Size = New System.Drawing.Size(40, 20)
+        Me.Champ_fixe5.Location = New System.Drawing.Point(463, 258)
+        Me.Champ_fixe5.Size = New System.Drawing.Size(38, 20)
         Me.Champ_fixe5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Champ_fixe5.Text = "0"
         Me.Champ_fixe5.TabIndex = 76
@@ -923,8 +923,8 @@ Partial Class Interface1
         '
         'CAL_LOG5
         '
-        Me.CAL_LOG5.Location = New System.Drawing.Point(520, 258)
-        Me.CAL_LOG5.Size = New System.Drawing.Size(100, 20)
+        Me.CAL_LOG5.Location = New System.Drawing.Point(503, 258)
+        Me.CAL_LOG5.Size = New System.Drawing.Size(122, 20)
         Me.CAL_LOG5.TabIndex = 77
         Me.CAL_LOG5.Name = "CAL_LOG5"
         '
@@ -939,7 +939,7 @@ Partial Class Interface1
         'Champ_EL6
         '
         Me.Champ_EL6.Location = New System.Drawing.Point(390, 286)
-        Me.Champ_EL6.Size = New System.Drawing.Size(55, 20)
+        Me.Champ_EL6.Size = New System.Drawing.Size(45, 20)
         Me.Champ_EL6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Champ_EL6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Champ_EL6.TabIndex = 79
@@ -947,7 +947,7 @@ Partial Class Interface1
         '
         'EL6
         '
-        Me.EL6.Location = New System.Drawing.Point(450, 286)
+        Me.EL6.Location = New System.Drawing.Point(440, 286)
         Me.EL6.Size = New System.Drawing.Size(20, 20)
         Me.EL6.BackColor = System.Drawing.Color.LimeGreen
         Me.EL6.TabIndex = 80
@@ -955,8 +955,8 @@ Partial Class Interface1
         '
         'Champ_fixe6
         '
-        Me.Champ_fixe6.Location = New System.Drawing.Point(475, 286)
-        Me.Champ_fixe6.Size = New System.Drawing.Size(40, 20)
+        Me.Champ_fixe6.Location = New System.Drawing.Point(463, 286)
+        Me.Champ_fixe6.Size = New System.Drawing.Size(38, 20)
         Me.Champ_fixe6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Champ_fixe6.Text = "0"
         Me.Champ_fixe6.TabIndex = 81
@@ -964,8 +964,8 @@ Partial Class Interface1
         '
         'CAL_LOG6
         '
-        Me.CAL_LOG6.Location = New System.Drawing.Point(520, 286)
-        Me.CAL_LOG6.Size = New System.Drawing.Size(100, 20)
+        Me.CAL_LOG6.Location = New System.Drawing.Point(503, 286)
+        Me.CAL_LOG6.Size = New System.Drawing.Size(122, 20)
         Me.CAL_LOG6.TabIndex = 82
         Me.CAL_LOG6.Name = "CAL_LOG6"
         '
@@ -980,7 +980,7 @@ Partial Class Interface1
         'Champ_EL7
         '
         Me.Champ_EL7.Location = New System.Drawing.Point(390, 314)
-        Me.Champ_EL7.Size = New System.Drawing.Size(55, 20)
+        Me.Champ_EL7.Size = New System.Drawing.Size(45, 20)
         Me.Champ_EL7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Champ_EL7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Champ_EL7.TabIndex = 84
@@ -988,7 +988,7 @@ Partial Class Interface1
         '
         'EL7
         '
-        Me.EL7.Location = New System.Drawing.Point(450, 314)
+        Me.EL7.Location = New System.Drawing.Point(440, 314)
         Me.EL7.Size = New System.Drawing.Size(20, 20)
         Me.EL7.BackColor = System.Drawing.Color.LimeGreen
         Me.EL7.TabIndex = 85
@@ -996,8 +996,8 @@ Partial Class Interface1
         '
         'Champ_fixe7
         '
-        Me.Champ_fixe7.Location = New System.Drawing.Point(475, 314)
-        Me.Champ_fixe7.Size = New System.Drawing.Size(40, 20)
+        Me.Champ_fixe7.Location = New System.Drawing.Point(463, 314)
+        Me.Champ_fixe7.Size = New System.Drawing.Size(38, 20)
         Me.Champ_fixe7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Champ_fixe7.Text = "0"
         Me.Champ_fixe7.TabIndex = 86
@@ -1005,8 +1005,8 @@ Partial Class Interface1
         '
         'CAL_LOG7
         '
-        Me.CAL_LOG7.Location = New System.Drawing.Point(520, 314)
-        Me.CAL_LOG7.Size = New System.Drawing.Size(100, 20)
+        Me.CAL_LOG7.Location = New System.Drawing.Point(503, 314)
+        Me.CAL_LOG7.Size = New System.Drawing.Size(122, 20)
         Me.CAL_LOG7.TabIndex = 87
         Me.CAL_LOG7.Name = "CAL_LOG7"
         '
