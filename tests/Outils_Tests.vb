@@ -178,3 +178,61 @@ Public NotInheritable Class Programme
         Ui.Effacer()
     End Sub
 End Class
+
+''' <summary>
+''' Un serveur SMTP minimal sur 127.0.0.1, port 25 (celui que SmtpClient prend sans réglage) : il
+''' accepte les messages et garde leur texte.
+''' </summary>
+Public NotInheritable Class Serveur_SMTP
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Ecoute As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 25)
+
+    Public Sub New()
+        Ecoute.Start()
+        Dim fil As New Thread(AddressOf Servir)
+        fil.IsBackground = True
+        fil.Start()
+    End Sub
+
+    Private Sub Servir()
+        Try
+            While True
+                Using client As Net.Sockets.TcpClient = Ecoute.AcceptTcpClient()
+                    Dim flux As Net.Sockets.NetworkStream = client.GetStream()
+                    Dim lecteur As New StreamReader(flux)
+                    Dim ecrivain As New StreamWriter(flux) With {.AutoFlush = True, .NewLine = vbCrLf}
+                    ecrivain.WriteLine("220 localhost")
+                    Dim texte As New Text.StringBuilder
+                    Dim ligne As String = lecteur.ReadLine()
+                    While ligne IsNot Nothing
+                        If ligne.ToUpper().StartsWith("DATA") Then
+                            ecrivain.WriteLine("354 suite")
+                            ligne = lecteur.ReadLine()
+                            While ligne <> "."
+                                texte.AppendLine(ligne)
+                                ligne = lecteur.ReadLine()
+                            End While
+                            SyncLock Messages
+                                Messages.Add(texte.ToString())
+                            End SyncLock
+                            ecrivain.WriteLine("250 ok")
+                        ElseIf ligne.ToUpper().StartsWith("QUIT") Then
+                            ecrivain.WriteLine("221 fin")
+                            Exit While
+                        Else
+                            ecrivain.WriteLine("250 ok")
+                        End If
+                        ligne = lecteur.ReadLine()
+                    End While
+                End Using
+            End While
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ecoute.Stop()
+    End Sub
+End Class
