@@ -214,6 +214,9 @@ Partial Public Class Form1
         Ecran_Demarrage.Hide()
         Me.Focus()
 
+        ' Once the installation is checked, the security check runs from its timer.
+        timer_securite_off.Start()
+
         ' Verifier le font scale du writeindow
         Dim mod_window As System.Drawing.SizeF = Me.AutoScaleDimensions
 

@@ -227,7 +227,7 @@ Partial Public Class Form1
         ' The expression column gives Ladate as a DateTime, so the sort is chronological rather
         ' than by the text of Ladate.
         dS3_Archives_VP.Log.Columns.Add("Date_heure", GetType(DateTime), "Ladate")
-        dataview_archive_temp = dS3_Archives_VP.Log.AsDataView
+        dataview_archive_temp = New DataView(dS3_Archives_VP.Log)
         dataview_archive_temp.Table = dS3_Archives_VP.Log
         ' The integration below assumes each channel's rows come in time order, which this sort
         ' provides.

@@ -267,6 +267,7 @@ Partial Public Class Form1
             fenetre.Text = traduc(38)
             fenetre.DataGridView2.Columns.Clear()
             fenetre.DataGridView2.AutoGenerateColumns = True
+            fenetre.DataGridView2.DataMember = String.Empty
             fenetre.DataGridView2.DataSource = DS_F1.Carte
             AddHandler fenetre.FormClosed, AddressOf Enregistrer_configuration
             Return fenetre
@@ -329,6 +330,7 @@ Partial Public Class Form1
             table.ReadXml(OpenFileDialog1.FileNames(i))
         Next
 
+        com.DataGridView2.DataMember = String.Empty
         com.DataGridView2.DataSource = com.Data_set.Tables(0)
         ' The loaded-data window opens offset from the main form, 23 down and 450 across.
         com.Top = Me.Top + 23

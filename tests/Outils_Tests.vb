@@ -119,6 +119,17 @@ Public NotInheritable Class Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' La prochaine boîte de choix de fichiers du dialogue donné rend ces fichiers, comme si
+    ''' l'utilisateur les avait choisis.
+    ''' </summary>
+    Public Shared Sub Choisir_fichiers(ByVal dialogue As FileDialog, ParamArray ByVal fichiers() As String)
+        Dialogues("DialogForm") = Sub(f As Form)
+                                      GetType(FileDialog).GetField("fileNames", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(dialogue, fichiers)
+                                      f.DialogResult = DialogResult.OK
+                                  End Sub
+    End Sub
+
     ''' <summary>Appelle une méthode non publique d'un objet (un gestionnaire d'événement, OnLoad).</summary>
     Public Shared Function Appeler(ByVal objet As Object, ByVal methode As String, ParamArray ByVal arguments() As Object) As Object
         Dim t As Type = objet.GetType()

@@ -64,10 +64,14 @@ Public Class Tests_Cartes
     End Sub
 
     <Fact>
-    Public Sub Connexion_reseau_refuse_le_mot_de_passe_faux_puis_attend_25_secondes()
+    Public Sub Connexion_reseau_refuse_une_adresse_sans_carte_un_mot_de_passe_faux_puis_attend_25_secondes()
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Demarrer(dossier)
+                        Reseau("127.0.0.2", "5100", "secret", "")
+                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        Assert.Equal("La connexion réseau avec la carte a échoué." & vbCrLf & "Vérifiez l'adresse et le port du serveur.", Ui.Messages.Last())
+                        f.time_next_connexion = Now.AddSeconds(-30)
                         Reseau("127.0.0.1", "5100", "faux", "")
                         Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
                         Assert.Contains("Mot de passe refusé par le serveur de la carte.", Ui.Messages)
