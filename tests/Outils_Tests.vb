@@ -81,6 +81,9 @@ Public NotInheritable Class Ui
             fenetres.Add(f)
         Next
         For Each f As Form In fenetres
+            ' Mono's finalizer of a form that a dialog left owned throws on the finalizer thread:
+            ' the forms of the tests are not finalized.
+            GC.SuppressFinalize(f)
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Dim nom As String = f.GetType().Name
             If nom = "MessageBoxForm" Then

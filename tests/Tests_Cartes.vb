@@ -89,10 +89,16 @@ Public Class Tests_Cartes
     End Sub
 
     <Fact>
-    Public Sub Connexion_reseau_sans_adresse_est_refusee()
+    Public Sub Connexion_reseau_annulee_ou_sans_adresse_n_ouvre_rien()
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Demarrer(dossier)
+                        Ui.Dialogues("Connexion") = Sub(d As Form)
+                                                        CType(d, Connexion).IP.Text = "127.0.0.1"
+                                                        CType(d, Connexion).Annuler.PerformClick()
+                                                    End Sub
+                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        Assert.Empty(Ui.Messages)
                         Reseau("", "", "", "")
                         Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
                         Assert.Contains("Indiquez l'adresse et le port du serveur de la carte.", Ui.Messages)

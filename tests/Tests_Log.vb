@@ -60,6 +60,25 @@ Public Class Tests_Log
     End Sub
 
     <Fact>
+    Public Sub Le_log_de_la_fenetre_principale_montre_le_journal_des_connexions()
+        Ui.Executer(Sub()
+                        Dim f As Form1 = Nothing
+                        Dim dossier As String = Nothing
+                        Ouvrir(f, dossier)
+                        Dim lignes As Integer = 0
+                        Ui.Dialogues("Form3") = Sub(d As Form)
+                                                    lignes = CType(d, Form3).DataGridView2.Rows.Count
+                                                    d.Close()
+                                                End Sub
+                        f.ToolStripMenuItem18.PerformClick()
+                        Assert.True(lignes >= 1)
+                        Dim lu As New Dataset3
+                        lu.ReadXml(Path.Combine(dossier, "Acquisition_Journal.xml"))
+                        Assert.Equal("Connexion de l'interface 12345", lu.Log(0).Libelle)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Un_dossier_de_log_introuvable_est_signale()
         Ui.Executer(Sub()
                         Dim f As Form1 = Nothing
