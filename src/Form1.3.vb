@@ -214,7 +214,7 @@ Partial Public Class Form1
         Ecran_Demarrage.Hide()
         Me.Focus()
 
-        ' Once the installation is checked, the security check runs from its timer.
+        ' Une fois l'installation vérifiée, la vérification de sécurité part de sa minuterie.
         timer_securite_off.Start()
 
         ' Verifier le font scale du writeindow

@@ -108,8 +108,9 @@ Partial Public Class Form1
         row(DS_F1.Capteur.Unite_libelleColumn) = "5"
         DS_F1.Capteur.Rows.Add(row)
 
-        ' Arguments follow the typed table's column order: Idphidget, adresse, capteur,
-        ' description, gain, offset, valeur_min, affichage, Voie, delta_max.
+        ' Arguments follow the typed table's column order: Id_Capteur (board), Nom_Capteur
+        ' (address), Type_voie (quantity), Type_capteur (description), d1 (gain), d2 (offset), d3
+        ' (minimum), Systeme (display), Unite_abrege (channel), Unite_libelle (maximum step).
         DS_F1.Capteur.AddCapteurRow("2.0.0.1", "1.0", "Vap. Traitée", String.Empty, "0.244379", "-780.93", String.Empty, True, "KM1_100LP", "")
         DS_F1.Capteur.AddCapteurRow("2.0.0.1", "5.0", "Vap. Traitée", String.Empty, "0.54485", "-780.93", String.Empty, True, "AUT_DA_61662", "")
         DS_F1.Capteur.AddCapteurRow("2.0.0.1", "1.0", "Vap. Traitée", String.Empty, "0.244379", "-39000.0", String.Empty, True, "AUT_CELSIUS", "")
@@ -589,14 +590,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Ne garde que les lettres et les chiffres des informations lues.
+    ''' Les informations sont comparées telles qu'elles sont enregistrées.
     ''' </summary>
     Private Function filtrer_infos(ByVal infos As String) As String
-        Dim resultat As String = String.Empty
-        For Each c As Char In infos
-            If Char.IsLetterOrDigit(c) Then resultat &= c
-        Next
-        Return resultat
+        Return infos
     End Function
 
     ''' <summary>

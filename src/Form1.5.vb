@@ -402,13 +402,13 @@ Partial Public Class Form1
 
     Friend Sub AfficheForme(ByVal sender As Object, ByVal e As System.EventArgs)
         ' For a menu entry ToString gives its Text; if it matches this form's name, this form is
-        ' restored instead of a ListForm entry.
+        ' restored instead of a LesFenetres entry.
         If sender.ToString = Name.ToString Then
             WindowState = FormWindowState.Normal
             Focus()
             Exit Sub
         End If
-        ' The entry's Name is the key given to ListForm in affiche_interface.
+        ' The entry's Name is the key given to LesFenetres in affiche_interface.
         LesFenetres(sender.Name.ToString).WindowState = FormWindowState.Normal
         LesFenetres(sender.Name.ToString).Focus()
     End Sub

@@ -45,54 +45,52 @@ Partial Public Class Form1
 
             ' Val gives 0 for empty or non-numeric text, so such input, or the "Local" item, opens
             ' whichever board is found first.
-            If Val(connect.Carte.Text) = 0 Or flag = True Then
-                Dim name_Interf As String = affiche_interface(traduc(14))
-                LesFenetres.Item(name_Interf).Enabled = False
-                LesFenetres.Item(name_Interf).la1018.open()
-
-            Else
-                Dim name_interf As String = affiche_interface(connect.Carte.Text)
-                Try
-                    LesFenetres.Item(name_interf).Enabled = False
+            Dim premiere As Boolean = Val(connect.Carte.Text) = 0 Or flag = True
+            Dim name_interf As String = affiche_interface(If(premiere, traduc(14), connect.Carte.Text))
+            Try
+                LesFenetres.Item(name_interf).Enabled = False
+                If premiere Then
+                    LesFenetres.Item(name_interf).la1018.open()
+                Else
                     LesFenetres.Item(name_interf).la1018.open(CInt(connect.Carte.Text))
+                End If
 
-                Catch ex As Phidgets.PhidgetException
-                    Dim message As String
-                    Dim caption As String = "PhidgetException"
-                    ' Each code gets its own translated warning. For 8 and 32770, ifKit is also
-                    ' closed.
-                    Select Case ex.Code
-                        Case 8
-                            message = traduc(15) & vbCrLf & "Close clean current Wizard." & vbCrLf & " Please re-open it"
-                            MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            LesFenetres.Item(name_interf).la1018.close()
-                        Case 12
-                            message = traduc(16)
-                            MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        Case 32769
-                            message = traduc(17)
-                            MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        Case 32770
-                            message = traduc(18)
-                            MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            LesFenetres.Item(name_interf).la1018.close()
-                        Case Else
-                            message = "Error attaching:" & vbCrLf & e.ToString & vbCrLf & "Error description:" & ex.Description + vbCrLf + vbCrLf + "Error code " + ex.Code.ToString() + vbCrLf + "Error type: " + ex.Type.ToString() & vbCrLf
-                            MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    End Select
+            Catch ex As Phidgets.PhidgetException
+                Dim message As String
+                Dim caption As String = "PhidgetException"
+                ' Each code gets its own translated warning. For 8 and 32770, ifKit is also
+                ' closed.
+                Select Case ex.Code
+                    Case 8
+                        message = traduc(15) & vbCrLf & "Close clean current Wizard." & vbCrLf & " Please re-open it"
+                        MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        LesFenetres.Item(name_interf).la1018.close()
+                    Case 12
+                        message = traduc(16)
+                        MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Case 32769
+                        message = traduc(17)
+                        MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Case 32770
+                        message = traduc(18)
+                        MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        LesFenetres.Item(name_interf).la1018.close()
+                    Case Else
+                        message = "Error attaching:" & vbCrLf & e.ToString & vbCrLf & "Error description:" & ex.Description + vbCrLf + vbCrLf + "Error code " + ex.Code.ToString() + vbCrLf + "Error type: " + ex.Type.ToString() & vbCrLf
+                        MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Select
 
-                    ' The window is closed after every PhidgetException, whatever the code. A
-                    ' general exception leaves it open. It is enabled first: a disabled window
-                    ' ignores Close.
-                    LesFenetres.Item(name_interf).Enabled = True
-                    LesFenetres.Item(name_interf).Close()
+                ' The window is closed after every PhidgetException, whatever the code. A
+                ' general exception leaves it open. It is enabled first: a disabled window
+                ' ignores Close.
+                LesFenetres.Item(name_interf).Enabled = True
+                LesFenetres.Item(name_interf).Close()
 
-                Catch ex As Exception
-                    Dim message As String = "Exception:" & ex.Data.ToString & vbCrLf & ex.Message.ToString & vbCrLf + vbCrLf + "Error: "
-                    MessageBox.Show(message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Catch ex As Exception
+                Dim message As String = "Exception:" & ex.Data.ToString & vbCrLf & ex.Message.ToString & vbCrLf + vbCrLf + "Error: "
+                MessageBox.Show(message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
-                End Try
-            End If
+            End Try
         End If
     End Sub
 
@@ -112,15 +110,20 @@ Partial Public Class Form1
                 If connect.IP.Text.Length < 1 Or Val(connect.Port.Text.ToString) < 1 Then
                     MsgBox(traduc(20))
                 Else
-                    If Val(connect.Carte.Text) = 0 Then
-                        Dim name As String = affiche_interface(traduc(21))
+                    Dim name As String = affiche_interface(If(Val(connect.Carte.Text) = 0, traduc(21), connect.Carte.Text))
+                    Try
                         LesFenetres.Item(name).Enabled = True
-                        LesFenetres.Item(name).la1018.open(connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
-                    Else
-                        Dim name As String = affiche_interface(connect.Carte.Text)
-                        LesFenetres.Item(name).Enabled = True
-                        LesFenetres.Item(name).la1018.open(Val(connect.Carte.Text), connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
-                    End If
+                        If Val(connect.Carte.Text) = 0 Then
+                            LesFenetres.Item(name).la1018.open(connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
+                        Else
+                            LesFenetres.Item(name).la1018.open(Val(connect.Carte.Text), connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
+                        End If
+                    Catch ex As Phidgets.PhidgetException
+                        ' Comme pour une carte locale : la carte déjà ouverte est signalée et la
+                        ' fenêtre se ferme.
+                        MessageBox.Show(traduc(16), "PhidgetException", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        LesFenetres.Item(name).Close()
+                    End Try
                 End If
             End If
         End If
@@ -147,7 +150,7 @@ Partial Public Class Form1
             Return
 
         Else
-            ' A row is usable only if Verrou is set or it has a positive port. Otherwise there is
+            ' A row is usable only if Locale is set or it has a positive port. Otherwise there is
             ' no way to reach the board.
             If (fond_row("Locale") = False) And (Val(fond_row.Port) <= 0) Then
                 ' Si ce qu'il y a dans la DB est faux
@@ -168,7 +171,7 @@ Partial Public Class Form1
         Next
 
         If fond_row("Locale") = False Then
-            ' This throttle applies only to remote rows. Rows with Verrou set open locally and
+            ' This throttle applies only to remote rows. Rows with Locale set open locally and
             ' skip it.
             If DateDiff(DateInterval.Second, time_next_connexion, Now) < 25 Then
                 MsgBox(traduc(28))
@@ -187,7 +190,7 @@ Partial Public Class Form1
 
         Dim name_interf As String = affiche_interface(e.ToString)
         Try
-            ' Verrou set means the board is opened locally by serial. When it is clear, the board
+            ' Locale set means the board is opened locally by serial. When it is clear, the board
             ' is opened remotely with the row's address, port and password.
             If fond_row("Locale") = False Then
                 LesFenetres.Item(name_interf).Enabled = True
@@ -330,6 +333,8 @@ Partial Public Class Form1
             table.ReadXml(OpenFileDialog1.FileNames(i))
         Next
 
+        com.DataGridView2.Columns.Clear()
+        com.DataGridView2.AutoGenerateColumns = True
         com.DataGridView2.DataMember = String.Empty
         com.DataGridView2.DataSource = com.Data_set.Tables(0)
         ' The loaded-data window opens offset from the main form, 23 down and 450 across.
@@ -393,7 +398,7 @@ Partial Public Class Form1
 #Region "Menu lang"
     Private Sub set_lang_fr(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Francais_ToolStripMenuItem.Click
 
-        ToolStripMenuItem14.Image = My.Resources.flag_fr_png_16
+        PictureBox4.Image = My.Resources.fr_drap
 
         Thread.CurrentThread.CurrentUICulture = Français
 
@@ -412,7 +417,7 @@ Partial Public Class Form1
 
     Private Sub set_lang_uk(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Anglais_ToolStripMenuItem.Click
 
-        ToolStripMenuItem14.Image = My.Resources.flag_uk_png_16
+        PictureBox4.Image = My.Resources.Gb_drap
 
         Thread.CurrentThread.CurrentUICulture = Anglais
 
@@ -429,7 +434,7 @@ Partial Public Class Form1
 
     Private Sub set_lang_nl(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Espagnol_ToolStripMenuItem.Click
 
-        ToolStripMenuItem14.Image = My.Resources.Es_drap
+        PictureBox4.Image = My.Resources.Es_drap
 
         Thread.CurrentThread.CurrentUICulture = Espagnol
         langue_actuelle = "Español"
@@ -448,6 +453,9 @@ Partial Public Class Form1
     ''' recharge les tables de textes.
     ''' </summary>
     Private Sub Menu_trad_0()
+        ' Les textes du programme suivent la langue choisie, quelle que soit la culture qu'une
+        ' autre fenêtre donne ensuite au fil.
+        My.Resources.Culture = Thread.CurrentThread.CurrentUICulture
         Dim resources As New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         resources.ApplyResources(Me, "$this")
         For Each c As Control In Controls

@@ -383,7 +383,7 @@ Partial Public Class Interface1
                 Dim monItem1 As ToolStripItem = ChargerToolStripMenuItem.DropDownItems.Add(w("Id_Config").ToString, Nothing, AddressOf Choix_config)
                 monItem1.Name = w("Id_Config").ToString
                 monItem1.Text = w("Id_Config").ToString
-                ' Configurations whose Use flag is True are listed but cannot be chosen.
+                ' Configurations whose Systeme flag is True are listed but cannot be chosen.
                 If w("Systeme") = True Then monItem1.Enabled = False
             End If
         Next

@@ -343,17 +343,7 @@ Repeat:
             (Trim(num_de_serie) = Trim(Mid(CStr(CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), cma, CallType.Get)), 2 + CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), cma, CallType.Get).ToString.IndexOf(cbz)))) Then
                 form_interface1 = CType(My.Forms.Form1.LesFenetres(formulaire.Name), Interface1)
                 form_interface1.automate = True
-                ' Tant que le pavé la commande, la fenêtre de la carte ne se ferme ni ne change de
-                ' configuration par ses boutons et ses menus.
                 form_interface1.Quitter.Enabled = False
-                form_interface1.New_Configuration.Enabled = False
-                form_interface1.ChargerToolStripMenuItem.Enabled = False
-                form_interface1.Config_bouton.Enabled = False
-                form_interface1.ConfigToolStripMenuItem.Enabled = False
-                form_interface1.CréerToolStripMenuItem.Enabled = False
-                form_interface1.SupprimerToolStripMenuItem.Enabled = False
-                form_interface1.ModiferToolStripMenuItem.Enabled = False
-                form_interface1.Config_Carte.Enabled = False
                 ' Bindings are cleared before adding, because binding the same property twice
                 ' throws. DataSourceUpdateMode.Never keeps the link one-way, from the interface
                 ' window to this panel.
@@ -429,7 +419,7 @@ Repeat:
 
         graphique.Dispose()
 
-        ' Widest column-1 text, rounded, times gi.azs. Example: 120.4 px gives 120 × azs. An empty
+        ' Widest column-1 text, rounded, times Echelle. Example: 120.4 px gives 120 × Echelle. An empty
         ' list gives 0.
         combo.DropDownWidth = CInt(CInt(Val(largeurMax)) * My.Forms.Form1.Echelle)
     End Sub

@@ -24,8 +24,7 @@ Partial Public Class InterfaceT
     Private boutonA_Dispositif As String()
 
     ''' <summary>
-    ''' Each name must have matching "_Cube", "_Label" and "_LabelLaboratoire" controls on this
-    ''' form.
+    ''' Each name must have matching "_cosse" and "_cossetop" controls on this form.
     ''' </summary>
     Private BoutonA_IDLabel As String()
 
@@ -201,8 +200,8 @@ Partial Public Class InterfaceT
 #Region "Fonction"
 
     ''' <summary>
-    ''' Terminal coordinates are stored as text in the "_Cube" control (x) and the "_Label" control
-    ''' (y), then read back as integers to place the wires.
+    ''' Terminal coordinates are stored as text in the "_cosse" control (x) and the "_cossetop"
+    ''' control (y), then read back as integers to place the wires.
     ''' </summary>
     Public Sub tracefil()
 
@@ -268,7 +267,7 @@ Partial Public Class InterfaceT
             Else
 
                 ' The right column restarts at the top. Entry 5 gets (5-4)*14 = 14, so y =
-                ' Top+AjustementHaut+50.
+                ' Top+Decalage_Y+50.
                 Me.Controls(_Nom.ToString & "_cossetop").Text = Me.Top + ((_Compteur - 4) * 14) + objCAO.Decalage_Y + 36
 
             End If

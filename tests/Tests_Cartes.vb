@@ -26,7 +26,7 @@ Public Class Tests_Cartes
                                         c.Port.Text = port
                                         c.mdp.Text = mdp
                                         c.Carte.Text = serie
-                                        Ui.Appeler(c, "Ok_Click", c, EventArgs.Empty)
+                                        c.Ok.PerformClick()
                                     End Sub
     End Sub
 
@@ -35,31 +35,32 @@ Public Class Tests_Cartes
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Demarrer(dossier)
-                        Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem28, EventArgs.Empty)
+                        f.ToolStripMenuItem28.PerformClick()
                         Dim w As Interface1 = Derniere_fenetre(f)
                         Assert.Equal("12345", w.Aff_Num_serie.Text)
                         Assert.Equal("Interface connectée", w.TxtStatut.Text)
                         Assert.True(w.Enabled)
                         Assert.Equal("500", w.T_EA_valeur_B(0).Text)
                         Assert.Equal("Carte Locale", f.ToolStripMenuItem17.DropDownItems(w.Name).Text)
+                        f.ToolStripMenuItem28.PerformClick()
+                        Assert.Equal(1, f.LesFenetres.Count)
+                        Assert.Equal({"Cette carte est déjà ouverte."}, Ui.Messages)
                     End Sub)
     End Sub
 
     <Fact>
-    Public Sub Connexion_locale_par_numero_et_carte_deja_ouverte()
+    Public Sub Connexion_locale_par_numero_de_serie()
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Demarrer(dossier)
-                        For i As Integer = 1 To 2
-                            Ui.Dialogues("Connexion") = Sub(d As Form)
-                                                            CType(d, Connexion).Carte.Text = "67890"
-                                                            Ui.Appeler(d, "Ok_Click", d, EventArgs.Empty)
-                                                        End Sub
-                            Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem2, EventArgs.Empty)
-                        Next
+                        Ui.Dialogues("Connexion") = Sub(d As Form)
+                                                        CType(d, Connexion).Carte.Text = "67890"
+                                                        CType(d, Connexion).Ok.PerformClick()
+                                                    End Sub
+                        f.ToolStripMenuItem2.PerformClick()
                         Assert.Equal(1, f.LesFenetres.Count)
                         Assert.Equal("67890", Derniere_fenetre(f).Aff_Num_serie.Text)
-                        Assert.Contains("Cette carte est déjà ouverte.", Ui.Messages)
+                        Assert.Equal("Carte 67890", Derniere_fenetre(f).Text)
                     End Sub)
     End Sub
 
@@ -69,22 +70,27 @@ Public Class Tests_Cartes
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Demarrer(dossier)
                         Reseau("127.0.0.2", "5100", "secret", "")
-                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        f.ToolStripMenuItem3.PerformClick()
                         Assert.Equal("La connexion réseau avec la carte a échoué." & vbCrLf & "Vérifiez l'adresse et le port du serveur.", Ui.Messages.Last())
                         f.time_next_connexion = Now.AddSeconds(-30)
                         Reseau("127.0.0.1", "5100", "faux", "")
-                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        f.ToolStripMenuItem3.PerformClick()
                         Assert.Contains("Mot de passe refusé par le serveur de la carte.", Ui.Messages)
                         Assert.Equal(0, f.LesFenetres.Count)
                         Reseau("127.0.0.1", "5100", "secret", "")
-                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        f.ToolStripMenuItem3.PerformClick()
                         Assert.Contains("Attendez 25 secondes entre deux connexions réseau.", Ui.Messages)
                         f.time_next_connexion = Now.AddSeconds(-30)
                         Reseau("127.0.0.1", "5100", "secret", "")
-                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        f.ToolStripMenuItem3.PerformClick()
                         Dim w As Interface1 = Derniere_fenetre(f)
                         Assert.Equal("67890", w.Aff_Num_serie.Text)
                         Assert.Equal(Drawing.Color.Green, w.statutserveur.BackColor)
+                        f.time_next_connexion = Now.AddSeconds(-30)
+                        Reseau("127.0.0.1", "5100", "secret", "")
+                        f.ToolStripMenuItem3.PerformClick()
+                        Assert.Equal("Cette carte est déjà ouverte.", Ui.Messages.Last())
+                        Assert.Equal(1, f.LesFenetres.Count)
                     End Sub)
     End Sub
 
@@ -97,23 +103,33 @@ Public Class Tests_Cartes
                                                         CType(d, Connexion).IP.Text = "127.0.0.1"
                                                         CType(d, Connexion).Annuler.PerformClick()
                                                     End Sub
-                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        f.ToolStripMenuItem3.PerformClick()
                         Assert.Empty(Ui.Messages)
                         Reseau("", "", "", "")
-                        Ui.Appeler(f, "Connect_internet", f.ToolStripMenuItem3, EventArgs.Empty)
+                        f.ToolStripMenuItem3.PerformClick()
                         Assert.Contains("Indiquez l'adresse et le port du serveur de la carte.", Ui.Messages)
                         Assert.Equal(0, f.LesFenetres.Count)
                     End Sub)
     End Sub
 
+    ''' <summary>Le programme redémarré avec ces cartes enregistrées dans son fichier de configuration.</summary>
+    Private Shared Function Demarrer_avec(ByVal dossier As String, ParamArray ByVal cartes()() As String) As Form1
+        Dim f As Form1 = Programme.Demarrer(dossier)
+        For Each c As String() In cartes
+            f.DS_F1.Carte.AddCarteRow(c(0), "INI", False, c(1), c(2), c(3), c(4))
+        Next
+        f.DS_F1.WriteXml(f.XML_file_path_Loc)
+        Return Programme.Demarrer(dossier)
+    End Function
+
     <Fact>
     Public Sub Carte_enregistree_verrouillee_s_ouvre_en_local_une_seule_fois()
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
-                        Dim f As Form1 = Demarrer(dossier)
-                        f.DS_F1.Carte.AddCarteRow("12345", "INI", False, "True", "", "", "")
-                        f.Disconnect("12345", EventArgs.Empty)
-                        f.Disconnect("12345", EventArgs.Empty)
+                        Demarrer(dossier)
+                        Dim f As Form1 = Demarrer_avec(dossier, {"12345", "True", "", "", ""})
+                        f.ToolStripMenuItem31.DropDownItems("12345").PerformClick()
+                        f.ToolStripMenuItem31.DropDownItems("12345").PerformClick()
                         Assert.Equal(1, f.LesFenetres.Count)
                         Assert.Equal("Interface connectée", Derniere_fenetre(f).TxtStatut.Text)
                         Assert.Contains("La fenêtre de cette carte est déjà ouverte.", Ui.Messages)
@@ -124,9 +140,9 @@ Public Class Tests_Cartes
     Public Sub Carte_enregistree_reseau_s_ouvre_avec_son_adresse()
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
-                        Dim f As Form1 = Demarrer(dossier)
-                        f.DS_F1.Carte.AddCarteRow("67890", "INI", False, "False", "127.0.0.1", "5100", "secret")
-                        f.Disconnect("67890", EventArgs.Empty)
+                        Demarrer(dossier)
+                        Dim f As Form1 = Demarrer_avec(dossier, {"67890", "False", "127.0.0.1", "5100", "secret"})
+                        f.ToolStripMenuItem31.DropDownItems("67890").PerformClick()
                         Assert.Equal(Drawing.Color.Green, Derniere_fenetre(f).statutserveur.BackColor)
                         Assert.Equal("67890", Derniere_fenetre(f).Aff_Num_serie.Text)
                     End Sub)
@@ -137,15 +153,15 @@ Public Class Tests_Cartes
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Demarrer(dossier)
-                        Ui.Appeler(f, "traduc_Unload", f.ToolStripMenuItemNouveau, EventArgs.Empty)
+                        f.ToolStripMenuItemNouveau.PerformClick()
                         Dim simulee As Interface1 = Derniere_fenetre(f)
-                        Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem28, EventArgs.Empty)
+                        f.ToolStripMenuItem28.PerformClick()
                         Dim locale As Interface1 = Derniere_fenetre(f)
                         Assert.Equal("Carte Simulée 1", simulee.Titre)
                         Assert.Equal("Carte Simulée 1", simulee.Text)
                         Assert.Equal("Carte Locale", simulee.F_ToolStripMenuItem.DropDownItems(locale.Name).Text)
                         simulee.WindowState = FormWindowState.Minimized
-                        f.AfficheForme(f.ToolStripMenuItem17.DropDownItems(simulee.Name), EventArgs.Empty)
+                        f.ToolStripMenuItem17.DropDownItems(simulee.Name).PerformClick()
                         Assert.Equal(FormWindowState.Normal, simulee.WindowState)
                     End Sub)
     End Sub
@@ -156,7 +172,7 @@ Public Class Tests_Cartes
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Demarrer(dossier)
                         f.DS_F1.Carte.AddCarteRow("12345", "MAN", False, "True", "", "", "")
-                        Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem28, EventArgs.Empty)
+                        f.ToolStripMenuItem28.PerformClick()
                         Dim w As Interface1 = Derniere_fenetre(f)
                         Assert.Equal("MAN", w.Config_selectionnee)
                         Acquisition.Tests.Dossier.Cartes(dossier, Carte_locale.Replace("500,120", "640,120"))

@@ -7,7 +7,7 @@ Public Class Tests_Fenetre_principale
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Tests_Cartes.Demarrer(dossier)
-                        Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem28, EventArgs.Empty)
+                        f.ToolStripMenuItem28.PerformClick()
                         Dim w As Interface1 = Tests_Cartes.Derniere_fenetre(f)
                         f.ToolStripMenuItem29.PerformClick()
                         Assert.False(f.Visible)

@@ -57,7 +57,7 @@ Public Class Tests_Outils
                         Dim dossier As String = Acquisition.Tests.Dossier.Nouveau()
                         Dim f As Form1 = Programme.Demarrer(dossier)
                         Dim a As String = Log(dossier, "a.xml", {"2026-01-05 10:00:00", "Log0", "EA", "1"}, {"2026-01-05 11:00:00", "Log0", "EA", "2"})
-                        Ui.Appeler(f, "Menu_option", f.ToolStripMenuItem4, EventArgs.Empty)
+                        f.ToolStripMenuItem4.ShowDropDown()
                         Assert.Equal({"Ouvrir des fichiers de données...", "Table des cartes", "", "Carte"}, f.ToolStripMenuItem4.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray())
                         Ui.Choisir_fichiers(f.OpenFileDialog1, a)
                         f.ToolStripMenuItem4.DropDownItems(0).PerformClick()
@@ -77,7 +77,8 @@ Public Class Tests_Outils
                                                     table.Rows(0)("Adresse") = "192.168.0.9"
                                                     d.Close()
                                                 End Sub
-                        Ui.Appeler(f, "Tool_Option_DB", f.ToolStripMenuItem4, EventArgs.Empty)
+                        f.ToolStripMenuItem4.ShowDropDown()
+                        f.ToolStripMenuItem4.DropDownItems(1).PerformClick()
                         Dim lu As New Dataset1
                         lu.ReadXml(f.XML_file_path_Loc)
                         Assert.Equal("192.168.0.9", lu.Carte.FindByNum_serie("Carte").Adresse)
@@ -89,7 +90,7 @@ Public Class Tests_Outils
         Ui.Executer(Sub()
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Tests_Cartes.Demarrer(dossier)
-                        Ui.Appeler(f, "Connect_local", f.ToolStripMenuItem28, EventArgs.Empty)
+                        f.ToolStripMenuItem28.PerformClick()
                         f.ToolStripMenuItem33.PerformClick()
                         Dim vue As Form4 = Application.OpenForms.OfType(Of Form4)().Single()
                         Assert.Equal({"Carte Locale", "12345", "InterfaceKit 8/8/8", "Interface connectée"}, vue.Liste.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text).ToArray())

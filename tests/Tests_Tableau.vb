@@ -6,7 +6,7 @@ Public Class Tests_Tableau
 
     ''' <summary>Ouvre le tableau depuis le menu "Tableau de bord" du programme démarré dans le dossier.</summary>
     Friend Shared Function Ouvrir(ByVal f As Form1) As Tableau
-        Ui.Appeler(f, "ToolStripMenuItemModifierPavé_Click", f, EventArgs.Empty)
+        f.ToolStripMenuItemModifierPavé.PerformClick()
         Return Global.Acquisition.My.MyProject.Forms.Tableau
     End Function
 
@@ -121,10 +121,10 @@ Public Class Tests_Tableau
                         Dim dossier As String = Acquisition.Tests.Dossier.Nouveau()
                         Dim f As Form1 = Programme.Demarrer(dossier)
                         Dim t As Tableau = Ouvrir(f)
-                        Ui.Appeler(f, "fermeture_des_interfaces")
-                        Assert.True(t.IsDisposed)
+                        f.ToolStripMenuItem29.PerformClick()
+                        Assert.True(Ui.Attendre(Function() t.IsDisposed))
                         Assert.Contains("Pave1", Fichier(dossier))
-                        Assert.Equal(1, Ouvrir(f).Hashtable_Objet_Form_P.Count)
+                        Assert.Equal(1, Ouvrir(Programme.Demarrer(dossier)).Hashtable_Objet_Form_P.Count)
                         Programme.Arreter()
                     End Sub)
     End Sub

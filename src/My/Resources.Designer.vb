@@ -108,25 +108,7 @@ Namespace My.Resources
             End Get
         End Property
 
-        ''' <summary>
-        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
-        ''' </summary>
-        Friend ReadOnly Property flag_fr_png_16() As System.Drawing.Bitmap
-            Get
-                Dim obj As Object = ResourceManager.GetObject("flag_fr_png_16", resourceCulture)
-                Return CType(obj,System.Drawing.Bitmap)
-            End Get
-        End Property
 
-        ''' <summary>
-        '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
-        ''' </summary>
-        Friend ReadOnly Property flag_uk_png_16() As System.Drawing.Bitmap
-            Get
-                Dim obj As Object = ResourceManager.GetObject("flag_uk_png_16", resourceCulture)
-                Return CType(obj,System.Drawing.Bitmap)
-            End Get
-        End Property
 
         ''' <summary>
         '''   Recherche une ressource localisée de type System.Drawing.Bitmap.
