@@ -58,8 +58,8 @@ Partial Public Class Form1
             Catch ex As Phidgets.PhidgetException
                 Dim message As String
                 Dim caption As String = "PhidgetException"
-                ' Each code gets its own translated warning. For 8 and 32770, ifKit is also
-                ' closed.
+                ' Each code gets its own translated warning. For 8 and 32770, the window's board is
+                ' also closed.
                 Select Case ex.Code
                     Case 8
                         message = traduc(15) & vbCrLf & "Close clean current Wizard." & vbCrLf & " Please re-open it"
