@@ -170,7 +170,7 @@ Partial Public Class Form1
         '
         'ToolStripMenuItem17
         '
-        Me.ToolStripMenuItem17.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem18, Me.ToolStripMenuItem32, Me.ToolStripMenuItem33})
+        Me.ToolStripMenuItem17.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem32, Me.ToolStripMenuItem33})
         Me.ToolStripMenuItem17.Name = "ToolStripMenuItem17"
         resources.ApplyResources(Me.ToolStripMenuItem17, "ToolStripMenuItem17")
         '
@@ -191,7 +191,7 @@ Partial Public Class Form1
         '
         'ToolStripMenuItem31
         '
-        Me.ToolStripMenuItem31.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ToolStripMenuItem5})
+        Me.ToolStripMenuItem31.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem5})
         Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator12})
         Me.ToolStripMenuItem31.Name = "ToolStripMenuItem31"
         resources.ApplyResources(Me.ToolStripMenuItem31, "ToolStripMenuItem31")
@@ -208,7 +208,7 @@ Partial Public Class Form1
         '
         'ToolStripMenuItem6
         '
-        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem7, Me.ToolStripSeparator11, Me.ToolStripMenuItem8, Me.ToolStripSeparator8, Me.ToolStripMenuItem9, Me.Config_Capteur, Me.ToolStripMenuItem34})
+        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem7, Me.ToolStripSeparator11, Me.ToolStripMenuItem8, Me.ToolStripSeparator8, Me.ToolStripMenuItem4, Me.ToolStripMenuItem18, Me.ToolStripMenuItem9, Me.Config_Capteur, Me.ToolStripMenuItem34})
         Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
         resources.ApplyResources(Me.ToolStripMenuItem6, "ToolStripMenuItem6")
         '
