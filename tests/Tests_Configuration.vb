@@ -24,11 +24,19 @@ Public Class Tests_Configuration
                                                     Ui.Appeler(c, "Combo_Num_voie_SelectionChangeCommitted", c.Combo_Num_voie, EventArgs.Empty)
                                                     c.Libelle.Text = "Pression"
                                                     c.Enregistrer.PerformClick()
+                                                    c.Combo_type_voie.SelectedIndex = 1
+                                                    Ui.Appeler(c, "type_voie_changecommitted", c.Combo_type_voie, EventArgs.Empty)
+                                                    c.Combo_Num_voie.SelectedIndex = 2
+                                                    Ui.Appeler(c, "Combo_Num_voie_SelectionChangeCommitted", c.Combo_Num_voie, EventArgs.Empty)
+                                                    c.Libelle.Text = "Porte"
+                                                    c.Enregistrer.PerformClick()
                                                     c.Quitter.PerformClick()
                                                 End Sub
                         w.Config_bouton.PerformClick()
                         Assert.Equal("Pression", Ligne(f, "MAN", "Log", 2).Libelle)
                         Assert.Equal("Pression", w.EA2_txt.Text)
+                        Assert.Equal("Porte", Ligne(f, "MAN", "Entree", 2).Libelle)
+                        Assert.Equal("Porte", w.EL2_txt.Text)
                         Dim lu As New Dataset1
                         lu.ReadXml(f.XML_file_path_Loc)
                         Assert.Equal(1, lu.Config.Select("Libelle='Pression'").Length)
