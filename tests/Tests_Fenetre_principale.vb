@@ -30,6 +30,9 @@ Public Class Tests_Fenetre_principale
                             Dim g As Form1 = Programme.Demarrer(dossier)
                             Assert.Equal("&Connection", g.ToolStripMenuItem1.Text)
                             Assert.EndsWith("English.chm", g.HelpProvider1.HelpNamespace)
+                            Dim journal As New Form3
+                            journal.Show()
+                            g.ToolStripMenuItem36.PerformClick()
                             Assert.Equal("Board ", Form1.Textes_ressources("traduc", 13)(13))
                             g.Espagnol_ToolStripMenuItem.PerformClick()
                             Assert.Equal("&Connexion", g.ToolStripMenuItem1.Text)

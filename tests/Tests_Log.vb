@@ -53,8 +53,8 @@ Public Class Tests_Log
                                 Ui.Appeler(w, "Text_Box_Log", "0")
                             Next
                             Assert.True(File.Exists(premier.Replace("_n 1.xml", "_n 2.xml")))
-                            Assert.True(Ui.Attendre(Function() serveur.Messages.Count > 0))
-                            Assert.Contains("12345_" & Now.ToString("yyyyMMdd") & "_n 1.xml", serveur.Messages(0))
+                            Dim fini As String = "12345_" & Now.ToString("yyyyMMdd") & "_n 1.xml"
+                            Assert.True(Ui.Attendre(Function() serveur.Messages.ToArray().Any(Function(m) m.Contains(fini))))
                         End Sub)
         End Using
     End Sub
