@@ -440,8 +440,8 @@ Partial Public Class Form1
     Private Sub Close_web(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Navigateur.Visible = False
         Button1.Visible = False
-        ' This restores the 455 x 158 fixed layout that Page_Web_DocumentCompleted replaced.
-        Width = 455
+        ' This restores the 526 x 158 fixed layout that Page_Web_DocumentCompleted replaced.
+        Width = 526
         Height = 158
         FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
 
