@@ -43,6 +43,8 @@ Public Class Bouton
         Sortie_Pos_Y.Text = Me.Top + Tableau_Objets.Decalage_Y + 26
         '=== position attribuée à un démarrage par liste
         Lib_Text.DataBindings.Add(New Binding("Text", Button1, "Text", True, DataSourceUpdateMode.OnPropertyChanged))
+        ' The save follows the binding, so it sees the typed text in Button1 and its row.
+        AddHandler Lib_Text.TextChanged, AddressOf Bouton_MouseMove
         Nom_Objet.Text = Str_Suffix_Central_Sortie_nom & "" & chaine
 
         '---- creation sortie
@@ -112,7 +114,7 @@ Public Class Bouton
     ''' <summary>
     ''' The whole XML file is rewritten on every mouse move and every label text change.
     ''' </summary>
-    Private Sub Bouton_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseMove, Lib_Text.TextChanged ' on bouge la souris sur le contrôle
+    Private Sub Bouton_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseMove ' on bouge la souris sur le contrôle
         Form1.DataSet41.AcceptChanges()
         Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
     End Sub

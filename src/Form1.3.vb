@@ -576,7 +576,7 @@ Partial Public Class Form1
 
         XML_file_path_Loc = IO.Path.Combine(Chemin_Config, "Acquisition_Config.xml")
         Path_BD_loc = IO.Path.Combine(Chemin_Config, "Acquisition_Journal.xml")
-        chemin_base_capteur = IO.Path.Combine(Chemin_Config, "Acquisition_Capteurs.xml")
+        chemin_base_capteur = XML_file_path_Loc
 
         Site_web = My.Settings.Site_web
         smtp_server = My.Settings.smtp_serveur

@@ -233,9 +233,9 @@ Partial Public Class Interface1
             'traitements des capteurs actifs
             If T_EL_actif(i) = True Then
                 T_EL_txt(Val(Num_Capteur)).Show()
-                ' Only "Capteur_PWM" inputs show their counter label. Every other active type has
-                ' it hidden.
-                If T_EL_Type_capt(i) = "Capteur_PWM" Then
+                ' Only counting inputs (msgboxL(66), as in the counting code) show their counter
+                ' label. Every other active type has it hidden.
+                If T_EL_Type_capt(i) = msgboxL(66) Then
                     T_EL_valeur_CPT(Val(Num_Capteur)).Show()
                 Else
                     T_EL_valeur_CPT(Val(Num_Capteur)).Hide()
@@ -504,6 +504,7 @@ Partial Public Class Interface1
         DV_Configuration.Sort = "Numero"
         dataview10.Table = Form1.DS_F1.Config
         Log_Form.jeferme = False
+        Log_Form.DataGridView2.AllowUserToAddRows = False
         Config_Carte.DataSource = Form1.DV_Config_Titre                                                 'creation de la combobox de choix des configurations
         Config_Carte.DisplayMember = "Id_Config"
 

@@ -288,11 +288,16 @@ Repeat:
 
     End Sub
     ''' <summary>
-    ''' Lâche la fenêtre de la carte choisie avant : le statut et la case ne la suivent plus.
+    ''' Lâche la fenêtre de la carte choisie avant : le statut et la case ne la suivent plus, et
+    ''' son Quitter revient, comme quand l'automate lâche ses cartes.
     ''' </summary>
     Private Sub buf()
         Status_Inter.DataBindings.Clear()
         Interface_connectee.DataBindings.Clear()
+        If form_interface1 IsNot Nothing Then
+            form_interface1.Quitter.Enabled = True
+            form_interface1.automate = False
+        End If
         form_interface1 = Nothing
     End Sub
     Private Sub Verifier_Demarrage() Handles Sequenceur.Tick

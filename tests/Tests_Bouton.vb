@@ -113,13 +113,14 @@ Public Class Tests_Bouton
                         Dim t As Tableau = Tests_Tableau.Ouvrir(f)
                         Dim b As Bouton = t.Objects_Bouton("Bouton1")
                         Ui.Appeler(b, "OnDoubleClick", EventArgs.Empty)
-                        b.Lib_Text.Text = "Pompe"
+                        b.Lib_Text.Text = "Pompe A"
+                        Assert.Contains(">Pompe A<", Tests_Tableau.Fichier(dossier))
                         b.Location = New System.Drawing.Point(200, 150)
                         Assert.Contains("<Pos_X>200</Pos_X>", Tests_Tableau.Fichier(dossier))
                         t.Close()
                         Dim rouvert As Bouton = Tests_Tableau.Ouvrir(f).Objects_Bouton("Bouton1")
                         Assert.Equal(New System.Drawing.Point(200, 150), rouvert.Location)
-                        Assert.Equal("Pompe", rouvert.Button1.Text)
+                        Assert.Equal("Pompe A", rouvert.Button1.Text)
                         Programme.Arreter()
                     End Sub)
     End Sub

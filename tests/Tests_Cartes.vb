@@ -172,11 +172,19 @@ Public Class Tests_Cartes
                         Dim dossier As String = Nothing
                         Dim f As Form1 = Demarrer(dossier)
                         f.DS_F1.Carte.AddCarteRow("12345", "MAN", False, "True", "", "", "")
+                        ' L'entrée 1 compte : son capteur est du type des compteurs.
+                        f.DS_F1.Capteur.AddCapteurRow("CPT", "Compteur", "NUM", "PUL", "", "", "", False, "", "")
+                        Dim entree As DataRow = f.DS_F1.Config.Select("Id_Config='MAN' AND Type='Entree' AND Numero=' 1'")(0)
+                        entree("Capteur") = "CPT"
+                        entree("Activee") = True
                         f.ToolStripMenuItem28.PerformClick()
                         Dim w As Interface1 = Derniere_fenetre(f)
                         Assert.Equal("MAN", w.Config_selectionnee)
-                        Acquisition.Tests.Dossier.Cartes(dossier, Carte_locale.Replace("500,120", "640,120"))
+                        Assert.True(w.T_EL_valeur_CPT(1).Visible)
+                        Dim compte As Double = Val(w.T_EL_valeur_CPT(1).Text)
+                        Acquisition.Tests.Dossier.Cartes(dossier, Carte_locale.Replace("500,120", "640,120").Replace(";1,0,", ";1,1,"))
                         Assert.True(Ui.Attendre(Function() w.T_EA_valeur_B(0).Text = "640"))
+                        Assert.True(Ui.Attendre(Function() Val(w.T_EL_valeur_CPT(1).Text) = compte + 1))
                         w.Bouton_SL2.PerformClick()
                         Assert.True(w.la1018.outputs(2))
                         Assert.True(w.T_SL_valeur_CAL_Boo(2).Checked)

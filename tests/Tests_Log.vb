@@ -22,7 +22,11 @@ Public Class Tests_Log
                         Assert.Equal("Log0", ligne.Voie)
                         Assert.Equal(w.EA0_txt.Text, ligne.Libelle)
                         Assert.Equal("500,00", ligne.Valeur)
-                        Assert.Equal(1, log.DataGridView2.Rows.Count - If(log.DataGridView2.AllowUserToAddRows, 1, 0))
+                        For i As Integer = 1 To 5
+                            Ui.Appeler(w, "Text_Box_Log", "0")
+                        Next
+                        Assert.Equal(6, log.DataGridView2.Rows.Count)
+                        Assert.Equal(6, log.Dataset3.Log.Count)
                         log.Fermer.PerformClick()
                         Assert.False(log.Visible)
                         Assert.False(log.IsDisposed)

@@ -102,12 +102,17 @@ Public Class Tests_Outils
         Ui.Executer(Sub()
                         Dim dossier As String = Acquisition.Tests.Dossier.Nouveau()
                         Dim f As Form1 = Programme.Demarrer(dossier)
+                        ' Une base vidée et enregistrée comme le fait le dialogue des capteurs.
                         f.DS_F1.Capteur.Clear()
+                        Ui.Dialogues("Capteur") = Sub(d As Form)
+                                                      CType(d, Capteur).Enregistrer.PerformClick()
+                                                      d.Close()
+                                                  End Sub
+                        f.Config_Capteur.PerformClick()
                         f.ToolStripMenuItem9.PerformClick()
-                        Dim lu As New Dataset1
-                        lu.ReadXml(Path.Combine(dossier, "Acquisition_Capteurs.xml"))
-                        Assert.Equal(33, lu.Capteur.Count)
-                        Assert.Equal("0.244379", lu.Capteur(0).d1)
+                        f = Programme.Demarrer(dossier)
+                        Assert.Equal(33, f.DS_F1.Capteur.Count)
+                        Assert.Equal("0.244379", f.DS_F1.Capteur(0).d1)
                     End Sub)
     End Sub
 

@@ -81,6 +81,12 @@ Public Class Tests_Tableau
                         Assert.Equal(w.TxtStatut.Text, p.Status_Inter.Text)
                         Assert.True(p.Interface_connectee.Checked)
                         Assert.Contains("<num_serie>1234</num_serie>", Fichier(dossier))
+                        Assert.False(w.Quitter.Enabled)
+                        ' Le pavé qui choisit une autre carte lâche la sienne.
+                        p.num_serie_liste.SelectedIndex = p.num_serie_liste.Items.IndexOf("")
+                        Assert.True(w.Quitter.Enabled)
+                        Ui.Appeler(p, "bue", "1234")
+                        Assert.False(w.Quitter.Enabled)
 
                         Deposer(p, p.SL0_txt, "Bouton1_Sortie")
                         Assert.True(t.Objects_ALL_Lignes.ContainsKey("Pave1_SL0_Bouton1_Sortie"))
@@ -100,6 +106,9 @@ Public Class Tests_Tableau
 
                         Ui.Appeler(p, "OnDoubleClick", EventArgs.Empty)
                         Assert.Equal(New System.Drawing.Size(234, 98), p.Size)
+                        ' Le tableau fermé, ses pavés lâchent leur carte.
+                        t.Close()
+                        Assert.True(w.Quitter.Enabled)
                         Programme.Arreter()
                     End Sub)
     End Sub
