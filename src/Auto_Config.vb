@@ -67,12 +67,12 @@ Public Class Auto_Config
 
         Automate.DS_Automate.WriteXml(Automate.Fichier_Automate)
 
-        ' Stays disabled until interface1 changes again.
+        ' Stays disabled until one of the three boxes changes again.
         Enregistrer.Enabled = False
 
     End Sub
 
-    Private Sub interface_auto_change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles interface1.SelectedIndexChanged
+    Private Sub interface_auto_change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles interface1.SelectedIndexChanged, interface2.SelectedIndexChanged, interface3.SelectedIndexChanged
         Enregistrer.Enabled = True
     End Sub
 

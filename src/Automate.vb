@@ -351,6 +351,8 @@ Public Class Automate
                     ' Reset so the next Run starts the motor step again.
                     Temps0 = 1
                     Temps_frappe()
+                    ' After a stop the valve sequence resumes at its step, which Cycle1 drives.
+                    Cycle1.Start()
                 End If
 
         End Select
@@ -519,10 +521,12 @@ Public Class Automate
     End Sub
     Private Sub Commande_Close(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stop1.Click
         ' Stops all three timers before closing the four valves, so no step can reopen one
-        ' afterwards.
+        ' afterwards. The countdown under way is dropped, so the next Run starts its delay again.
         Cycle0.Stop()
         Cycle1.Stop()
         Tempo1.Stop()
+        Tempo_Cours = False
+        Tempo_Termine = False
         Tempo("Shoot_Valve", False)
         Tempo("Close_Valve", False)
         Tempo("Prime_Valve", False)

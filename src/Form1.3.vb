@@ -282,6 +282,10 @@ Partial Public Class Form1
             ' again.
             IO.File.Delete(XML_file_path_Loc)
             Init_par_defaut()
+            ' The fields are read again from the rebuilt defaults, which the rest of this
+            ' routine then uses.
+            Creer_table_config()
+            Exit Sub
 
         End Try
 
@@ -489,7 +493,7 @@ Partial Public Class Form1
         DV_Capteur.Sort = "Id_Capteur ASC"
 
         ' rajouter un filtre pour archivage
-        DV_Capteur.Table.Columns.Add("axt", DV_Capteur.Table.Columns.GetType)
+        DV_Capteur.Table.Columns.Add("axt", GetType(String))
 
         'Charger la base de donnée locale
         If IO.File.Exists(Path_BD_loc & "") = False Then

@@ -310,9 +310,9 @@ Partial Public Class Form1
                                 ' value-seconds into value-hours. Example: 12.0 held for the whole
                                 ' 3600 s gives 43200 / 3600 = 12.00, which is the hour's mean.
                                 valeur_Integre = valeur_Integre / 3600
-                                ' One row is written per hour boundary the new sample has passed,
+                                ' One row is written per hour boundary the new sample has reached,
                                 ' so a gap of several hours still yields one row per hour.
-                                Do While heure_depart > heure_fin_precedente
+                                Do While heure_depart >= heure_fin_precedente
                                     row_nv = dS3_nv_archive.Log.Rows.Add()
 
                                     row_nv.Ladate = heure_fin_precedente.ToString("dd/MM/yy HH")
@@ -377,13 +377,13 @@ Partial Public Class Form1
                             valeur_Courant = row_Courant.Item("Valeur")
                             heure_fin_nv = heure_depart
 
-                        ElseIf heure_depart > heure_fin_precedente Then
+                        ElseIf heure_depart >= heure_fin_precedente Then
                             intervalle = heure_depart - heure_fin_nv
                             ' H2S is counted as the change in value since the last kept sample,
                             ' scaled by elapsed time. Example: 100 then 130, 1800 s apart, gives
                             ' 30 × 1800 / 3600 = 15.00.
                             valeur_Integre = (row_Courant.Item("Valeur") - Val(valeur_Courant)) * intervalle.TotalSeconds / 3600
-                            Do While heure_depart > heure_fin_precedente
+                            Do While heure_depart >= heure_fin_precedente
                                 row_nv = dS3_nv_archive.Log.Rows.Add()
 
                                 row_nv.Ladate = heure_fin_precedente.ToString("dd/MM/yy HH")
@@ -417,7 +417,7 @@ Partial Public Class Form1
         Next i1
 
         ' Output goes next to the first selected file, e.g. mai.xml becomes mai_heure.xml.
-        chemin_archive_mensuel_VP = Replace(chemin_archive_mensuel_VP, ".xml", "_heure.xml")
+        chemin_archive_mensuel_VP = Replace(chemin_archive_mensuel_VP, ".xml", "_heure.xml", 1, -1, CompareMethod.Text)
         DT_nv_archive.WriteXml(chemin_archive_mensuel_VP)
         dS3_nv_archive.Log.Clear()
         dS3_nv_archive.Dispose()
@@ -440,7 +440,7 @@ Partial Public Class Form1
             ' not this Try.
             monSmtp.SendAsync(monMessage, Nothing)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

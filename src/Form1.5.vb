@@ -62,6 +62,7 @@ Partial Public Class Form1
             End If
         Next
         For Each form_enfant_form2 In list.Values
+            form_enfant_form2.Close()
         Next
         list.Clear()
         ' Permet de fermer les fenêtres Form3
@@ -343,7 +344,7 @@ Partial Public Class Form1
             End Try
         Next bufi
         ' sauvegarde du fichier 
-        fichier = Replace(fichier, tableau_texte(15), tableau_texte(58), 1, -1, CompareMethod.Binary)
+        fichier = Replace(fichier, tableau_texte(15), tableau_texte(58), 1, -1, CompareMethod.Text)
         table.WriteXml(fichier)
         table.Clear()
         table.Dispose()

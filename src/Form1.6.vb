@@ -114,9 +114,9 @@ Partial Public Class Form1
                     Try
                         LesFenetres.Item(name).Enabled = True
                         If Val(connect.Carte.Text) = 0 Then
-                            LesFenetres.Item(name).la1018.open(connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
+                            LesFenetres.Item(name).la1018.open(connect.IP.Text, CInt(Val(connect.Port.Text)), connect.mdp.Text)
                         Else
-                            LesFenetres.Item(name).la1018.open(Val(connect.Carte.Text), connect.IP.Text, CInt(connect.Port.Text), connect.mdp.Text)
+                            LesFenetres.Item(name).la1018.open(Val(connect.Carte.Text), connect.IP.Text, CInt(Val(connect.Port.Text)), connect.mdp.Text)
                         End If
                     Catch ex As Phidgets.PhidgetException
                         ' Comme pour une carte locale : la carte déjà ouverte est signalée et la
@@ -411,7 +411,7 @@ Partial Public Class Form1
         ' The stored value is the language name that Form1_Load reads, not a culture code.
         key.SetValue("LANGUE", langue_actuelle)
         LangueInterface = langue_actuelle
-        key.Flush()
+        key.Close()
 
     End Sub
 
@@ -429,7 +429,7 @@ Partial Public Class Form1
         Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(id_appli)
         key.SetValue("LANGUE", langue_actuelle)
         LangueInterface = langue_actuelle
-        key.Flush()
+        key.Close()
     End Sub
 
     Private Sub set_lang_nl(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Espagnol_ToolStripMenuItem.Click
@@ -444,7 +444,7 @@ Partial Public Class Form1
         Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(id_appli)
         key.SetValue("LANGUE", langue_actuelle)
         LangueInterface = langue_actuelle
-        key.Flush()
+        key.Close()
     End Sub
 
 

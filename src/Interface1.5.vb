@@ -196,8 +196,11 @@ Partial Public Class Interface1
         nom_fichier = Aff_Num_serie.Text + "_" + t.ToString(msgboxL(57)) + "_n" + Str(Num_fichier_log) + ".xml"
         ' A name change means the date part from msgboxL(57) has rolled over, or that recording has
         ' just started. A finished table is flushed to the old file and optionally e-mailed, and
-        ' numbering restarts at 1.
+        ' numbering restarts at 1. The row just added is the new file's first: it is kept aside
+        ' meanwhile.
         If fichier_logE_en_cours <> nom_fichier Then
+            Dim premiere_ligne() As Object = Log_Form.Dataset3.Log.Rows(Log_Form.Dataset3.Log.Rows.Count - 1).ItemArray
+            Log_Form.Dataset3.Log.Rows.RemoveAt(Log_Form.Dataset3.Log.Rows.Count - 1)
             If fichier_logE_en_cours <> String.Empty Then
                 Log_Form.Dataset3.WriteXml(IO.Path.Combine(My.Forms.Form1.Chemin_Log, fichier_logE_en_cours))
                 If My.Forms.Form1.envoi_email = "Oui" Then
@@ -205,6 +208,7 @@ Partial Public Class Interface1
                 End If
             End If
             Log_Form.Dataset3.Log.Clear()
+            Log_Form.Dataset3.Log.Rows.Add(premiere_ligne)
             Num_fichier_log = 1
             nom_fichier = Aff_Num_serie.Text + "_" + t.ToString(msgboxL(57)) + "_n" + Str(Num_fichier_log) + ".xml"
             fichier_logE_en_cours = nom_fichier
@@ -244,10 +248,13 @@ Partial Public Class Interface1
         mailMsg.BodyEncoding = System.Text.Encoding.UTF8
         mailMsg.Body = msgboxL(20)
         AddHandler smtpClient.SendCompleted, AddressOf smtp_SendCompleted
-        smtpClient.SendAsync(mailMsg, Nothing)
+        smtpClient.SendAsync(mailMsg, mailMsg)
     End Sub
 
     Public Sub smtp_SendCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        ' The send has ended: the message, with its attachment's file, and the client are released.
+        CType(e.UserState, MailMessage).Dispose()
+        CType(sender, SmtpClient).Dispose()
     End Sub
 
 #End Region

@@ -81,7 +81,8 @@ Public Class Tests_Cartes
                         f.ToolStripMenuItem3.PerformClick()
                         Assert.Contains("Attendez 25 secondes entre deux connexions réseau.", Ui.Messages)
                         f.time_next_connexion = Now.AddSeconds(-30)
-                        Reseau("127.0.0.1", "5100", "secret", "")
+                        ' Le dialogue prend "5100x" pour le port 5100.
+                        Reseau("127.0.0.1", "5100x", "secret", "")
                         f.ToolStripMenuItem3.PerformClick()
                         Dim w As Interface1 = Derniere_fenetre(f)
                         Assert.Equal("67890", w.Aff_Num_serie.Text)

@@ -20,6 +20,18 @@ Public Class Tests_Demarrage
                         Assert.NotNull(g.DS_F1.Carte.FindByNum_serie("4242"))
                         Assert.Equal(100, g.DS_F1.Config.Count)
                         Programme.Arreter()
+
+                        ' Un réglage manquant : le fichier est recréé et les réglages relus.
+                        lu = New Dataset1
+                        lu.ReadXml(fichier)
+                        lu.Appli_Config.Rows.Find("Maj_BD").Delete()
+                        lu.WriteXml(fichier)
+                        Dim h As Form1 = Programme.Demarrer(dossier)
+                        Assert.Contains("Il y a eu un problemes , le fichier de paramétrage va être recréer", Ui.Messages)
+                        Assert.Equal("Thermocouple_3", h.Maj_bd)
+                        Assert.Equal("10", h.Maj_bd_Pas)
+                        Assert.Equal(2, h.ToolStripMenuItem31.DropDownItems.Count)
+                        Programme.Arreter()
                     End Sub)
     End Sub
 

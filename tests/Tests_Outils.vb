@@ -26,6 +26,14 @@ Public Class Tests_Outils
                         lu = New Dataset3
                         lu.ReadXml(a)
                         Assert.Equal(1, lu.Log.Count)
+                        ' Une extension en majuscules : le fichier choisi reste tel quel.
+                        Dim c As String = Log(dossier, "C.XML", {"2026-01-05 13:00:00", "Log0", "EA", "4"})
+                        Ui.Choisir_fichiers(f.OpenFileDialog1, c, b)
+                        f.ToolStripMenuItem7.PerformClick()
+                        lu = New Dataset3
+                        lu.ReadXml(c)
+                        Assert.Equal(1, lu.Log.Count)
+                        Assert.True(File.Exists(Path.Combine(dossier, "C_fusion.xml")))
                     End Sub)
     End Sub
 
@@ -39,15 +47,32 @@ Public Class Tests_Outils
                                               {"2026-01-05 11:00:00", "Vap. Traitée0", "A", "30"}, {"2026-01-05 11:30:00", "Vap. Traitée0", "A", "40"},
                                               {"2026-01-05 12:15:00", "Vap. Traitée0", "A", "50"},
                                               {"2026-01-05 10:00:00", "H2S0", "B", "100"}, {"2026-01-05 10:30:00", "H2S0", "B", "130"},
-                                              {"2026-01-05 12:30:00", "H2S0", "B", "160"})
+                                              {"2026-01-05 12:30:00", "H2S0", "B", "160"},
+                                              {"2026-01-05 10:00:00", "Vap. Traitée1", "C", "10"}, {"2026-01-05 11:30:00", "Vap. Traitée1", "C", "20"},
+                                              {"2026-01-05 12:00:00", "Vap. Traitée1", "C", "30"}, {"2026-01-05 12:30:00", "Vap. Traitée1", "C", "40"},
+                                              {"2026-01-05 10:00:00", "H2S1", "D", "100"}, {"2026-01-05 10:30:00", "H2S1", "D", "130"},
+                                              {"2026-01-05 12:00:00", "H2S1", "D", "160"}, {"2026-01-05 12:30:00", "H2S1", "D", "170"})
                         Ui.Choisir_fichiers(f.OpenFileDialog1, a)
                         f.ToolStripMenuItem8.PerformClick()
                         Dim lu As New DataSet
                         lu.ReadXml(Path.Combine(dossier, "mai_heure.xml"))
                         Dim heures As DataRow() = lu.Tables(0).Select("Voie IS NOT NULL", "Voie")
-                        Assert.Equal(2, heures.Length)
+                        Assert.Equal(4, heures.Length)
                         Assert.Equal({"H2S0", "05/01/26 12", "060.00"}, {heures(0)("Voie"), heures(0)("Ladate"), heures(0)("Valeur")})
-                        Assert.Equal({"Vap. Traitée0", "05/01/26 12", "035.00"}, {heures(1)("Voie"), heures(1)("Ladate"), heures(1)("Valeur")})
+                        Assert.Equal({"Vap. Traitée0", "05/01/26 12", "035.00"}, {heures(2)("Voie"), heures(2)("Ladate"), heures(2)("Valeur")})
+                        ' Un relevé pile sur la fin de l'heure la clôt : 10 puis 20 une demi-heure chacun, et
+                        ' 130 puis 160 une heure et demie plus tard.
+                        Assert.Equal({"Vap. Traitée1", "05/01/26 12", "015.00"}, {heures(3)("Voie"), heures(3)("Ladate"), heures(3)("Valeur")})
+                        Assert.Equal({"H2S1", "05/01/26 12", "045.00"}, {heures(1)("Voie"), heures(1)("Ladate"), heures(1)("Valeur")})
+                        ' Une extension en majuscules : l'archive choisie n'est pas écrasée.
+                        Dim juin As String = Path.Combine(dossier, "JUIN.XML")
+                        File.Move(a, juin)
+                        Ui.Choisir_fichiers(f.OpenFileDialog1, juin)
+                        f.ToolStripMenuItem8.PerformClick()
+                        Assert.True(File.Exists(Path.Combine(dossier, "JUIN_heure.xml")))
+                        Dim source As New Dataset3
+                        source.ReadXml(juin)
+                        Assert.Equal(16, source.Log.Count)
                     End Sub)
     End Sub
 
