@@ -118,7 +118,7 @@ Public Class Bouton
         Form1.DataSet41.AcceptChanges()
         Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
     End Sub
-    Private Sub TestToolStripMenuItem1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T2ToolStripMenuItem.Click
+    Private Sub Copier_Bouton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T2ToolStripMenuItem.Click
         Dim valCnt As Integer = 1
         ' First free name from Bouton1 upward. If Bouton1 and Bouton2 exist, the copy is Bouton3.
         While Tableau_Objets.Objects_Bouton.ContainsKey("Bouton" & valCnt.ToString())
@@ -149,7 +149,7 @@ Public Class Bouton
         Tableau_Objets.chargement_Bouton("Bouton" & valCnt.ToString)
         Tableau_Objets.mode_edition = True
     End Sub
-    Private Sub T2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T3ToolStripMenuItem.Click ' Fermeture contrôle
+    Private Sub Supprimer_Bouton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T3ToolStripMenuItem.Click ' Fermeture contrôle
         ' Linked comments and wires are cleared first, while this control's entries still exist.
         ' Close comes last.
         REMOVE_SORTIE()
@@ -212,7 +212,7 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
         Tableau_Objets.Refresh()
         mode_Selection = False
     End Sub
-    Private Sub Bouton_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click 'sortie
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click 'sortie
         ' Shift+click is kept for other actions and does not drive the output.
         If My.Computer.Keyboard.ShiftKeyDown = True Then Exit Sub
         ' Pulse mode sets the output on and lets the timer turn it off after Duree_Impulsion_set
@@ -232,7 +232,7 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
             End If
         End If
     End Sub
-    Private Sub Duree_Impulsion_Timer_Tick(ByVal sotie As Object, ByVal e As System.EventArgs) Handles Duree_Impulsion_Timer.Tick 'timer envoi impusion
+    Private Sub Duree_Impulsion_Timer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Duree_Impulsion_Timer.Tick 'timer envoi impusion
         ' Stopped first so the timer fires once per pulse.
         Duree_Impulsion_Timer.Stop()
         Sortie.Checked = False
@@ -264,7 +264,7 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
         If My.Computer.Keyboard.ShiftKeyDown = True Then Exit Sub
         Button1.DoDragDrop(Me.Name.ToString & "_Sortie", DragDropEffects.Copy Or DragDropEffects.Move)
     End Sub
-    Private Sub Bouton_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseClick ' RESORE ARRANGEMENT 
+    Private Sub Button1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseClick ' RESORE ARRANGEMENT 
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If My.Computer.Keyboard.CtrlKeyDown = False Then Exit Sub
         If My.Computer.Keyboard.ShiftKeyDown = False Then Exit Sub
@@ -285,7 +285,7 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
         tracefil()
         mode_MouseMove = False
     End Sub
-    Private Sub izi(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseMove, Nom_Objet.MouseMove 'bouge le controle hors sortie posypos X
+    Private Sub Pos_Deplacement(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseMove, Nom_Objet.MouseMove 'bouge le controle hors sortie posypos X
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If mode_MouseMove = False Then Exit Sub
         Dim lx, ly As Long

@@ -76,7 +76,7 @@ Public Class Tests_Bouton
                         Tests_Tableau.Deposer(p, p.SL1_txt, "Bouton1_Sortie")
                         Tests_Tableau.Touches(True, True)
                         Try
-                            Ui.Appeler(b, "Bouton_MouseDown", b.Button1, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                            Ui.Appeler(b, "Button1_MouseClick", b.Button1, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                         Finally
                             Tests_Tableau.Touches(False, False)
                         End Try
