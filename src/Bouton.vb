@@ -15,7 +15,7 @@ Public Class Bouton
     Dim mode_MouseMove As Boolean = False
     Friend Event Nouvelle_Pos_Sortie()
     '----- variable
-    Dim Str_Suffix_Central_Sortie_nom As String = "Bouton"
+    Dim Prefixe_Nom As String = "Bouton"
     Dim Text_Périod_evenement_27 As String = "Sortie"
     Friend chaine As String = String.Empty
     Dim Etat_flag(10) As String
@@ -34,7 +34,7 @@ Public Class Bouton
             If CeCulture = "Chinois" Then System.Threading.Thread.CurrentThread.CurrentUICulture = monCultureCH
             ' Any other language value falls back to French.
             If CeCulture <> "English" And ceculture <> "Français" And CeCulture <> "Chinois" Then System.Threading.Thread.CurrentThread.CurrentUICulture = monCulture
-        ' Must run before Nom_Objet is built, since it replaces Str_Suffix_Central_Sortie_nom from
+        ' Must run before Nom_Objet is built, since it replaces Prefixe_Nom from
         ' the resources.
         Traduction()
 
@@ -45,22 +45,22 @@ Public Class Bouton
         Lib_Text.DataBindings.Add(New Binding("Text", Button1, "Text", True, DataSourceUpdateMode.OnPropertyChanged))
         ' The save follows the binding, so it sees the typed text in Button1 and its row.
         AddHandler Lib_Text.TextChanged, AddressOf Bouton_MouseMove
-        Nom_Objet.Text = Str_Suffix_Central_Sortie_nom & "" & chaine
+        Nom_Objet.Text = Prefixe_Nom & "" & chaine
 
         '---- creation sortie
 
-        Dim Determine_Robinet_2 As New Tableau.structure_Sorties
-        Determine_Robinet_2.Id_Event = "Sortie"
+        Dim Sortie_Bouton As New Tableau.structure_Sorties
+        Sortie_Bouton.Id_Event = "Sortie"
         ' Output id is the form name plus "_Sortie", for example Bouton3_Sortie.
-        Determine_Robinet_2.Id_Sortie = Me.Name & "_" & Determine_Robinet_2.Id_Event  '-----
-        Determine_Robinet_2.Type_Objet = "Bouton"
-        Determine_Robinet_2.La_Form_Sortie = Me
-        Determine_Robinet_2.Type_Sortie = "Analogique"
-        Determine_Robinet_2.Type_data = "Boolean"
+        Sortie_Bouton.Id_Sortie = Me.Name & "_" & Sortie_Bouton.Id_Event  '-----
+        Sortie_Bouton.Type_Objet = "Bouton"
+        Sortie_Bouton.La_Form_Sortie = Me
+        Sortie_Bouton.Type_Sortie = "Analogique"
+        Sortie_Bouton.Type_data = "Boolean"
         '---- ajout au tableau + prise en charge valeur initiale chaine
-        Tableau_Objets.Hashtable_Sorties_P.Add(Determine_Robinet_2.Id_Sortie, Determine_Robinet_2)
+        Tableau_Objets.Hashtable_Sorties_P.Add(Sortie_Bouton.Id_Sortie, Sortie_Bouton)
         '---- ajout dans le xml
-        Tableau_Objets.DataSet51.Sorties.AddSortiesRow(Determine_Robinet_2.Id_Sortie, Str_Suffix_Central_Sortie_nom & "" & chaine & "_" & Text_Périod_evenement_27, "Boolean")
+        Tableau_Objets.DataSet51.Sorties.AddSortiesRow(Sortie_Bouton.Id_Sortie, Prefixe_Nom & "" & chaine & "_" & Text_Périod_evenement_27, "Boolean")
 
 
         If Tableau_Objets.Case_A_Cocher_Agrandissement_form Then
@@ -166,20 +166,19 @@ Public Class Bouton
     End Sub
     Private Sub REMOVE_SORTIE() '--- supprime sortie automatique 
         mode_Selection = True
-        Dim older As New SortedList(Of String, System.Windows.Forms.Label)
+        Dim etiquettes As New SortedList(Of String, System.Windows.Forms.Label)
         For Each kpv As KeyValuePair(Of String, Tableau.structure_Liaisons) In Tableau_Objets.Hashtable_Liaisons_P
-            Dim objectglobalbouton = kpv.Value
-            If objectglobalbouton.Id_Sortie = Me.Name & "_Sortie" Then
-                objectglobalbouton = kpv.Value
-                Dim CurrentControl As Label = objectglobalbouton.La_Form_Entree.Controls(kpv.Value.Id_Entree & "_txt")
+            Dim liaison = kpv.Value
+            If liaison.Id_Sortie = Me.Name & "_Sortie" Then
+                Dim CurrentControl As Label = liaison.La_Form_Entree.Controls(kpv.Value.Id_Entree & "_txt")
                 ' Labels are gathered by Nom_Objet_Sortie. SortedList.Add throws if two matches
                 ' share the same Nom_Objet_Sortie.
-                older.Add(kpv.Value.Nom_Objet_Sortie, CurrentControl)
+                etiquettes.Add(kpv.Value.Nom_Objet_Sortie, CurrentControl)
             End If
         Next kpv
 
         '---- modif des propriétés du controle ---
-        For Each kpv As KeyValuePair(Of String, System.Windows.Forms.Label) In older
+        For Each kpv As KeyValuePair(Of String, System.Windows.Forms.Label) In etiquettes
             kpv.Value.Text = String.Empty
         Next
 
@@ -189,8 +188,7 @@ Public Class Bouton
         Form1.DataSet41.WriteXml(Tableau_Objets.Dataset_XmlPath)
         '------ suppression des lignes -----
 Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Ligne) In Tableau_Objets.Objects_ALL_Lignes
-            Dim objectglobalbouton = kpv.Value
-            If objectglobalbouton.Nom_cont = Me.Name Then
+            If kpv.Value.Nom_cont = Me.Name Then
                 If kpv.Value.Id_Event = "Sortie" Then
 
                     ' All five shapes of a wire are disposed before the entry is removed. The key
@@ -262,7 +260,7 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
         If My.Computer.Keyboard.CtrlKeyDown = False Then Exit Sub
         If My.Computer.Keyboard.ShiftKeyDown = True Then Exit Sub
-        Button1.DoDragDrop(Me.Name.ToString & "_Sortie", DragDropEffects.Copy Or DragDropEffects.Move)
+        Button1.DoDragDrop(Me.Name & "_Sortie", DragDropEffects.Copy Or DragDropEffects.Move)
     End Sub
     Private Sub Button1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseClick ' RESORE ARRANGEMENT 
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
@@ -315,8 +313,7 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
         Sortie_Pos_Y.Text = Me.Top + Tableau_Objets.Decalage_Y + 26   ' position vertical du controle dans sa forme
         ' ---- pour toutes les lignes reliées à la sortie du controle
         For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Ligne) In Tableau_Objets.Objects_ALL_Lignes
-            Dim boutnregle = kpv.Value
-            If boutnregle.Nom_cont = Me.Name Then
+            If kpv.Value.Nom_cont = Me.Name Then
                 If kpv.Value.Id_Event = "Sortie" Then
                     With kpv.Value
                         ' Order matters. Ligne_fil_com starts at the anchor, fil_1 starts at the
@@ -346,7 +343,7 @@ Repetition: For Each kpv As KeyValuePair(Of String, Tableau.structure_shape_Lign
             ' compares equal to String.Empty in Visual Basic.
             If rm.GetString(MonControle.Name & "_Text") <> String.Empty Then MonControle.Text = rm.GetString(MonControle.Name & "_Text")
         Next MonControle
-        Str_Suffix_Central_Sortie_nom = rm.GetString("Sortie_Name")
+        Prefixe_Nom = rm.GetString("Sortie_Name")
         Text_Périod_evenement_27 = rm.GetString("Text_Périod_evenement_27")
         '----- context menu -----
         TestToolStripMenuItem.Text = rm.GetString("Param_context_Bouton")
