@@ -50,7 +50,7 @@ Public Class Automate
         ' done, only slot 1 feeds the displays, and Run is enabled.
         If Ordre_Démarrage > 10 Then
             Sequenceur.Stop()
-            Str_ctr_I_p(Num_Serie(1), 1)
+            Mise_En_Place_Liaisons(Num_Serie(1), 1)
             run.Enabled = True
         ElseIf Num_Serie(Ordre_Démarrage) = String.Empty Then
             Ordre_Démarrage = Ordre_Démarrage + 1
@@ -86,17 +86,17 @@ Public Class Automate
 
             DV.Table = DS_Automate.Automate
             DS_Automate.Clear()
-            Config_Click()
+            Init_par_defaut()
         Else
             DS_Automate.ReadXml(Fichier_Automate)
         End If
         ' Runs on both branches. When the file was missing, the defaults were just added by
-        ' Config_Click.
-        run_Click()
+        ' Init_par_defaut.
+        Chargement_Configuration()
         DV.Table = DS_Automate.Automate
         DV.Sort = "Nom_Parametre"
 
-        ' Num_Serie is only filled by run_Click, so these lines must follow it.
+        ' Num_Serie is only filled by Chargement_Configuration, so these lines must follow it.
         Num_Inter1.Text = Num_Serie(1)
         Num_Inter2.Text = Num_Serie(2)
         Num_Inter3.Text = Num_Serie(3)
@@ -137,7 +137,7 @@ Public Class Automate
         StatutInter(Numero_Ordre_Interface).DataBindings.Add(New Binding("ForeColor", [Interface](Numero_Ordre_Interface).TxtStatut, "ForeColor"))
         StatutInter(Numero_Ordre_Interface).DataBindings.Add(New Binding("BackColor", [Interface](Numero_Ordre_Interface).TxtStatut, "BackColor"))
     End Sub
-    Private Sub Str_ctr_I_p(ByVal num_de_serie As String, ByVal Numero_Ordre_Interface As Short)
+    Private Sub Mise_En_Place_Liaisons(ByVal num_de_serie As String, ByVal Numero_Ordre_Interface As Short)
         ' Mise en place des liaisons.
         Label1.DataBindings.Clear()
         Label1.DataBindings.Add(New Binding("Visible", [Interface](Numero_Ordre_Interface).EL3, "Visible"))
@@ -186,7 +186,7 @@ Public Class Automate
             If num_de_serie = Form1.LesFenetres(F.Name).Aff_Num_serie.Text Or "NumSerie" + num_de_serie.ToString = Form1.LesFenetres(F.Name).Text Then
                 [Interface](Numero_Ordre_Interface) = Form1.LesFenetres(F.Name)
                 [Interface](Numero_Ordre_Interface).automate = True
-                ' The interface form cannot be closed while this form uses it. Action_go_Click
+                ' The interface form cannot be closed while this form uses it. Quitter_Click
                 ' enables it again.
                 [Interface](Numero_Ordre_Interface).Quitter.Enabled = False
                 Interface_démarrage(Numero_Ordre_Interface) = True
@@ -220,7 +220,7 @@ Public Class Automate
     Private Sub Config_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Config.Click
         Auto_Config.ShowDialog()
     End Sub
-    Private Sub Action_go_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quitter.Click
+    Private Sub Quitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quitter.Click
         Dim k As Short
         For k = 1 To 3 Step 1
             ' And, not AndAlso, so both operands are always evaluated. The Catch covers a slot
@@ -236,7 +236,7 @@ Public Class Automate
         Next k
         Me.Close()
     End Sub
-    Private Sub run_Click()
+    Private Sub Chargement_Configuration()
 
         Dim item As DataRow
         For Each item In DS_Automate.Automate.Rows
@@ -254,7 +254,7 @@ Public Class Automate
 
             temp.Objet.Text = item("Val_Num").ToString
             temp.cmd = item("Val_Text").ToString
-            ' For example, Shoot_Valve gives Shoot_Valve_cmd. Str_ctr_I_p binds that label's
+            ' For example, Shoot_Valve gives Shoot_Valve_cmd. Mise_En_Place_Liaisons binds that label's
             ' Visible to the output state.
             temp.pc = item("Nom_Parametre").ToString + "_cmd"
             ' The hidden checkbox mirrors the output state, and Tempo reads it to decide whether
@@ -298,12 +298,12 @@ Public Class Automate
     ''' Rebuilds the default configuration and overwrites Fichier_Automate. It is only called when
     ''' the file is missing.
     ''' </summary>
-    Private Sub Config_Click()
+    Private Sub Init_par_defaut()
 
         DS_Automate.Clear()
 
-        ' The names here must match control names on this form, because run_Click and the handlers
-        ' look up Controls and Conf_active by them.
+        ' The names here must match control names on this form, because Chargement_Configuration and
+        ' the handlers look up Controls and Conf_active by them.
         DS_Automate.Automate.Rows.Add("Maître", "Nom_Automate", "Automate", String.Empty, String.Empty, String.Empty, "etat")
         DS_Automate.Automate.Rows.Add("Maître", "Main_Motor", "Main Motor", "1", "Valve", "0", "etat")
         DS_Automate.Automate.Rows.Add("Maître", "Main_Motor_seuil_de_déclenchement_I", "Main_Motor_unite", "1", "Tension", "0", "etat")
@@ -321,8 +321,8 @@ Public Class Automate
         DS_Automate.Automate.Rows.Add("Maître", "Inter2", "Automate_2", "2", "Numéro de série", String.Empty, "etat")
         DS_Automate.Automate.Rows.Add("Maître", "Inter3", "Automate_3", "3", "Numéro de série", String.Empty, "etat")
 
-        ' Written before run_Click reads the rows, so the next start loads this file instead of
-        ' rebuilding it.
+        ' Written before Chargement_Configuration reads the rows, so the next start loads this file
+        ' instead of rebuilding it.
         DS_Automate.WriteXml(Fichier_Automate)
 
     End Sub
@@ -489,7 +489,7 @@ Public Class Automate
             Deroulement_Tempo_label = Deroulement_tempo.ToString + "_A"
             Controls(Deroulement_Tempo_label).Text = TimeSpan.FromSeconds(0).ToString
             Controls(Deroulement_Tempo_label).Visible = True
-            temp_temp_tempo = Date.Now
+            Debut_Tempo = Date.Now
             ' Seconds text converted implicitly to Short.
             Temps_Tempo = Conf_active(Deroulement_tempo).Objet.Text
             Tempo1.Interval = 1000
@@ -535,13 +535,13 @@ Public Class Automate
 
     '*********************    FIN PROCEDURES DES BOUTONS   ***********************************************************
 
-    Private Sub Vers_Sub(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sequenceur.Tick
+    Private Sub Sequenceur_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sequenceur.Tick
         Ordre_S()
     End Sub
-    Private Sub Act_Sub(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cycle1.Tick
+    Private Sub Cycle1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cycle1.Tick
         Temps_frappe()
     End Sub
-    Private Sub Act_Moteur_Sub(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cycle0.Tick
+    Private Sub Cycle0_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cycle0.Tick
         Demarrage_Moteur()
     End Sub
 
@@ -550,14 +550,14 @@ Public Class Automate
     Dim Deroulement_Tempo_label As String
     Dim Tempo_Cours As Boolean
     Dim Tempo_Termine As Boolean
-    Dim temp_temp_tempo As Date
+    Dim Debut_Tempo As Date
     Dim Temps_Tempo As Short
 
     Public Function Tempo_decompte(ByVal sender As Object, ByVal e As System.EventArgs) As Boolean Handles Tempo1.Tick
         ' Whole seconds elapsed since the start. With a delay of "20" the countdown ends on the
         ' first tick that counts 20. Temps is Short, so elapsed times above 32767 s raise an
         ' OverflowException.
-        Dim Temps As Short = DateDiff(DateInterval.Second, temp_temp_tempo, Date.Now)
+        Dim Temps As Short = DateDiff(DateInterval.Second, Debut_Tempo, Date.Now)
         If Temps < Conf_active(Deroulement_tempo).Objet.Text Then
             Controls(Deroulement_Tempo_label).Text = TimeSpan.FromSeconds(Temps).ToString
             Tempo1.Interval = 1000
