@@ -1,16 +1,16 @@
 Public Class Automate
 
     '   Structure d'automate
-    Structure ac ' configuration_active  
-        Dim siv As String       ' 0 
+    Structure Parametre_Automate ' configuration_active  
+        Dim Id_Automate As String       ' 0 
         Dim Nom As String       ' 1
-        Dim numero_de_serie As String       ' 2
-        Dim unite As String       ' 3
+        Dim Libelle As String       ' 2
+        Dim Num_Interface As String       ' 3
         Dim interacteur As String       ' 4
         Dim Objet As System.Windows.Forms.Label        ' 5
         Dim cmd As String       ' 6
-        Dim pc As String        ' 7
-        Dim cmd_time_out As Windows.Forms.CheckBox      ' 8   
+        Dim Nom_cmd As String        ' 7
+        Dim Etat_Sortie As Windows.Forms.CheckBox      ' 8   
     End Structure
 
     '   Variables de design
@@ -27,8 +27,8 @@ Public Class Automate
     Dim change_de_valeur As Boolean = False
 
     '   Variables de Gestion
-    Public Conf_active As New SortedList(Of String, ac)
-    Dim temp As ac
+    Public Conf_active As New SortedList(Of String, Parametre_Automate)
+    Dim temp As Parametre_Automate
     Public DV As New DataView
 
     '**********************************************************************************************************
@@ -114,9 +114,7 @@ Public Class Automate
             If liste_carte(num_de_serie) Then
 
                 If Not Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).IsNull("Num_serie") Then
-                    Dim Test As DataRow
-                    Test = Form1.DS_F1.Carte.FindByNum_serie(num_de_serie)
-                    Form1.Disconnect(Test.Item("Num_serie"), System.EventArgs.Empty)
+                    Form1.Disconnect(Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).Item("Num_serie"), System.EventArgs.Empty)
 
                 Else
                     MsgBox("Temporisation faux")
@@ -150,14 +148,14 @@ Public Class Automate
 
         Interface_démarrage(Numero_Ordre_Interface) = True
 
-        For Each ee As KeyValuePair(Of String, ac) In Conf_active
-            If Conf_active(ee.Key.ToString()).interacteur = "Valve" Then
-                Controls(Conf_active(ee.Key.ToString()).pc).DataBindings.Clear()
+        For Each ee As KeyValuePair(Of String, Parametre_Automate) In Conf_active
+            If Conf_active(ee.Key).interacteur = "Valve" Then
+                Controls(Conf_active(ee.Key).Nom_cmd).DataBindings.Clear()
                 ' Both the _cmd label and the hidden checkbox follow the output given by
-                ' Objet.Text on the interface chosen by unite.
-                Controls(Conf_active(ee.Key.ToString()).pc).DataBindings.Add(New Binding("Visible", [Interface](Conf_active(ee.Key.ToString()).unite).T_SL_valeur_CAL_Boo(Conf_active(ee.Key.ToString()).Objet.Text), "Checked"))
-                Conf_active(ee.Key.ToString()).cmd_time_out.DataBindings.Clear()
-                Conf_active(ee.Key.ToString()).cmd_time_out.DataBindings.Add(New Binding("Checked", [Interface](Conf_active(ee.Key.ToString()).unite).T_SL_valeur_CAL_Boo(Conf_active(ee.Key.ToString()).Objet.Text), "Checked"))
+                ' Objet.Text on the interface chosen by Num_Interface.
+                Controls(Conf_active(ee.Key).Nom_cmd).DataBindings.Add(New Binding("Visible", [Interface](Conf_active(ee.Key).Num_Interface).T_SL_valeur_CAL_Boo(Conf_active(ee.Key).Objet.Text), "Checked"))
+                Conf_active(ee.Key).Etat_Sortie.DataBindings.Clear()
+                Conf_active(ee.Key).Etat_Sortie.DataBindings.Add(New Binding("Checked", [Interface](Conf_active(ee.Key).Num_Interface).T_SL_valeur_CAL_Boo(Conf_active(ee.Key).Objet.Text), "Checked"))
             End If
         Next ee
         ' Sends every output to off once the bindings exist.
@@ -206,7 +204,7 @@ Public Class Automate
             Exit Sub
         End If
         ' The sender's name must be a key in Conf_active. SL_Action toggles that output directly.
-        [Interface](Conf_active(sender.name().ToString()).unite).SL_Action(Conf_active(sender.name().ToString()).Objet.Text)
+        [Interface](Conf_active(sender.name().ToString()).Num_Interface).SL_Action(Conf_active(sender.name().ToString()).Objet.Text)
     End Sub
     Private Sub top_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles au_top.Click
         If Not TopMost Then
@@ -241,10 +239,10 @@ Public Class Automate
         Dim item As DataRow
         For Each item In DS_Automate.Automate.Rows
 
-            temp.siv = item("Id_Automate").ToString
+            temp.Id_Automate = item("Id_Automate").ToString
             temp.Nom = item("Nom_Parametre").ToString
-            temp.numero_de_serie = item("Lib_Parametre").ToString
-            temp.unite = item("Num_Interface").ToString
+            temp.Libelle = item("Lib_Parametre").ToString
+            temp.Num_Interface = item("Num_Interface").ToString
             temp.interacteur = item("Type_Data").ToString
             temp.Objet = New Windows.Forms.Label()
             ' Added to the form so the label's bindings get a binding context. The same applies to
@@ -256,23 +254,20 @@ Public Class Automate
             temp.cmd = item("Val_Text").ToString
             ' For example, Shoot_Valve gives Shoot_Valve_cmd. Mise_En_Place_Liaisons binds that label's
             ' Visible to the output state.
-            temp.pc = item("Nom_Parametre").ToString + "_cmd"
+            temp.Nom_cmd = item("Nom_Parametre").ToString + "_cmd"
             ' The hidden checkbox mirrors the output state, and Tempo reads it to decide whether
             ' to toggle.
-            temp.cmd_time_out = New Windows.Forms.CheckBox()
-            Me.Controls.Add(temp.cmd_time_out)
-            temp.cmd_time_out.Visible = False
+            temp.Etat_Sortie = New Windows.Forms.CheckBox()
+            Me.Controls.Add(temp.Etat_Sortie)
+            temp.Etat_Sortie.Visible = False
 
             ' SortedList.Add throws on a duplicate key, so each Nom_Parametre value in the XML must be
             ' unique.
             Conf_active.Add(item("Nom_Parametre").ToString, temp)
 
-            Dim temp2 As ac
-            temp2 = Conf_active(item("Nom_Parametre").ToString)
-
             ' Ties the hidden label to the row's Val_Num column with OnPropertyChanged, so values
             ' set by Equal_state reach the dataset before WriteXml.
-            temp2.Objet.DataBindings.Add(New Binding("Text", item, "Val_Num", True, DataSourceUpdateMode.OnPropertyChanged))
+            Conf_active(item("Nom_Parametre").ToString).Objet.DataBindings.Add(New Binding("Text", item, "Val_Num", True, DataSourceUpdateMode.OnPropertyChanged))
 
             If item("Type_Data").ToString = "Temporisation" Then
                 ' Converts the stored seconds back for display, for example "20" becomes 00:00:20.
@@ -281,7 +276,7 @@ Public Class Automate
                 Me.Controls(item("Nom_Parametre")).Text = TimeSpan.FromSeconds(Conf_active(item("Nom_Parametre")).Objet.Text).ToString
             End If
             If item("Type_Data").ToString = "Numéro de série" Then
-                ' unite is used as the slot index, so it must convert to a number from 0 to 10.
+                ' Num_Interface is used as the slot index, so it must convert to a number from 0 to 10.
                 Num_Serie(item("Num_Interface").ToString) = item("Val_Num").ToString
             End If
             If item("Type_Data").ToString = "Carte" Then
@@ -461,14 +456,11 @@ Public Class Automate
 
     End Sub
     Private Sub Tempo(ByVal sender As String, ByVal state As Boolean)
-        Dim temp As ac
-        temp = Conf_active(sender)
-
         ' Acts only when the output state differs from the requested one. And binds tighter than
         ' Or, so this is an exclusive-or. SL_Action toggles the output, so calling it on a match
         ' would flip the output the wrong way.
-        If temp.cmd_time_out.Checked And Not state Or Not Conf_active(sender).cmd_time_out.Checked And state Then
-            [Interface](Conf_active(sender).unite).SL_Action(Conf_active(sender).Objet.Text)
+        If Conf_active(sender).Etat_Sortie.Checked And Not state Or Not Conf_active(sender).Etat_Sortie.Checked And state Then
+            [Interface](Conf_active(sender).Num_Interface).SL_Action(Conf_active(sender).Objet.Text)
         End If
 
     End Sub
@@ -486,7 +478,7 @@ Public Class Automate
             End If
         Else
             Deroulement_tempo = sender
-            Deroulement_Tempo_label = Deroulement_tempo.ToString + "_A"
+            Deroulement_Tempo_label = Deroulement_tempo + "_A"
             Controls(Deroulement_Tempo_label).Text = TimeSpan.FromSeconds(0).ToString
             Controls(Deroulement_Tempo_label).Visible = True
             Debut_Tempo = Date.Now
@@ -505,7 +497,7 @@ Public Class Automate
         End If
         ' Stores the picker's time of day as seconds and ignores its date. For example, 00:01:30
         ' becomes "90".
-        Conf_active(sender.Name.ToString()).Objet.Text = sender.Value.TimeOfDay.TotalSeconds.ToString
+        Conf_active(sender.Name).Objet.Text = sender.Value.TimeOfDay.TotalSeconds.ToString
 
         DS_Automate.AcceptChanges()
         DS_Automate.WriteXml(Fichier_Automate)
@@ -514,7 +506,7 @@ Public Class Automate
         If Not change_de_valeur Then
             Exit Sub
         End If
-        Conf_active(sender.Name.ToString()).Objet.Text = sender.Value.ToString
+        Conf_active(sender.Name).Objet.Text = sender.Value.ToString
 
         DS_Automate.AcceptChanges()
         DS_Automate.WriteXml(Fichier_Automate)
