@@ -18,22 +18,22 @@ Partial Class InterfaceT
     ' programme : les contrôles d'un emplacement (SL0, SL0_set, SL0_txt), la colonne du numéro de
     ' série des cartes, les colonnes de la table des sorties, la liaison des identifiants de sortie
     ' et le type de donnée logique. Les autres ne sont pas connus et restent vides.
-    Private ReadOnly bAK As String = NameOf(SL0).Substring(0, 2)
-    Private ReadOnly cbo As String = NameOf(SL0_set).Substring(NameOf(SL0).Length)
-    Private ReadOnly cbl As String = NameOf(SL0_txt).Substring(NameOf(SL0).Length)
-    Private ReadOnly cbm As String = My.Resources.OutputIDGlue
-    Private ReadOnly cbn As String = NameOf(Dataset1.CarteRow.Num_serie)
-    Private ReadOnly cbp As String = NameOf(DataSet5.SortiesRow.Id_Sortie_Aff)
-    Private ReadOnly cbq As String = NameOf(DataSet5.SortiesRow.Id_Sortie)
-    Private ReadOnly bAP As String = My.Resources.VFData
-    Private ReadOnly cma As String = NameOf(Label.Text)
-    Private ReadOnly cmb As String = NameOf(Label.BackColor)
-    Private ReadOnly cmc As String = NameOf(CheckBox.Checked)
-    Private ReadOnly bAL As String = String.Empty
+    Private ReadOnly Prefixe_SL As String = NameOf(SL0).Substring(0, 2)
+    Private ReadOnly Suffixe_Set As String = NameOf(SL0_set).Substring(NameOf(SL0).Length)
+    Private ReadOnly Suffixe_Txt As String = NameOf(SL0_txt).Substring(NameOf(SL0).Length)
+    Private ReadOnly Separateur_Id As String = My.Resources.OutputIDGlue
+    Private ReadOnly Colonne_Num_Serie As String = NameOf(Dataset1.CarteRow.Num_serie)
+    Private ReadOnly Colonne_Sortie_Aff As String = NameOf(DataSet5.SortiesRow.Id_Sortie_Aff)
+    Private ReadOnly Colonne_Id_Sortie As String = NameOf(DataSet5.SortiesRow.Id_Sortie)
+    Private ReadOnly Type_Logique As String = My.Resources.VFData
+    Private ReadOnly Propriete_Text As String = NameOf(Label.Text)
+    Private ReadOnly Propriete_BackColor As String = NameOf(Label.BackColor)
+    Private ReadOnly Propriete_Checked As String = NameOf(CheckBox.Checked)
+    Private ReadOnly Suffixe_Etiquette As String = String.Empty
     Private ReadOnly cbw As String = String.Empty
     Private ReadOnly cbx As String = String.Empty
     Private ReadOnly cby As String = String.Empty
-    Private ReadOnly cbz As String = String.Empty
+    Private ReadOnly Separateur_Titre As String = String.Empty
 
     Private Sub Effacer_Ligne(ByVal ligne As String)
 
@@ -48,7 +48,7 @@ Partial Class InterfaceT
 
             If element.Value.Id_Sortie = Name & ligne Then
                 Dim etiquette As Label
-                etiquette = CType(element.Value.La_Form_Entree.Controls.Item(element.Value.Id_Entree & cbl), Label)
+                etiquette = CType(element.Value.La_Form_Entree.Controls.Item(element.Value.Id_Entree & Suffixe_Txt), Label)
                 ' Labels are gathered first and cleared afterwards. A duplicate cbx key would make
                 ' Add throw.
                 dMsgDispTBoxLastRow.Add(element.Value.Nom_Objet_Sortie, etiquette)
@@ -72,12 +72,12 @@ Repeat:
                     ' Removing from bzh inside its own For Each invalidates the enumerator, so
                     ' after each removal the scan restarts from the top. It ends only when no
                     ' trace of this panel and row is left.
-                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_dep.Dispose()
-                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_fil_1.Dispose()
-                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_fil_2.Dispose()
-                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_fil_3.Dispose()
-                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event).Ligne_fil_com.Dispose()
-                    objCAO.Objects_ALL_Lignes.Remove(trace.Value.Id_Form & cbm & trace.Value.Id_Ligne & cbm & trace.Value.Nom_cont & cbm & trace.Value.Id_Event)
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & Separateur_Id & trace.Value.Id_Ligne & Separateur_Id & trace.Value.Nom_cont & Separateur_Id & trace.Value.Id_Event).Ligne_dep.Dispose()
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & Separateur_Id & trace.Value.Id_Ligne & Separateur_Id & trace.Value.Nom_cont & Separateur_Id & trace.Value.Id_Event).Ligne_fil_1.Dispose()
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & Separateur_Id & trace.Value.Id_Ligne & Separateur_Id & trace.Value.Nom_cont & Separateur_Id & trace.Value.Id_Event).Ligne_fil_2.Dispose()
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & Separateur_Id & trace.Value.Id_Ligne & Separateur_Id & trace.Value.Nom_cont & Separateur_Id & trace.Value.Id_Event).Ligne_fil_3.Dispose()
+                    objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & Separateur_Id & trace.Value.Id_Ligne & Separateur_Id & trace.Value.Nom_cont & Separateur_Id & trace.Value.Id_Event).Ligne_fil_com.Dispose()
+                    objCAO.Objects_ALL_Lignes.Remove(trace.Value.Id_Form & Separateur_Id & trace.Value.Id_Ligne & Separateur_Id & trace.Value.Nom_cont & Separateur_Id & trace.Value.Id_Event)
                     GoTo Repeat
                 End If
             End If
@@ -106,22 +106,22 @@ Repeat:
             num_serie_liste.Items.Add(String.Empty)
 
             For Each ligne As System.Data.DataRow In My.Forms.Form1.DS_F1.Carte.Rows
-                num_serie_liste.Items.Add(ligne.Item(cbn))
+                num_serie_liste.Items.Add(ligne.Item(Colonne_Num_Serie))
             Next
 
             Dim index As Integer
             index = 0
             For index = 0 To 7
-                Dim combo As ComboBox = CType(Controls.Item(bAK & index.ToString() & cbo), System.Windows.Forms.ComboBox)
+                Dim combo As ComboBox = CType(Controls.Item(Prefixe_SL & index.ToString() & Suffixe_Set), System.Windows.Forms.ComboBox)
                 ' Each combo gets its own BindingSource. Combos sharing one source would share one
                 ' current position, so choosing in one slot would move all eight.
                 Sources_Liaison(index) = New BindingSource
                 Sources_Liaison(index).DataSource = objCAO.DataSet51.Sorties
                 combo.DataSource = Sources_Liaison(index)
-                combo.DisplayMember = cbp
-                combo.ValueMember = cbq
+                combo.DisplayMember = Colonne_Sortie_Aff
+                combo.ValueMember = Colonne_Id_Sortie
                 Sources_Liaison(index).RaiseListChangedEvents = False
-                combo.SelectedValue = Controls.Item(bAK & index.ToString() & cbl).Text
+                combo.SelectedValue = Controls.Item(Prefixe_SL & index.ToString() & Suffixe_Txt).Text
             Next
 
             Etat_A = False
@@ -142,7 +142,7 @@ Repeat:
             Dim index As Integer
             index = 0
             For index = 0 To 7
-                Dim combo As ComboBox = CType(Controls.Item(bAK & index.ToString() & cbo), System.Windows.Forms.ComboBox)
+                Dim combo As ComboBox = CType(Controls.Item(Prefixe_SL & index.ToString() & Suffixe_Set), System.Windows.Forms.ComboBox)
                 combo.DataSource = Nothing
             Next
 
@@ -160,9 +160,9 @@ Repeat:
         If Not My.Computer.Keyboard.CtrlKeyDown Then Exit Sub
         If My.Computer.Keyboard.ShiftKeyDown Then Exit Sub
 
-        ' The payload is this form's name, cbm, then the first three characters of the label name,
+        ' The payload is this form's name, Separateur_Id, then the first three characters of the label name,
         ' which identify the slot.
-        sender.DoDragDrop(Name.ToString() & cbm & sender.Name.ToString.Substring(0, 3), DragDropEffects.Copy Or DragDropEffects.Move)
+        sender.DoDragDrop(Name.ToString() & Separateur_Id & sender.Name.ToString.Substring(0, 3), DragDropEffects.Copy Or DragDropEffects.Move)
 
     End Sub
     ''' <summary>
@@ -222,8 +222,8 @@ Repeat:
 
         Dim prefixe As String = Mid(sender.Name.ToString(), 1, 3)
 
-        Controls.Item(prefixe.ToString & cbl).Text = String.Empty
-        CType(Controls.Item(prefixe.ToString & cbo), System.Windows.Forms.ComboBox).SelectedIndex = -1
+        Controls.Item(prefixe.ToString & Suffixe_Txt).Text = String.Empty
+        CType(Controls.Item(prefixe.ToString & Suffixe_Set), System.Windows.Forms.ComboBox).SelectedIndex = -1
 
     End Sub
     Private Sub Label_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
@@ -234,7 +234,7 @@ Repeat:
 
         ' A double click also raises MouseClick first, so the slot label is already cleared by
         ' then; this also removes the slot's traces.
-        Effacer_Ligne(cbm & Mid(sender.Name.ToString(), 1, 3))
+        Effacer_Ligne(Separateur_Id & Mid(sender.Name.ToString(), 1, 3))
 
     End Sub
     Private Sub Label_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles SL0_txt.DragEnter, SL1_txt.DragEnter, SL2_txt.DragEnter, SL3_txt.DragEnter, SL4_txt.DragEnter, SL5_txt.DragEnter, SL6_txt.DragEnter, SL7_txt.DragEnter
@@ -248,11 +248,11 @@ Repeat:
         Dim prefixe As String = Mid(sender.Name.ToString(), 1, 3)
 
         If objCAO.Hashtable_Sorties_P.IndexOfKey(e.Data.GetData(DataFormats.Text & String.Empty)) > -1 Then
-            ' Only variables whose Type_data equals bAP may fill a slot.
-            If objCAO.Hashtable_Sorties_P.Item(e.Data.GetData(DataFormats.Text)).Type_data <> bAP Then
+            ' Only variables whose Type_data equals Type_Logique may fill a slot.
+            If objCAO.Hashtable_Sorties_P.Item(e.Data.GetData(DataFormats.Text)).Type_data <> Type_Logique Then
                 MsgBox(Tableau_Textes(1))
             Else
-                Controls.Item(prefixe.ToString & cbl).Text = e.Data.GetData(DataFormats.Text).ToString
+                Controls.Item(prefixe.ToString & Suffixe_Txt).Text = e.Data.GetData(DataFormats.Text).ToString
             End If
         Else
             MsgBox(Tableau_Textes(2) & cbw)
@@ -320,11 +320,11 @@ Repeat:
     Friend Sub bue(ByVal e As String)
         If Not démarrée(e) Then
             ' The window is launched only for a card present in the card table that has a value in
-            ' cbn; otherwise the timer stops.
+            ' Colonne_Num_Serie; otherwise the timer stops.
             If liste_carte(e) Then
-                If Not My.Forms.Form1.DS_F1.Carte.FindByNum_serie(e).IsNull(cbn) Then
+                If Not My.Forms.Form1.DS_F1.Carte.FindByNum_serie(e).IsNull(Colonne_Num_Serie) Then
                     Dim ligne As DataRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(e)
-                    My.Forms.Form1.Disconnect(ligne.Item(cbn), EventArgs.Empty)
+                    My.Forms.Form1.Disconnect(ligne.Item(Colonne_Num_Serie), EventArgs.Empty)
                     Etat_D = True
                 Else
                     MsgBox(Tableau_Textes(2) & cby)
@@ -340,12 +340,12 @@ Repeat:
     Public Function démarrée(ByVal num_de_serie As String) As Boolean
 
         For Each formulaire As System.Windows.Forms.Form In My.Forms.Form1.LesFenetres.GetValueList
-            ' Matches either the exact serial or the trimmed text after the first cbz in the
-            ' window's cma property. Mid is 1-based and IndexOf is 0-based, so "+ 2" starts just
-            ' past the separator: with the separator at index 1, Mid starts at character 3. If cbz
+            ' Matches either the exact serial or the trimmed text after the first Separateur_Titre in the
+            ' window's Propriete_Text property. Mid is 1-based and IndexOf is 0-based, so "+ 2" starts just
+            ' past the separator: with the separator at index 1, Mid starts at character 3. If Separateur_Titre
             ' is absent, IndexOf is -1 and the whole text is compared.
-            If num_de_serie = CallByName(My.Forms.Form1.LesFenetres(formulaire.Name).Aff_Num_serie, cma, CallType.Get) Or _
-            (Trim(num_de_serie) = Trim(Mid(CStr(CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), cma, CallType.Get)), 2 + CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), cma, CallType.Get).ToString.IndexOf(cbz)))) Then
+            If num_de_serie = CallByName(My.Forms.Form1.LesFenetres(formulaire.Name).Aff_Num_serie, Propriete_Text, CallType.Get) Or _
+            (Trim(num_de_serie) = Trim(Mid(CStr(CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), Propriete_Text, CallType.Get)), 2 + CallByName(My.Forms.Form1.LesFenetres(formulaire.Name), Propriete_Text, CallType.Get).ToString.IndexOf(Separateur_Titre)))) Then
                 form_interface1 = CType(My.Forms.Form1.LesFenetres(formulaire.Name), Interface1)
                 form_interface1.automate = True
                 form_interface1.Quitter.Enabled = False
@@ -353,11 +353,11 @@ Repeat:
                 ' throws. DataSourceUpdateMode.Never keeps the link one-way, from the interface
                 ' window to this panel.
                 Status_Inter.DataBindings.Clear()
-                Status_Inter.DataBindings.Add(New Binding(cma, form_interface1.TxtStatut, cma, True, DataSourceUpdateMode.Never))
-                Status_Inter.DataBindings.Add(New Binding(cmb, form_interface1.TxtStatut, cmb, True, DataSourceUpdateMode.Never))
+                Status_Inter.DataBindings.Add(New Binding(Propriete_Text, form_interface1.TxtStatut, Propriete_Text, True, DataSourceUpdateMode.Never))
+                Status_Inter.DataBindings.Add(New Binding(Propriete_BackColor, form_interface1.TxtStatut, Propriete_BackColor, True, DataSourceUpdateMode.Never))
                 Interface_connectee.DataBindings.Clear()
                 Nom_Interface1.Text = form_interface1.Name
-                Interface_connectee.DataBindings.Add(New Binding(cmc, form_interface1.interface1_connectee, cmc, True, DataSourceUpdateMode.Never))
+                Interface_connectee.DataBindings.Add(New Binding(Propriete_Checked, form_interface1.interface1_connectee, Propriete_Checked, True, DataSourceUpdateMode.Never))
                 Return True
             End If
         Next
@@ -368,7 +368,7 @@ Repeat:
     Public Function liste_carte(ByVal num_de_serie As String) As Boolean
 
         For Each DR As Dataset1.CarteRow In My.Forms.Form1.DS_F1.Carte
-            If num_de_serie = DR.Item(cbn) Then
+            If num_de_serie = DR.Item(Colonne_Num_Serie) Then
                 Return True
             End If
         Next
@@ -386,7 +386,7 @@ Repeat:
         ' selection is empty.
         If sender.SelectedValue Is Nothing Then Exit Sub
 
-        Controls.Item(sender.Name & bAL).Text = sender.SelectedValue.ToString
+        Controls.Item(sender.Name & Suffixe_Etiquette).Text = sender.SelectedValue.ToString
 
     End Sub
     Private Sub Combo_DropDown(ByVal sender As System.Windows.Forms.ComboBox, ByVal e As System.EventArgs)
@@ -400,11 +400,11 @@ Repeat:
             source = New BindingSource
             source.DataSource = objCAO.DataSet51.Sorties
             .DataSource = source
-            .DisplayMember = cbp
-            .ValueMember = cbq
+            .DisplayMember = Colonne_Sortie_Aff
+            .ValueMember = Colonne_Id_Sortie
 
             source.RaiseListChangedEvents = False
-            .SelectedValue = Controls.Item(.Name & bAL).Text
+            .SelectedValue = Controls.Item(.Name & Suffixe_Etiquette).Text
         End With
 
         Etat_A = False
