@@ -7,7 +7,7 @@ Partial Public Class InterfaceT
     ''' method rather than into it.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub bud()
+    Private Sub Construire_Autre_Panneau()
         ' Components placed in this container are disposed together with it.
         Me.components = New System.ComponentModel.Container()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -1471,7 +1471,7 @@ Partial Public Class InterfaceT
 
     End Sub
 
-    ' Contrôles de l'autre panneau que construit bud.
+    ' Contrôles de l'autre panneau que construit Construire_Autre_Panneau.
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents Label28 As System.Windows.Forms.Label

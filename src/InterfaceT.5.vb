@@ -327,7 +327,7 @@ Partial Public Class InterfaceT
     Private Sub InterfaceT_Closing(sender As Object, e As System.EventArgs) Handles Me.FormClosing, T3ToolStripMenuItem.Click
 
         ' Le pavé qui se ferme ou est supprimé lâche la fenêtre de sa carte.
-        buf()
+        Lacher_Fenetre_Carte()
         ' Seul le menu Supprimer retire le pavé et ses lignes enregistrées. Le Close() de la fin
         ' revient ici une fois le pavé retiré; fermer le tableau ou le programme le garde.
         If is_Deleting Or sender IsNot T3ToolStripMenuItem Then Exit Sub

@@ -266,10 +266,10 @@ Repeat:
         ' Once a non-empty card is chosen, the timer polls the start-up after 300 ms, then every
         ' 500 ms; an empty choice resets the status and unchecks the switch. The layout is saved in
         ' both cases.
-        buf()
+        Lacher_Fenetre_Carte()
         If num_serie_liste.Text <> String.Empty Then
 
-            bue(num_serie_liste.Text)
+            Lancer_Fenetre_Carte(num_serie_liste.Text)
 
             objCAO.chargement_Interface(num_serie_liste.Text)
 
@@ -291,7 +291,7 @@ Repeat:
     ''' Lâche la fenêtre de la carte choisie avant : le statut et la case ne la suivent plus, et
     ''' son Quitter revient, comme quand l'automate lâche ses cartes.
     ''' </summary>
-    Private Sub buf()
+    Private Sub Lacher_Fenetre_Carte()
         Status_Inter.DataBindings.Clear()
         Interface_connectee.DataBindings.Clear()
         If form_interface1 IsNot Nothing Then
@@ -304,7 +304,7 @@ Repeat:
         If démarrée(num_serie_liste.Text) Then
             ' The timer stops once the window is found. Otherwise it polls again every 500 ms.
             form_interface1.nbre_ouverture_automate = form_interface1.nbre_ouverture_automate + 1
-            ' Etat_D is set only when bue launched the window, so ouvert_par_automate marks windows
+            ' Etat_D is set only when Lancer_Fenetre_Carte launched the window, so ouvert_par_automate marks windows
             ' opened from this panel.
             If Etat_D Then
                 form_interface1.ouvert_par_automate = True
@@ -317,13 +317,13 @@ Repeat:
             Sequenceur.Start()
         End If
     End Sub
-    Friend Sub bue(ByVal e As String)
-        If Not démarrée(e) Then
+    Friend Sub Lancer_Fenetre_Carte(ByVal num_de_serie As String)
+        If Not démarrée(num_de_serie) Then
             ' The window is launched only for a card present in the card table that has a value in
             ' Colonne_Num_Serie; otherwise the timer stops.
-            If liste_carte(e) Then
-                If Not My.Forms.Form1.DS_F1.Carte.FindByNum_serie(e).IsNull(Colonne_Num_Serie) Then
-                    Dim ligne As DataRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(e)
+            If liste_carte(num_de_serie) Then
+                If Not My.Forms.Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).IsNull(Colonne_Num_Serie) Then
+                    Dim ligne As DataRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(num_de_serie)
                     My.Forms.Form1.Disconnect(ligne.Item(Colonne_Num_Serie), EventArgs.Empty)
                     Etat_D = True
                 Else

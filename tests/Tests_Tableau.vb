@@ -85,7 +85,7 @@ Public Class Tests_Tableau
                         ' Le pavé qui choisit une autre carte lâche la sienne.
                         p.num_serie_liste.SelectedIndex = p.num_serie_liste.Items.IndexOf("")
                         Assert.True(w.Quitter.Enabled)
-                        Ui.Appeler(p, "bue", "1234")
+                        Ui.Appeler(p, "Lancer_Fenetre_Carte", "1234")
                         Assert.False(w.Quitter.Enabled)
 
                         Deposer(p, p.SL0_txt, "Bouton1_Sortie")
