@@ -231,14 +231,14 @@ Partial Public Class InterfaceT
         Next
 
         If Analog_Subject_Out_P.Text <> String.Empty Then
-            ZZNouvelle_SL(Analog_Subject_Out_P.Text)
+            Nouvelle_SL(Analog_Subject_Out_P.Text)
             Timer_P.Interval = 1
             Timer_P.Start()
 
         End If
     End Sub
 
-    Private Sub InterfaceT_MouseMove(sender As Object, e As System.EventArgs) Handles Me.MouseUp, Me.LocationChanged
+    Private Sub InterfaceT_LocationChanged(sender As Object, e As System.EventArgs) Handles Me.MouseUp, Me.LocationChanged
 
         ' While mode_edition is False (during loading or duplication), moves are neither recorded nor
         ' saved.
@@ -266,11 +266,11 @@ Partial Public Class InterfaceT
         Form1.DataSet41.WriteXml(objCAO.Dataset_XmlPath)
     End Sub
 
-    Public Sub ZZNouvelle_SL(ByVal val As String)
+    Public Sub Nouvelle_SL(ByVal val As String)
         Obj_SL.Text = val
     End Sub
 
-    Private Sub InterfaceT_MouseDown(sender As Object, e As System.EventArgs) Handles T2ToolStripMenuItem.Click
+    Private Sub Copier_Pave(sender As Object, e As System.EventArgs) Handles T2ToolStripMenuItem.Click
 
         ' This picks the lowest free suffix, not the highest plus one. For example, with prefix1
         ' and prefix3 taken, the copy gets 2.
@@ -389,7 +389,7 @@ Partial Public Class InterfaceT
         For Each Valeur As String In text_Analogs_Output
             ' An analog output that still shows a value has a drawn wire, which is removed before
             ' its link entry.
-            If Me.Controls(Valeur & "_txt").Text <> String.Empty Then Ea0_Cosse_MouseDown_1(Me.Name & My.Resources.OutputIDGlue & Valeur, Me.Controls(Valeur & "_txt").Text.ToString)
+            If Me.Controls(Valeur & "_txt").Text <> String.Empty Then Effacer_Fil(Me.Name & My.Resources.OutputIDGlue & Valeur, Me.Controls(Valeur & "_txt").Text.ToString)
             objCAO.Hashtable_Liaisons_P.Remove(Me.Name.ToString & My.Resources.OutputIDGlue & Valeur)
         Next
 
@@ -411,7 +411,7 @@ Partial Public Class InterfaceT
     ''' The wire key is output id, glue, then value. When no wire exists this does nothing. When one
     ''' does, its four segments and end shape are disposed before the entry is removed.
     ''' </summary>
-    Private Sub Ea0_Cosse_MouseDown_1(ByVal id_sortie As String, ByVal Valeur As String)
+    Private Sub Effacer_Fil(ByVal id_sortie As String, ByVal Valeur As String)
 
         If objCAO.Objects_ALL_Lignes.IndexOfKey(id_sortie & My.Resources.OutputIDGlue & Valeur) > -1 Then
             objCAO.Objects_ALL_Lignes(id_sortie & My.Resources.OutputIDGlue & Valeur).Ligne_dep.Dispose()

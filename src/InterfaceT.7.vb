@@ -134,7 +134,7 @@ Partial Public Class InterfaceT
 
     End Sub
 
-    Private Sub BTA_N_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SL0.CheckedChanged, SL1.CheckedChanged, SL2.CheckedChanged, SL3.CheckedChanged, SL4.CheckedChanged, SL5.CheckedChanged, SL6.CheckedChanged, SL7.CheckedChanged
+    Private Sub SL_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SL0.CheckedChanged, SL1.CheckedChanged, SL2.CheckedChanged, SL3.CheckedChanged, SL4.CheckedChanged, SL5.CheckedChanged, SL6.CheckedChanged, SL7.CheckedChanged
 
         ' Outputs do nothing unless the board's window is connected.
         If Me.Interface_connectee.Checked = False Then
