@@ -37,12 +37,12 @@ Partial Class InterfaceT
 
     Private Sub Effacer_Ligne(ByVal ligne As String)
 
-        ' Etat_A stays True until the end so that Combo_SelectedValueChanged ignores the changes made
+        ' Mise_a_jour_en_cours stays True until the end so that Combo_SelectedValueChanged ignores the changes made
         ' here.
-        Etat_A = True
+        Mise_a_jour_en_cours = True
 
-        Dim dMsgDispTBoxLastRow As SortedList(Of String, Label)
-        dMsgDispTBoxLastRow = New SortedList(Of String, Label)
+        Dim etiquettes As SortedList(Of String, Label)
+        etiquettes = New SortedList(Of String, Label)
 
         For Each element As KeyValuePair(Of String, Tableau.structure_Liaisons) In objCAO.Hashtable_Liaisons_P
 
@@ -51,12 +51,12 @@ Partial Class InterfaceT
                 etiquette = CType(element.Value.La_Form_Entree.Controls.Item(element.Value.Id_Entree & Suffixe_Txt), Label)
                 ' Labels are gathered first and cleared afterwards. A duplicate cbx key would make
                 ' Add throw.
-                dMsgDispTBoxLastRow.Add(element.Value.Nom_Objet_Sortie, etiquette)
+                etiquettes.Add(element.Value.Nom_Objet_Sortie, etiquette)
             End If
 
         Next
 
-        For Each paire As KeyValuePair(Of String, Label) In dMsgDispTBoxLastRow
+        For Each paire As KeyValuePair(Of String, Label) In etiquettes
             paire.Value.Text = String.Empty
         Next
 
@@ -86,19 +86,19 @@ Repeat:
 
         objCAO.Refresh()
 
-        Etat_A = False
+        Mise_a_jour_en_cours = False
 
     End Sub
     Private Sub InterfaceT_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick, ShapeContainer1.DoubleClick, TestToolStripMenuItem.Click
         Static bub As Short = 0
 
-        ' Etat_B is the expanded state. Expanding fills the card list, with a blank first entry, and
+        ' Deplie is the expanded state. Expanding fills the card list, with a blank first entry, and
         ' binds the eight slot combos; collapsing unbinds them.
-        If Etat_B = False Then
+        If Deplie = False Then
 
-            Etat_B = True
+            Deplie = True
 
-            Etat_A = True
+            Mise_a_jour_en_cours = True
 
             num_serie_liste.Enabled = True
 
@@ -124,7 +124,7 @@ Repeat:
                 combo.SelectedValue = Controls.Item(Prefixe_SL & index.ToString() & Suffixe_Txt).Text
             Next
 
-            Etat_A = False
+            Mise_a_jour_en_cours = False
 
             Width = Taille_X_G
             Height = Taille_Y_G
@@ -132,7 +132,7 @@ Repeat:
 
         Else
 
-            Etat_B = False
+            Deplie = False
 
             Width = Taille_X_P
             Height = Taille_Y_P
@@ -174,23 +174,23 @@ Repeat:
 
         Position_Souris = PointToScreen(New Point(e.X, e.Y))
         Position_Forme = Location
-        Etat_C = True
+        Deplacement_en_cours = True
     End Sub
     Private Sub InterfaceT_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp, ShapeContainer1.MouseUp
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
-        If Not Etat_C Then Exit Sub
+        If Not Deplacement_en_cours Then Exit Sub
 
         Position_Souris = Nothing
         Position_Forme = Nothing
         tracefil()
 
-        Etat_C = False
+        Deplacement_en_cours = False
     End Sub
     Private Sub InterfaceT_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, ShapeContainer1.MouseMove
 
         If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
 
-        If Not Etat_C Then Exit Sub
+        If Not Deplacement_en_cours Then Exit Sub
 
         Dim pointEcran As Point = PointToScreen(New Point(e.X, e.Y))
 
@@ -304,11 +304,11 @@ Repeat:
         If démarrée(num_serie_liste.Text) Then
             ' The timer stops once the window is found. Otherwise it polls again every 500 ms.
             form_interface1.nbre_ouverture_automate = form_interface1.nbre_ouverture_automate + 1
-            ' Etat_D is set only when Lancer_Fenetre_Carte launched the window, so ouvert_par_automate marks windows
+            ' Fenetre_lancee is set only when Lancer_Fenetre_Carte launched the window, so ouvert_par_automate marks windows
             ' opened from this panel.
-            If Etat_D Then
+            If Fenetre_lancee Then
                 form_interface1.ouvert_par_automate = True
-                Etat_D = False
+                Fenetre_lancee = False
             End If
             Sequenceur.Stop()
             MdiParent.Focus()
@@ -325,7 +325,7 @@ Repeat:
                 If Not My.Forms.Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).IsNull(Colonne_Num_Serie) Then
                     Dim ligne As DataRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(num_de_serie)
                     My.Forms.Form1.Disconnect(ligne.Item(Colonne_Num_Serie), EventArgs.Empty)
-                    Etat_D = True
+                    Fenetre_lancee = True
                 Else
                     MsgBox(Tableau_Textes(2) & cby)
                     Sequenceur.Stop()
@@ -380,9 +380,9 @@ Repeat:
     Private Sub Combo_SelectedValueChanged(ByVal sender As System.Windows.Forms.ComboBox, ByVal e As System.EventArgs)
 
         If Not objCAO.mode_edition Then Exit Sub
-        If Etat_A Then Exit Sub
+        If Mise_a_jour_en_cours Then Exit Sub
 
-        ' Slot text is copied only on a real user choice: not while Etat_A is set and not when the
+        ' Slot text is copied only on a real user choice: not while Mise_a_jour_en_cours is set and not when the
         ' selection is empty.
         If sender.SelectedValue Is Nothing Then Exit Sub
 
@@ -392,7 +392,7 @@ Repeat:
     Private Sub Combo_DropDown(ByVal sender As System.Windows.Forms.ComboBox, ByVal e As System.EventArgs)
         Dim source As BindingSource
 
-        Etat_A = True
+        Mise_a_jour_en_cours = True
 
         ' The combo is rebound on every drop-down, and its selection is restored from the paired
         ' label.
@@ -407,7 +407,7 @@ Repeat:
             .SelectedValue = Controls.Item(.Name & Suffixe_Etiquette).Text
         End With
 
-        Etat_A = False
+        Mise_a_jour_en_cours = False
 
         Ajuster_Largeur(sender)
 

@@ -220,17 +220,17 @@ Partial Public Class InterfaceT
     Private Liste2_1001() As String = New String(7) {j.ea(2002668107), j.ea(2002668125), j.ea(2002668119), j.ea(2002668137), j.ea(2002668131), j.ea(2002668149), j.ea(2002668047), j.ea(2002668033)}
 
     ''' <summary>
-    ''' Etat_A to Etat_D all start False for each new instance.
+    ''' Mise_a_jour_en_cours, Deplie, Deplacement_en_cours and Fenetre_lancee all start False for each new instance.
     ''' </summary>
-    Private Etat_A As Boolean = False
-    Private Etat_B As Boolean = False
+    Private Mise_a_jour_en_cours As Boolean = False
+    Private Deplie As Boolean = False
 
     ''' <summary>
     ''' Each of the nine slots holds Nothing until a BindingSource is assigned to it.
     ''' </summary>
     Private Sources_Liaison(8) As BindingSource
 
-    Private Etat_C As Boolean = False
+    Private Deplacement_en_cours As Boolean = False
 
     ''' <summary>
     ''' Field initializers run before the constructor body, so these texts are set before
@@ -255,7 +255,7 @@ Partial Public Class InterfaceT
     ''' Each form instance gets its own Tableau.
     ''' </summary>
     Private Tableau_Donnees As New Tableau
-    Private Etat_D As Boolean = False
+    Private Fenetre_lancee As Boolean = False
     ''' <summary>
     ''' Resources are looked up only when a string is requested. A wrong base name fails there with
     ''' MissingManifestResourceException, not here.
