@@ -49,7 +49,7 @@ Partial Class InterfaceT
             If element.Value.Id_Sortie = Name & ligne Then
                 Dim etiquette As Label
                 etiquette = CType(element.Value.La_Form_Entree.Controls.Item(element.Value.Id_Entree & Suffixe_Txt), Label)
-                ' Labels are gathered first and cleared afterwards. A duplicate cbx key would make
+                ' Labels are gathered first and cleared afterwards. A duplicate Nom_Objet_Sortie key would make
                 ' Add throw.
                 etiquettes.Add(element.Value.Nom_Objet_Sortie, etiquette)
             End If
@@ -69,7 +69,7 @@ Repeat:
 
             If trace.Value.Nom_cont = Name Then
                 If trace.Value.Id_Event = ligne Then
-                    ' Removing from bzh inside its own For Each invalidates the enumerator, so
+                    ' Removing from Objects_ALL_Lignes inside its own For Each invalidates the enumerator, so
                     ' after each removal the scan restarts from the top. It ends only when no
                     ' trace of this panel and row is left.
                     objCAO.Objects_ALL_Lignes(trace.Value.Id_Form & Separateur_Id & trace.Value.Id_Ligne & Separateur_Id & trace.Value.Nom_cont & Separateur_Id & trace.Value.Id_Event).Ligne_dep.Dispose()

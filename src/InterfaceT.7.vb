@@ -65,7 +65,7 @@ Partial Public Class InterfaceT
     Private Sub BoutonA_Click(ByVal sender As Object, ByVal e As EventArgs) ''''' dispositif
 
         ' Clicks are ignored until the table reports that it has loaded.
-        If CBool(objCAO.mode_edition) = False Then
+        If objCAO.mode_edition = False Then
             Exit Sub
         End If
 
