@@ -371,7 +371,7 @@ Partial Public Class Interface1
     ''' Every array filled here must already hold at least eight slots, since indexes 0 to 7 are
     ''' written.
     ''' </summary>
-    Private Sub bnp() Handles MyBase.Load             'creation des cases a cocher et des label pour le module d'interface
+    Private Sub Interface1_Load() Handles MyBase.Load             'creation des cases a cocher et des label pour le module d'interface
 
         Dim i As Short, j As Short
 
@@ -495,9 +495,9 @@ Partial Public Class Interface1
             T_SL_valeur_CAL(i).Text = "Etalonnage du capteur requis"
         Next
 
-        ' bnq dereferences every slot 0 to 7, so it must run only after all the arrays above are
+        ' Effacer_Voies dereferences every slot 0 to 7, so it must run only after all the arrays above are
         ' filled.
-        Call bnq()                                                      'Effacement des labels et des cases a cocher
+        Call Effacer_Voies()                                                      'Effacement des labels et des cases a cocher
 
         ' The configuration list comes from Form1.DV_Config_Titre, showing its Id_Config column.
         DV_Configuration.Table = Form1.DS_F1.Config
@@ -514,7 +514,7 @@ Partial Public Class Interface1
     ''' Returns all eight channels of each kind to their hidden, uncalibrated starting state. It is
     ''' called at start-up and on detach.
     ''' </summary>
-    Private Sub bnq()
+    Private Sub Effacer_Voies()
         Dim i As Integer
 
         For i = 0 To 7                                                                'Effacement des libelles d'entrees analogiques et des cases a cocher
@@ -540,9 +540,9 @@ Partial Public Class Interface1
     End Sub
 
     ''' <summary>
-    ''' The four bno handlers share one name and differ only in the event argument type.
+    ''' The four la1018 connection handlers, one for each event of the board's link.
     ''' </summary>
-    Private Sub bno(ByVal sender As Object, ByVal e As ServerConnectEventArgs) Handles la1018.ServerConnect            'ajout du serveur a la form 
+    Private Sub la1018_ServerConnect(ByVal sender As Object, ByVal e As ServerConnectEventArgs) Handles la1018.ServerConnect            'ajout du serveur a la form 
 
         ' Attach reads this flag to decide whether to clear Form1.Heure_Connexion.
         Me.la1018_reseau = True
@@ -554,12 +554,12 @@ Partial Public Class Interface1
     ''' <summary>
     ''' Losing the server closes and disposes the whole form, not just the board link.
     ''' </summary>
-    Private Sub bno(ByVal sender As Object, ByVal e As ServerDisconnectEventArgs) Handles la1018.ServerDisconnect
+    Private Sub la1018_ServerDisconnect(ByVal sender As Object, ByVal e As ServerDisconnectEventArgs) Handles la1018.ServerDisconnect
         Me.Close()
         Me.Dispose()
     End Sub
 
-    Private Sub bno(ByVal sender As Object, ByVal e As AttachEventArgs) Handles la1018.Attach      'detection de la platine d'interface
+    Private Sub la1018_Attach(ByVal sender As Object, ByVal e As AttachEventArgs) Handles la1018.Attach      'detection de la platine d'interface
 
         Me.TxtStatut.Text = Me.msgboxL(2)                         ' interface connecté  
         Me.TxtStatut.BackColor = Color.Green
@@ -571,17 +571,17 @@ Partial Public Class Interface1
 
         If la1018_reseau = True Then Form1.Heure_Connexion = Nothing        'Heure de connexion de la platine
 
-        ' bnr runs after the status labels are filled and before the connect box is ticked.
-        Call bnr()                                                          'appel de la procedure d'affectation du module au formulaire et affectation des index aux entrees sorties
+        ' Affecter_Carte runs after the status labels are filled and before the connect box is ticked.
+        Call Affecter_Carte()                                                          'appel de la procedure d'affectation du module au formulaire et affectation des index aux entrees sorties
         Me.interface1_connectee.Checked = True
         ' The log line is the message text followed by the serial number shown above.
         Form1.ecrire_fichier(Me.msgboxL(4) & Me.Aff_Num_serie.Text, Me.msgboxL(36))
     End Sub
 
-    Private Sub bno(ByVal sender As Object, ByVal e As DetachEventArgs) Handles la1018.Detach      'deconnexion de la platine
+    Private Sub la1018_Detach(ByVal sender As Object, ByVal e As DetachEventArgs) Handles la1018.Detach      'deconnexion de la platine
         Me.interface1_connectee.Checked = False
         ' Clears labels and check boxes before the status texts are set to disconnected.
-        Call bnq()                         'effacement des labels et des cases a cocher
+        Call Effacer_Voies()                         'effacement des labels et des cases a cocher
         Me.nom.Text = Me.msgboxL(3)
         Me.TxtStatut.Text = Me.msgboxL(1)                          'interface non connecté 
         Me.TxtStatut.BackColor = Color.Red

@@ -466,7 +466,7 @@ Partial Public Class Interface1
     ''' celle déjà choisie ou la configuration par défaut, est chargée et la fenêtre devient
     ''' utilisable.
     ''' </summary>
-    Private Sub bnr()
+    Private Sub Affecter_Carte()
         Dim R As Dataset1.CarteRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(CStr(la1018.SerialNumber))
         If Not R Is Nothing AndAlso Not R.IsId_ConfigNull AndAlso R.Id_Config <> String.Empty Then
             Config_selectionnee = R.Id_Config
