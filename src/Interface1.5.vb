@@ -7,7 +7,7 @@ Partial Public Class Interface1
 #Region "Interface1 Events"
 
     'error handler for the Error event
-    Public Sub la1108_Error(ByVal sender As Object, ByVal e As Phidgets.Events.ErrorEventArgs) Handles la1018.Error
+    Public Sub la1018_Error(ByVal sender As Object, ByVal e As Phidgets.Events.ErrorEventArgs) Handles la1018.Error
         Attcnx.Visible = False
         Dim Nom_capteur As String = msgboxL(44)
         Try
@@ -41,13 +41,13 @@ Partial Public Class Interface1
         Me.Close()
     End Sub
 
-    Private Sub Text_Box_SensorChange(ByVal e As Object, ByVal e1 As Phidgets.Events.SensorChangeEventArgs) Handles la1018.SensorChange
+    Private Sub la1018_SensorChange(ByVal e As Object, ByVal e1 As Phidgets.Events.SensorChangeEventArgs) Handles la1018.SensorChange
         ' The raw text must be written before conversion, because conversion reads the value back
         ' from this box.
         T_EA_valeur_B(e1.Index).Text = CStr(e1.Value)
         conversion(CShort(e1.Index))
         If T_EA_log(e1.Index) = True Then
-            Text_Box_Log(e1.Index.ToString)
+            Ajout_Log_EA(e1.Index.ToString)
         End If
     End Sub
     Public Sub conversion(ByVal index As Short)
@@ -57,7 +57,7 @@ Partial Public Class Interface1
         valeur_effet = T_EA_d1(index) * (T_EA_valeur_B(index).Text + T_EA_décalage(index)) + T_EA_d2(index)
         T_EA(index).Text = valeur_effet.ToString("0.00")
     End Sub
-    Private Sub Text_Box_Log(ByVal e As String)
+    Private Sub Ajout_Log_EA(ByVal e As String)
         Dim tim As Date
         Dim unite As String
         Dim nouvelle_ligne As DataRow = Log_Form.Dataset3.Log.NewRow
@@ -90,7 +90,7 @@ Partial Public Class Interface1
                 T_EL(e1.Index).Hide()
                 ' Counter inputs log only on counted active edges, never on the return edge.
                 If Not T_EL_Type_capt(e1.Index) = msgboxL(66) Then
-                    If T_EL_log(e1.Index) = True Then Text_Box_Log2(e1.Index.ToString)
+                    If T_EL_log(e1.Index) = True Then Ajout_Log_EL(e1.Index.ToString)
                 End If
             Else
                 T_EL_valeur_CAL(e1.Index).Text = msgboxL(18)
@@ -103,11 +103,11 @@ Partial Public Class Interface1
                     If T_EL_temp_CPT(e1.Index) >= T_EL_predivise(e1.Index) Then
                         T_EL_valeur_CPT(e1.Index).Text = Str(Val(T_EL_valeur_CPT(e1.Index).Text) + 1)
                         T_EL_temp_CPT(e1.Index) = 0
-                        If T_EL_log(e1.Index) = True Then Text_Box_Log2(e1.Index.ToString)
+                        If T_EL_log(e1.Index) = True Then Ajout_Log_EL(e1.Index.ToString)
                         data_input_Temps_Entre_Impulsion_valeur_CAL(CShort(e1.Index))
                     End If
                 Else
-                    If T_EL_log(e1.Index) = True Then Text_Box_Log2(e1.Index.ToString)
+                    If T_EL_log(e1.Index) = True Then Ajout_Log_EL(e1.Index.ToString)
                 End If
             End If
         End If
@@ -132,11 +132,11 @@ Partial Public Class Interface1
             If (e1.Value = True And T_SL_NO(e1.Index) = msgboxL(63)) Or (e1.Value = False And T_SL_NO(e1.Index) <> msgboxL(63)) Then
                 T_SL_valeur_CAL(e1.Index).Text = msgboxL(17)
                 T_SL(e1.Index).Hide()
-                If T_SL_log(e1.Index) = True Then Text_Box_Log3(e1.Index.ToString)
+                If T_SL_log(e1.Index) = True Then Ajout_Log_SL(e1.Index.ToString)
             Else
                 T_SL_valeur_CAL(e1.Index).Text = msgboxL(18)
                 T_SL(e1.Index).Show()
-                If T_SL_log(e1.Index) = True Then Text_Box_Log3(e1.Index.ToString)
+                If T_SL_log(e1.Index) = True Then Ajout_Log_SL(e1.Index.ToString)
             End If
         End If
         If (e1.Value = True And T_SL_NO(e1.Index) = msgboxL(63)) Or (e1.Value = False And T_SL_NO(e1.Index) <> msgboxL(63)) Then
@@ -148,7 +148,7 @@ Partial Public Class Interface1
         End If
     End Sub
 
-    Private Sub Text_Box_Log2(ByVal e As String)
+    Private Sub Ajout_Log_EL(ByVal e As String)
         Dim tim As Date
         Dim nouvelle_ligne As DataRow = Log_Form.Dataset3.Log.NewRow
         nouvelle_ligne("Voie") = msgboxL(77) & e.ToString
@@ -171,7 +171,7 @@ Partial Public Class Interface1
         End If
     End Sub
 
-    Private Sub Text_Box_Log3(ByVal e As String)
+    Private Sub Ajout_Log_SL(ByVal e As String)
         Dim tim As Date
         Dim nouvelle_ligne As DataRow = Log_Form.Dataset3.Log.NewRow
         nouvelle_ligne("Voie") = msgboxL(79) & e.ToString
@@ -376,7 +376,7 @@ Partial Public Class Interface1
         SupprimerToolStripMenuItem.DropDownItems.Clear()
         For Each w As DataRow In My.Forms.Form1.DS_F1.Config
             If w("Type").ToString = "AOI4-0" Then
-                Dim monItem As ToolStripItem = SupprimerToolStripMenuItem.DropDownItems.Add(w("Id_Config").ToString, Nothing, AddressOf use_config)
+                Dim monItem As ToolStripItem = SupprimerToolStripMenuItem.DropDownItems.Add(w("Id_Config").ToString, Nothing, AddressOf Supprimer_config)
                 monItem.Name = w("Id_Config").ToString
                 monItem.Text = w("Id_Config").ToString
             End If
@@ -396,7 +396,7 @@ Partial Public Class Interface1
         Next
     End Sub
 
-    Private Sub use_config(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Supprimer_config(ByVal sender As Object, ByVal e As EventArgs)
         ' The menu item's text is the configuration name set in combodeployer_config.
         Dim nom_cfg As String = sender.ToString
         ' Deletion is refused while any open interface or any card row still uses the
@@ -417,8 +417,8 @@ Partial Public Class Interface1
             Me.dataview10.Table = My.Forms.Form1.DS_F1.Config
             ' Single quotes are doubled so that names containing an apostrophe stay valid in the
             ' RowFilter expression.
-            Dim idi2 As String = "Id_Config='" & Replace(nom_cfg, "'", "''") & "'"
-            dataview10.RowFilter = idi2
+            Dim Filtre As String = "Id_Config='" & Replace(nom_cfg, "'", "''") & "'"
+            dataview10.RowFilter = Filtre
             For Each w As DataRowView In Me.dataview10
                 w.Delete()
             Next
@@ -426,8 +426,8 @@ Partial Public Class Interface1
             My.Forms.Form1.DS_F1.WriteXml(My.Forms.Form1.XML_file_path_Loc)
             ' The filter is restored to the current selection so that dataview10 again shows this
             ' form's configuration.
-            idi2 = "Id_Config='" & Replace(Config_selectionnee, "'", "''") & "'"
-            dataview10.RowFilter = idi2
+            Filtre = "Id_Config='" & Replace(Config_selectionnee, "'", "''") & "'"
+            dataview10.RowFilter = Filtre
         End If
     End Sub
 

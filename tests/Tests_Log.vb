@@ -23,7 +23,7 @@ Public Class Tests_Log
                         Assert.Equal(w.EA0_txt.Text, ligne.Libelle)
                         Assert.Equal("500,00", ligne.Valeur)
                         For i As Integer = 1 To 5
-                            Ui.Appeler(w, "Text_Box_Log", "0")
+                            Ui.Appeler(w, "Ajout_Log_EA", "0")
                         Next
                         Assert.Equal(6, log.DataGridView2.Rows.Count)
                         Assert.Equal(6, log.Dataset3.Log.Count)
@@ -45,7 +45,7 @@ Public Class Tests_Log
                             f.smtp_server = "127.0.0.1"
                             w.DémarrerLenregistementToolStripMenuItem.PerformClick()
                             For i As Integer = 1 To 12
-                                Ui.Appeler(w, "Text_Box_Log", "0")
+                                Ui.Appeler(w, "Ajout_Log_EA", "0")
                             Next
                             Dim premier As String = Path.Combine(dossier, "12345_" & Now.ToString("yyyyMMdd") & "_n 1.xml")
                             Assert.True(File.Exists(premier))
@@ -54,7 +54,7 @@ Public Class Tests_Log
                             lu.ReadXml(premier)
                             Assert.True(lu.Log.Count >= 10)
                             For i As Integer = 1 To 10
-                                Ui.Appeler(w, "Text_Box_Log", "0")
+                                Ui.Appeler(w, "Ajout_Log_EA", "0")
                             Next
                             Assert.True(File.Exists(premier.Replace("_n 1.xml", "_n 2.xml")))
                             Dim fini As String = "12345_" & Now.ToString("yyyyMMdd") & "_n 1.xml"
