@@ -20,18 +20,18 @@ Partial Public Class Interface1
                 ' No message is shown for a device named msgboxL(45), but the device is still
                 ' closed.
                 If Not Nom_capteur = msgboxL(45) Then MessageBox.Show(msgboxL(11) + vbCrLf + msgboxL(12), Nom_capteur, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                CType(la1018, Phidgets.Phidget).close()
+                la1018.close()
             Case 12
                 MessageBox.Show(msgboxL(13), Nom_capteur, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                CType(la1018, Phidgets.Phidget).close()
+                la1018.close()
             Case 32769
                 If Me.Visible Then MessageBox.Show(msgboxL(14), Nom_capteur, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 ' Only this error code clears Form1.DT_Ouverture.
                 My.Forms.Form1.DT_Ouverture = Nothing
-                CType(la1018, Phidgets.Phidget).close()
+                la1018.close()
             Case 32770
                 MessageBox.Show(msgboxL(15), Nom_capteur, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                CType(la1018, Phidgets.Phidget).close()
+                la1018.close()
             Case Else
                 MessageBox.Show(msgboxL(51) & sender.ToString & vbCrLf & e.Description & vbCrLf & "(" & e.Code.ToString & ")" & vbCrLf & e.Type.ToString & vbCrLf & e.exception.Message.ToString, Nom_capteur, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Select
