@@ -17,7 +17,7 @@ Public Class Form2
     Private Resource As New ResourceManager("Acquisition.Form2", System.Reflection.Assembly.GetExecutingAssembly())
     Private ResourceFR As New CultureInfo("fr-FR")
     Private ResourceEN As New CultureInfo("en-US")
-    Private Resourceglk As New CultureInfo("es-ES")
+    Private ResourceES As New CultureInfo("es-ES")
     Private type_voie_en_cours_combo As Short
     Private config_en_cours_combo As Short
 
@@ -38,7 +38,7 @@ Public Class Form2
             Case "Français"
                 System.Threading.Thread.CurrentThread.CurrentUICulture = ResourceFR
             Case "Español"
-                System.Threading.Thread.CurrentThread.CurrentUICulture = Resourceglk
+                System.Threading.Thread.CurrentThread.CurrentUICulture = ResourceES
             Case Else
                 System.Threading.Thread.CurrentThread.CurrentUICulture = ResourceFR
         End Select
