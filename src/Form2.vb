@@ -88,9 +88,7 @@ Public Class Form2
 
         ' Single quotes are doubled so a configuration name with an apostrophe cannot break the
         ' RowFilter expression.
-        Dim test As String = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(52) + "'"
-
-        dataview10.RowFilter = test
+        dataview10.RowFilter = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(52) + "'"
 
         ' The index points into the filtered view, not the whole table; text Val cannot read gives
         ' 0, so channel "3" is row 3 and "" is row 0.
@@ -138,8 +136,7 @@ Public Class Form2
         nonf_texte.Show()
 
 
-        Dim test As String = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(77) + "'"
-        dataview10.RowFilter = test
+        dataview10.RowFilter = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(77) + "'"
 
         voie_en_cours = CShort(Val(v))
 
@@ -184,8 +181,7 @@ Public Class Form2
         Etat_repos.Show()
         nonf_texte.Show()
 
-        Dim test As String = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(79) + "'"
-        dataview10.RowFilter = test
+        dataview10.RowFilter = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(79) + "'"
 
         'Traduction du N°renseigné en valeur numérique
         voie_en_cours = CShort(Val(v))
@@ -251,9 +247,7 @@ Public Class Form2
         dataset120.WriteXml(My.Forms.Form1.XML_file_path_Loc)
         ' Form10 then reloads its configuration of the current type from the saved data.
         Enregistrer.Enabled = False
-        Dim str As String
-        str = Combo_type_voie.Text
-        Select Case str
+        Select Case Combo_type_voie.Text
             Case "EA"
                 Form10.charge_config_EA()
             Case "EL"
@@ -333,21 +327,15 @@ Public Class Form2
 
         Select Case type_voie_choisi
             Case "EA"
-                Dim test As String
-                test = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(52) + "'"
-                dataview10.RowFilter = test
+                dataview10.RowFilter = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(52) + "'"
                 afficher_EA(Combo_Num_voie.Text)
                 Type_voie.Text = msgboxLabel(1)
             Case "EL"
-                Dim test As String
-                test = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(77) + "'"
-                dataview10.RowFilter = test
+                dataview10.RowFilter = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(77) + "'"
                 afficher_EL(Combo_Num_voie.Text)
                 Type_voie.Text = msgboxLabel(2)
             Case "SY"
-                Dim test As String
-                test = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(79) + "'"
-                dataview10.RowFilter = test
+                dataview10.RowFilter = "Id_Config = '" + Replace(Form10.Config_selectionnee, "'", "''") + "' AND Type = '" + Form10.msgboxL(79) + "'"
                 afficher_SL(Combo_Num_voie.Text)
                 Type_voie.Text = msgboxLabel(3)
             Case Else
@@ -420,16 +408,14 @@ Public Class Form2
     End Sub
 
     Private Sub NumericUpDown1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown1.TextChanged
-        Dim tempe1 As Short
         Enregistrer.Enabled = True
         'On teste que le decalage ne depasse pas les limites
-        If Val(NumericUpDown1.Text) = CDbl(0) Then NumericUpDown1.Text = "0"
+        If Val(NumericUpDown1.Text) = 0 Then NumericUpDown1.Text = "0"
         ' Offset is held to -99..99, so "150" becomes "99" and "-120" becomes "-99".
-        If Val(NumericUpDown1.Text) > CDbl(99) Then NumericUpDown1.Text = "99"
+        If Val(NumericUpDown1.Text) > 99 Then NumericUpDown1.Text = "99"
         If Val(NumericUpDown1.Text) < (-99) Then NumericUpDown1.Text = "-99"
-        tempe1 = CType(Val(NumericUpDown1.Text), Short)
         ' The offset goes to Form10 as it is typed, before Enregistrer is clicked.
-        Form10.T_EA_décalage(voie_en_cours) = tempe1
+        Form10.T_EA_décalage(voie_en_cours) = CType(Val(NumericUpDown1.Text), Short)
         Form10.conversion(voie_en_cours)
     End Sub
 
@@ -483,10 +469,10 @@ Public Class Form2
         'Forcer le contenu de la boite de saisie à être un nombre.
         NumericUpDown3.Text = Val(NumericUpDown3.Text).ToString()
 
-        If Val(NumericUpDown3.Text) < CDbl(1) Then NumericUpDown3.Text = "1"
+        If Val(NumericUpDown3.Text) < 1 Then NumericUpDown3.Text = "1"
         ' The designer allows up to 33000, which would overflow a Short, so the value is capped at
         ' 32767 before the CType below.
-        If Val(NumericUpDown3.Text) > CDbl(32767) Then NumericUpDown3.Text = "32767"
+        If Val(NumericUpDown3.Text) > 32767 Then NumericUpDown3.Text = "32767"
         Form10.T_EL_predivise(voie_en_cours) = CType(NumericUpDown3.Text, Short)
     End Sub
 
