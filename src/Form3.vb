@@ -5,9 +5,9 @@ Partial Public Class Form3
     
     Dim dt As New DataTable
     Public jeferme As Boolean = True
-    Dim t(10) As String
-    Dim nn As String = ".Text"
-    Dim nb As String = ".ToolTipText"
+    Dim trad(10) As String
+    Dim suffixe_texte As String = ".Text"
+    Dim suffixe_infobulle As String = ".ToolTipText"
     Public Data_set As New DataSet
 
     'Gestion Référence Langue active
@@ -32,9 +32,8 @@ Partial Public Class Form3
     Private Sub EvenementPCRFilm_Load(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles MyBase.Load
 
         Dim origin As String = sender.Text.ToString
-        Dim maligne As String = My.Forms.Form1.LangueInterface
 
-        Select Case maligne
+        Select Case My.Forms.Form1.LangueInterface
 
             Case E("095, 092, 084, 100, 090, 019, 086, 090, 082") 'FRANCAIS
                 ' The culture must be set before Traduction, because rm.GetString with no culture
@@ -93,11 +92,11 @@ Partial Public Class Form3
         Dim ctr As Control
         For Each ctr In Me.Controls
             If ctr.GetType.ToString().Contains(E("053, 082, 095, 101, 087, 101, 019, 086, 100, 101, 092, 082, 100, 100")) Then
-                ctr.Text = rm.GetString(ctr.Name.ToString + nn)
+                ctr.Text = rm.GetString(ctr.Name.ToString + suffixe_texte)
             ElseIf ctr.GetType.ToString().Contains(E("053, 101, 095, 100, 100")) Then
-                ctr.Text = rm.GetString(ctr.Name.ToString + nn)
+                ctr.Text = rm.GetString(ctr.Name.ToString + suffixe_texte)
             ElseIf ctr.GetType.ToString().Contains(E("053, 097, 090, 086, 085, 019, 095, 090, 100, 091, 099, 099, 101, 096, 084, 091, 087, 088, 097, 087, ")) Then
-                ctr.Text = rm.GetString(ctr.Name.ToString + nn)
+                ctr.Text = rm.GetString(ctr.Name.ToString + suffixe_texte)
             ElseIf ctr.GetType.ToString().Contains(E("053, 084, 083, 080, 095, 101")) Then
 
 
@@ -105,8 +104,8 @@ Partial Public Class Form3
                 Dim mnuStrip As MenuStrip
                 mnuStrip = ctr
                 For Each tm In mnuStrip.Items
-                    tm.Text = rm.GetString(tm.Name.ToString + nn)
-                    tm.ToolTipText = rm.GetString(tm.Name.ToString + nb)
+                    tm.Text = rm.GetString(tm.Name.ToString + suffixe_texte)
+                    tm.ToolTipText = rm.GetString(tm.Name.ToString + suffixe_infobulle)
                     If tm.GetType.ToString().Contains(E("053, 098, 099, 084, 101, 087, ")) Then
                         ' The loop stops at the first checked item of the matching type, so later
                         ' drop-down items keep their text.
@@ -115,7 +114,7 @@ Partial Public Class Form3
                                 Exit For
                             ElseIf (item.GetType.ToString().Contains(E("053, 098, 099, 084, 101, 087, "))) Then
                                 Dim ddItem As ToolStripDropDownItem = CType(item, ToolStripDropDownItem)
-                                item.Text = rm.GetString(item.Name.ToString + nn)
+                                item.Text = rm.GetString(item.Name.ToString + suffixe_texte)
 
                             End If
 
@@ -125,9 +124,9 @@ Partial Public Class Form3
                 Next
             End If
         Next
-        ' Dim t(10) holds 11 slots, so keys with suffixes 0 to 10 are read.
-        For ii = 0 To t.Length - 1
-            t(ii) = rm.GetString(E("076, 081, 081, 095") + ii.ToString)
+        ' Dim trad(10) holds 11 slots, so keys with suffixes 0 to 10 are read.
+        For ii = 0 To trad.Length - 1
+            trad(ii) = rm.GetString(E("076, 081, 081, 095") + ii.ToString)
         Next ii
     End Sub
 
