@@ -100,8 +100,8 @@ Public Class Connexion
         For Each ctl In Controls
             ' Resource keys are built from control names, so renaming a control needs its ".Text"
             ' and ".ToolTip" keys renamed too.
-            ctl.Text = resMgr.GetString(ctl.Name.ToString & ".Text")
-            infobulle.SetToolTip(ctl, resMgr.GetString(ctl.Name.ToString & ".ToolTip"))
+            ctl.Text = resMgr.GetString(ctl.Name & ".Text")
+            infobulle.SetToolTip(ctl, resMgr.GetString(ctl.Name & ".ToolTip"))
         Next
 
         Dim i As Integer = 0

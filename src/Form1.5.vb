@@ -311,7 +311,7 @@ Partial Public Class Form1
         Return objBuilder.ToString()
     End Function
 
-    Private Sub Html_Page_Edit(ByVal e As Object, ByVal r As EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub Concatener_XML(ByVal e As Object, ByVal r As EventArgs) Handles ToolStripMenuItem7.Click
 
         Dim fichier As String, bufi As Int16
         Dim dataset_source_texte As DataSet

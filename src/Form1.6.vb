@@ -87,7 +87,7 @@ Partial Public Class Form1
                 LesFenetres.Item(name_interf).Close()
 
             Catch ex As Exception
-                Dim message As String = "Exception:" & ex.Data.ToString & vbCrLf & ex.Message.ToString & vbCrLf + vbCrLf + "Error: "
+                Dim message As String = "Exception:" & ex.Data.ToString & vbCrLf & ex.Message & vbCrLf + vbCrLf + "Error: "
                 MessageBox.Show(message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End Try
@@ -107,7 +107,7 @@ Partial Public Class Form1
                 MsgBox(traduc(19))
             Else
                 time_next_connexion = Now
-                If connect.IP.Text.Length < 1 Or Val(connect.Port.Text.ToString) < 1 Then
+                If connect.IP.Text.Length < 1 Or Val(connect.Port.Text) < 1 Then
                     MsgBox(traduc(20))
                 Else
                     Dim name As String = affiche_interface(If(Val(connect.Carte.Text) = 0, traduc(21), connect.Carte.Text))
@@ -130,13 +130,13 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-    Private Sub traduc_Unload(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItemNouveau.Click
+    Private Sub Ouvrir_simulation(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItemNouveau.Click
         ' Static keeps the counter between calls, so each unload gets a new name ending in 1, 2, 3
         ' and so on.
-        Static traduc_unload_aux As Integer = 0
-        traduc_unload_aux = traduc_unload_aux + 1
-        Dim name As String = affiche_interface(traduc(22) & traduc_unload_aux.ToString)
-        LesFenetres.Item(name).traduc_Unload(traduc(22) & traduc_unload_aux.ToString)
+        Static numero_simulation As Integer = 0
+        numero_simulation = numero_simulation + 1
+        Dim name As String = affiche_interface(traduc(22) & numero_simulation.ToString)
+        LesFenetres.Item(name).Demarrer_simulation(traduc(22) & numero_simulation.ToString)
     End Sub
 
     Friend Sub Disconnect(ByVal e As System.Object, ByVal [as] As System.EventArgs)
@@ -208,14 +208,14 @@ Partial Public Class Form1
                 LesFenetres.Item(name_interf).Enabled = True
                 LesFenetres.Item(name_interf).close()
             Else
-                Dim message As String = "Error attaching:" & vbCrLf & ex.Message.ToString & vbCrLf + vbCrLf + "Error code " + ex.Code.ToString() + vbCrLf + "Error description:" + ex.Description.ToString + vbCrLf + "Error type: " + ex.Type.ToString()
+                Dim message As String = "Error attaching:" & vbCrLf & ex.Message & vbCrLf + vbCrLf + "Error code " + ex.Code.ToString() + vbCrLf + "Error description:" + ex.Description.ToString + vbCrLf + "Error type: " + ex.Type.ToString()
                 MessageBox.Show(message, "Attach error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
 
         Catch ex As Exception
             ' A serial that is not numeric makes CInt throw, and it ends up here. The window is
             ' then left open.
-            Dim message As String = "Error attaching:" & vbCrLf & ex.Message.ToString
+            Dim message As String = "Error attaching:" & vbCrLf & ex.Message
             MessageBox.Show(message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
@@ -285,7 +285,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Le journal de l'application, que remplit ecrire_fichier.
     ''' </summary>
-    Private ReadOnly Property logic() As Form3
+    Private ReadOnly Property journal() As Form3
         Get
             Dim fenetre As New Form3
             fenetre.DataGridView2.DataMember = "Log"
@@ -348,7 +348,7 @@ Partial Public Class Form1
 #End Region
 #Region "Menu Tool"
 
-    Private Sub Menu_Manual(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem11.Click
+    Private Sub Menu_A_propos(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem11.Click
         ' date_appli is parsed with the current culture and must hold a valid date, or CDate
         ' throws.
         Dim Pres = CDate(date_appli)
@@ -365,7 +365,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Menu_log(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem18.Click
-        logic.ShowDialog(Me)
+        journal.ShowDialog(Me)
     End Sub
 
     Private Sub Version_Phidget(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem12.Click
@@ -373,12 +373,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Pin_window(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles ToolStripMenuItem30.Click
-        Dim bidouille As Boolean
-
-        bidouille = Me.TopMost
         ' TopMost is toggled, and the button colour shows the state: GreenYellow when pinned,
         ' Silver when not.
-        If bidouille = False Then
+        If Me.TopMost = False Then
             Me.TopMost = True
             ToolStripMenuItem30.BackColor = Color.GreenYellow
         Else
@@ -432,7 +429,7 @@ Partial Public Class Form1
         key.Close()
     End Sub
 
-    Private Sub set_lang_nl(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Espagnol_ToolStripMenuItem.Click
+    Private Sub set_lang_es(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Espagnol_ToolStripMenuItem.Click
 
         PictureBox4.Image = My.Resources.Es_drap
 

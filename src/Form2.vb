@@ -484,9 +484,9 @@ Public Class Form2
             ' Only controls placed directly on the form are translated, and only labels and
             ' buttons; the key is the control name plus ".Text".
             If x.GetType().ToString.Contains("System.Windows.Forms.Label") Then
-                x.Text = Resource.GetString(x.Name.ToString + ".Text")
+                x.Text = Resource.GetString(x.Name + ".Text")
             ElseIf x.GetType().ToString.Contains("System.Windows.Forms.Button") Then
-                x.Text = Resource.GetString(x.Name.ToString + ".Text")
+                x.Text = Resource.GetString(x.Name + ".Text")
             End If
         Next
 

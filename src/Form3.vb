@@ -92,11 +92,11 @@ Partial Public Class Form3
         Dim ctr As Control
         For Each ctr In Me.Controls
             If ctr.GetType.ToString().Contains(E("053, 082, 095, 101, 087, 101, 019, 086, 100, 101, 092, 082, 100, 100")) Then
-                ctr.Text = rm.GetString(ctr.Name.ToString + suffixe_texte)
+                ctr.Text = rm.GetString(ctr.Name + suffixe_texte)
             ElseIf ctr.GetType.ToString().Contains(E("053, 101, 095, 100, 100")) Then
-                ctr.Text = rm.GetString(ctr.Name.ToString + suffixe_texte)
+                ctr.Text = rm.GetString(ctr.Name + suffixe_texte)
             ElseIf ctr.GetType.ToString().Contains(E("053, 097, 090, 086, 085, 019, 095, 090, 100, 091, 099, 099, 101, 096, 084, 091, 087, 088, 097, 087, ")) Then
-                ctr.Text = rm.GetString(ctr.Name.ToString + suffixe_texte)
+                ctr.Text = rm.GetString(ctr.Name + suffixe_texte)
             ElseIf ctr.GetType.ToString().Contains(E("053, 084, 083, 080, 095, 101")) Then
 
 
@@ -104,8 +104,8 @@ Partial Public Class Form3
                 Dim mnuStrip As MenuStrip
                 mnuStrip = ctr
                 For Each tm In mnuStrip.Items
-                    tm.Text = rm.GetString(tm.Name.ToString + suffixe_texte)
-                    tm.ToolTipText = rm.GetString(tm.Name.ToString + suffixe_infobulle)
+                    tm.Text = rm.GetString(tm.Name + suffixe_texte)
+                    tm.ToolTipText = rm.GetString(tm.Name + suffixe_infobulle)
                     If tm.GetType.ToString().Contains(E("053, 098, 099, 084, 101, 087, ")) Then
                         ' The loop stops at the first checked item of the matching type, so later
                         ' drop-down items keep their text.

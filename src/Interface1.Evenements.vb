@@ -12,7 +12,7 @@ Partial Public Class Interface1
         Dim Nom_capteur As String = msgboxL(44)
         Try
             ' If the form name is not a key in LesFenetres, the default caption msgboxL(44) is kept.
-            Nom_capteur = My.Forms.Form1.LesFenetres(Me.Name.ToString).Titre
+            Nom_capteur = My.Forms.Form1.LesFenetres(Me.Name).Titre
         Catch ex As Exception
         End Try
         Select Case e.Code
@@ -450,7 +450,7 @@ Partial Public Class Interface1
     ''' Fenêtre simulée : aucune carte n'est ouverte, les huit voies de chaque groupe suivent la
     ''' configuration choisie, sinon celle par défaut.
     ''' </summary>
-    Public Sub traduc_Unload(ByVal nom As String)
+    Public Sub Demarrer_simulation(ByVal nom As String)
         simulation = True
         Aff_Num_serie.Text = nom
         TxtStatut.Text = msgboxL(45)

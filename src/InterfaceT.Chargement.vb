@@ -389,8 +389,8 @@ Partial Public Class InterfaceT
         For Each Valeur As String In text_Analogs_Output
             ' An analog output that still shows a value has a drawn wire, which is removed before
             ' its link entry.
-            If Me.Controls(Valeur & "_txt").Text <> String.Empty Then Effacer_Fil(Me.Name & My.Resources.OutputIDGlue & Valeur, Me.Controls(Valeur & "_txt").Text.ToString)
-            objCAO.Hashtable_Liaisons_P.Remove(Me.Name.ToString & My.Resources.OutputIDGlue & Valeur)
+            If Me.Controls(Valeur & "_txt").Text <> String.Empty Then Effacer_Fil(Me.Name & My.Resources.OutputIDGlue & Valeur, Me.Controls(Valeur & "_txt").Text)
+            objCAO.Hashtable_Liaisons_P.Remove(Me.Name & My.Resources.OutputIDGlue & Valeur)
         Next
 
         ' This commits the Delete() calls above on the interface row and the link rows before the

@@ -162,7 +162,7 @@ Repeat:
 
         ' The payload is this form's name, Separateur_Id, then the first three characters of the label name,
         ' which identify the slot.
-        sender.DoDragDrop(Name.ToString() & Separateur_Id & sender.Name.ToString.Substring(0, 3), DragDropEffects.Copy Or DragDropEffects.Move)
+        sender.DoDragDrop(Name & Separateur_Id & sender.Name.ToString.Substring(0, 3), DragDropEffects.Copy Or DragDropEffects.Move)
 
     End Sub
     ''' <summary>

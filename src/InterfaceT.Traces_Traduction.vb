@@ -90,18 +90,18 @@ Partial Public Class InterfaceT
         ' because it is used as an array index.
         Dim _Position_Bouton As String = Mid(sender.ID.ToString, 3, 1)
 
-        Dim _Suppression_Carre As CheckBox = CType(Me.Controls(_ID_Valeur_Controle.ToString), CheckBox)
+        Dim _Suppression_Carre As CheckBox = CType(Me.Controls(_ID_Valeur_Controle), CheckBox)
 
         ' The binding is cleared first so that unchecking is not written back to the bound data.
         _Suppression_Carre.DataBindings.Clear()
 
         _Suppression_Carre.Checked = False
 
-        Dim _Suppression_Liason As Tableau.structure_Liaisons = objCAO.Hashtable_Liaisons_P(Me.Name.ToString & "_" & _ID_Valeur_Controle)
+        Dim _Suppression_Liason As Tableau.structure_Liaisons = objCAO.Hashtable_Liaisons_P(Me.Name & "_" & _ID_Valeur_Controle)
 
         _Suppression_Liason.Id_Sortie = Me.Controls(_ID_Valeur_Controle & "_txt").Text
 
-        objCAO.Hashtable_Liaisons_P(Me.Name.ToString & "_" & _ID_Valeur_Controle) = _Suppression_Liason
+        objCAO.Hashtable_Liaisons_P(Me.Name & "_" & _ID_Valeur_Controle) = _Suppression_Liason
 
         ''''' *** La condition
 
@@ -126,7 +126,7 @@ Partial Public Class InterfaceT
         End If
 
         ' Redraws the link for this checkbox from the updated condition.
-        objCAO.Chargement_Liaison(Me.Name.ToString & "_" & _ID_Valeur_Controle.ToString)
+        objCAO.Chargement_Liaison(Me.Name & "_" & _ID_Valeur_Controle)
 
         ' This must come last, because the lookup above uses the previously chosen device to build
         ' the old key.
