@@ -114,7 +114,7 @@ Public Class Automate
             If liste_carte(num_de_serie) Then
 
                 If Not Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).IsNull("Num_serie") Then
-                    Form1.Disconnect(Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).Item("Num_serie"), System.EventArgs.Empty)
+                    Form1.Connecter_carte(Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).Item("Num_serie"), System.EventArgs.Empty)
 
                 Else
                     MsgBox("Temporisation faux")

@@ -305,10 +305,10 @@ Partial Public Class Form1
         Dim itm As ToolStripItem
         Try
             For Each row As DataRow In DS_F1.Carte
-                ' Each Carte row becomes a menu item routed to Disconnect, with
+                ' Each Carte row becomes a menu item routed to Connecter_carte, with
                 ' Name and Text both set to the card value. If a row fails, the items already
                 ' added stay in the menu.
-                itm = ToolStripMenuItem31.DropDownItems.Add(row.Item("Num_serie").ToString, Nothing, AddressOf Disconnect)
+                itm = ToolStripMenuItem31.DropDownItems.Add(row.Item("Num_serie").ToString, Nothing, AddressOf Connecter_carte)
                 itm.Name = row.Item("Num_serie").ToString
                 itm.Text = row.Item("Num_serie").ToString
             Next
@@ -637,7 +637,7 @@ Partial Public Class Form1
 
         Dim rowO As Dataset1.ConfigRow
 
-        Affecter_un_commentaitre("DEF")
+        Creer_config_par_defaut("DEF")
 
 
         ' Only rows whose Id_Config1 is "DEF" are changed, including the 25 added just above.
@@ -700,14 +700,14 @@ Partial Public Class Form1
         Init_Appli_config()
         init_base_capteur()
 
-        Affecter_un_commentaitre("VER")
-        Affecter_un_commentaitre("INI")
-        Affecter_un_commentaitre("MAN")
-        Affecter_un_commentaitre("ARR")
+        Creer_config_par_defaut("VER")
+        Creer_config_par_defaut("INI")
+        Creer_config_par_defaut("MAN")
+        Creer_config_par_defaut("ARR")
 
         ' This loop runs over the 100 rows added above: four sources of 25 rows each. Only
         ' rows whose Numero matches exactly get a sensor and label; the others keep the values
-        ' from Affecter_un_commentaitre.
+        ' from Creer_config_par_defaut.
         For Each rowO As Dataset1.ConfigRow In DS_F1.Config
 
 
@@ -861,7 +861,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Affecter_un_commentaitre(ByVal source As String)
+    Private Sub Creer_config_par_defaut(ByVal source As String)
 
         Dim Def_Activ As String
         Dim Contenu As String

@@ -313,7 +313,7 @@ Partial Public Class Form1
 
     Private Sub Concatener_XML(ByVal e As Object, ByVal r As EventArgs) Handles ToolStripMenuItem7.Click
 
-        Dim fichier As String, bufi As Int16
+        Dim fichier As String, numero_fichier As Int16
         Dim dataset_source_texte As DataSet
         fichier = String.Empty
         OpenFileDialog1.Filter = tableau_texte(12)
@@ -336,13 +336,13 @@ Partial Public Class Form1
         table = dataset_source_texte.Tables(0)
         ' ouverture en lecture des fichiers sélectionné 
         nombre_fichier_xml_graphe = OpenFileDialog1.FileNames.GetLength(0)
-        For bufi = 0 To nombre_fichier_xml_graphe - 1
+        For numero_fichier = 0 To nombre_fichier_xml_graphe - 1
             Try
                 ' A file that cannot be read is skipped and the merge goes on with the others.
-                table.ReadXml(OpenFileDialog1.FileNames(bufi))
+                table.ReadXml(OpenFileDialog1.FileNames(numero_fichier))
             Catch ex As Exception
             End Try
-        Next bufi
+        Next numero_fichier
         ' sauvegarde du fichier 
         fichier = Replace(fichier, tableau_texte(15), tableau_texte(58), 1, -1, CompareMethod.Text)
         table.WriteXml(fichier)
@@ -350,11 +350,11 @@ Partial Public Class Form1
         table.Dispose()
     End Sub
 
-    Private Function DateToDBLong(ByVal dte As Long) As DateTime
+    Private Function DBLongToDate(ByVal dte As Long) As DateTime
         ' Convert DBTimeStamp to Date
         Const PivotDate As DateTime = #1/1/1970#
         ' Days counted from 1/1/1970, e.g. 10 gives 1/11/1970.
-        DateToDBLong = DateAdd(DateInterval.Day, dte, PivotDate)
+        DBLongToDate = DateAdd(DateInterval.Day, dte, PivotDate)
     End Function
 
     Private Function DateToDBLong(ByVal dte As Date) As Long

@@ -11,7 +11,7 @@ Partial Public Class Form1
 
     Friend id_appli As String
     Friend date_appli As String
-    Friend time_next_connexion As Date
+    Friend heure_derniere_connexion As Date
 
     Private table As DataTable
 
@@ -103,10 +103,10 @@ Partial Public Class Form1
 
             ' Remote opens are throttled to one every 25 seconds. An attempt 20 s after the last
             ' stamp is refused, and one 25 s after goes through.
-            If DateDiff(DateInterval.Second, time_next_connexion, Now) < 25 Then
+            If DateDiff(DateInterval.Second, heure_derniere_connexion, Now) < 25 Then
                 MsgBox(traduc(19))
             Else
-                time_next_connexion = Now
+                heure_derniere_connexion = Now
                 If connect.IP.Text.Length < 1 Or Val(connect.Port.Text) < 1 Then
                     MsgBox(traduc(20))
                 Else
@@ -139,7 +139,7 @@ Partial Public Class Form1
         LesFenetres.Item(name).Demarrer_simulation(traduc(22) & numero_simulation.ToString)
     End Sub
 
-    Friend Sub Disconnect(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Friend Sub Connecter_carte(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         ' e.ToString is the board serial and is the key of the Carte row.
         Dim fond_row As Dataset1.CarteRow = DS_F1.Carte.FindByNum_serie(e.ToString)
 
@@ -173,13 +173,13 @@ Partial Public Class Form1
         If fond_row("Locale") = False Then
             ' This throttle applies only to remote rows. Rows with Locale set open locally and
             ' skip it.
-            If DateDiff(DateInterval.Second, time_next_connexion, Now) < 25 Then
+            If DateDiff(DateInterval.Second, heure_derniere_connexion, Now) < 25 Then
                 MsgBox(traduc(28))
                 Return
             Else
                 ' The time is stamped before the address and port are checked, so an attempt
                 ' rejected for a bad address still starts the 25-second wait.
-                time_next_connexion = Now
+                heure_derniere_connexion = Now
                 If fond_row.Adresse.Length < 1 Or Val(fond_row.Port) < 1 Then
                     MsgBox(traduc(29))
                     Return
@@ -229,7 +229,7 @@ Partial Public Class Form1
         ' The menu is rebuilt on every opening, so repeated openings never duplicate the board
         ' entries.
         ToolStripMenuItem4.DropDownItems.Clear()
-        ToolStripMenuItem4.DropDownItems.Add(traduc(32), Nothing, AddressOf Tool_Option_com)
+        ToolStripMenuItem4.DropDownItems.Add(traduc(32), Nothing, AddressOf Tool_Option_fichiers)
         ToolStripMenuItem4.DropDownItems.Add(traduc(38), Nothing, AddressOf Tool_Option_DB)
         ToolStripMenuItem4.DropDownItems.Add(ToolStripSeparator12)
 
@@ -243,7 +243,7 @@ Partial Public Class Form1
 
             ' Each board item is named after its Nom, so a handler can tell the items apart by
             ' Name.
-            Dim item As ToolStripItem = ToolStripMenuItem4.DropDownItems.Add(row("Num_serie").ToString(), Nothing, AddressOf Tool_Option_com)
+            Dim item As ToolStripItem = ToolStripMenuItem4.DropDownItems.Add(row("Num_serie").ToString(), Nothing, AddressOf Tool_Option_fichiers)
             item.Name = row("Num_serie").ToString()
             item.Text = row("Num_serie").ToString()
 
@@ -294,7 +294,7 @@ Partial Public Class Form1
         End Get
     End Property
 
-    Private Sub Tool_Option_com(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+    Private Sub Tool_Option_fichiers(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         Dim com As New Form3
         Dim adresse_com As String = String.Empty
 

@@ -324,7 +324,7 @@ Repeat:
             If liste_carte(num_de_serie) Then
                 If Not My.Forms.Form1.DS_F1.Carte.FindByNum_serie(num_de_serie).IsNull(Colonne_Num_Serie) Then
                     Dim ligne As DataRow = My.Forms.Form1.DS_F1.Carte.FindByNum_serie(num_de_serie)
-                    My.Forms.Form1.Disconnect(ligne.Item(Colonne_Num_Serie), EventArgs.Empty)
+                    My.Forms.Form1.Connecter_carte(ligne.Item(Colonne_Num_Serie), EventArgs.Empty)
                     Fenetre_lancee = True
                 Else
                     MsgBox(Tableau_Textes(2) & cby)

@@ -5,7 +5,7 @@ Public Class Tests_Configuration
         Dim dossier As String = Nothing
         f = Tests_Cartes.Demarrer(dossier)
         f.DS_F1.Carte.AddCarteRow("12345", config, False, "True", "", "", "")
-        f.Disconnect("12345", EventArgs.Empty)
+        f.Connecter_carte("12345", EventArgs.Empty)
         Return Tests_Cartes.Derniere_fenetre(f)
     End Function
 

@@ -5,7 +5,7 @@ Public Class Tests_Log
         f = Tests_Cartes.Demarrer(dossier)
         f.DS_F1.Carte.AddCarteRow("12345", "MAN", False, "True", "", "", "")
         f.DS_F1.Config.Select("Id_Config='MAN' AND Type='Log' AND Numero=' 0'")(0)("Log") = True
-        f.Disconnect("12345", EventArgs.Empty)
+        f.Connecter_carte("12345", EventArgs.Empty)
         Return Tests_Cartes.Derniere_fenetre(f)
     End Function
 
